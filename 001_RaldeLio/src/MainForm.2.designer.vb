@@ -1,0 +1,55 @@
+Partial Class MainForm
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents splitContainerRight As ComponentFactory.Krypton.Toolkit.KryptonSplitContainer
+    Friend WithEvents kryptonGroup2 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents treeViewFolders As System.Windows.Forms.TreeView
+    Friend WithEvents groupUp As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents kryptonLabel2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents kryptonLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents cboSearchBy As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents btnClose As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnSearch As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents txtSearch As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents groupDown As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents openFileLocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents addNewFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents statusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents statusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents progressBar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents kryptonHeaderGroup1 As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents kryptonManager As ComponentFactory.Krypton.Toolkit.KryptonManager
+    Friend WithEvents createDocumentCopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents gridControlDocuments As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gridViewDocuments As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents bindingSourceDocuments As System.Windows.Forms.BindingSource
+    Friend WithEvents colFileName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFolderPath As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSubject As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAuthor As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCreationDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colModificationDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colProducer As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKeywords As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colShelvedAt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDocumentRating As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPages As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNotes As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDocumentYear As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDocumentId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFullName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents menuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents documentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents shelvesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents helpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents openDocumentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents openDocumentLocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents addNewDocumentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents searchDocumentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents removeDocumentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents documentMetaDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents newShelfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents renameShelfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,199 @@
+Imports System.IO
+Imports Ps.Library
+
+Partial Public Class MainForm
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+#Region " Windows Form Designer generated code "
+
+    Friend WithEvents MenuItem01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem05 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem06 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Separator01 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Button01 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MenuItem07 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem08 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem09 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button02 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Button03 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Separator02 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Button04 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Button05 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Separator03 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Button06 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Separator04 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Separator05 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Updater As wyDay.Controls.AutomaticUpdater
+    Friend WithEvents Separator06 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem22 As System.Windows.Forms.ToolStripMenuItem
+
+#End Region
+
+    Private WithEvents CurrentDocument As Ps.Library.Document
+    Private WithEvents CurrentFolder As Ps.Library.Folder
+
+    Private Sub HandleDefaultEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    End Sub
+
+    Private Sub HandleShortcutKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+        Select Case e.KeyChar
+            Case "p"c
+                Const path As String = "Pdfium.ocx"
+
+                ' BaseDirectory ends with a path separator, so plain concatenation gives a full
+                ' file path.
+                Dim strPath As String = AppDomain.CurrentDomain.BaseDirectory & path
+
+                If File.Exists(strPath) Then
+                    ' The quotes keep a path that contains spaces as a single argument to
+                    ' regsvr32.
+                    Shell("regsvr32 " & """" & strPath & """", AppWinStyle.NormalFocus)
+                Else
+                    MsgBox("Pdfium.ocx not found !", MsgBoxStyle.Exclamation, "Category License")
+                End If
+        End Select
+    End Sub
+
+    Private Sub HandleHideAndSavePalette(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
+        TrayIcon.Visible = False
+        ' The mode is stored as an Integer and form load casts it back to PaletteModeManager, so
+        ' both sides depend on the same enum numbering.
+        SettingsAccessor.GetSettings().PaleteModeManager = CInt(Me.GetPaletteManager.GlobalPaletteMode)
+    End Sub
+
+    Private Sub HandleFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' สามารถ Drag & Drop ไฟล์ลงไปใน Tree
+        DocumentGrid.AllowDrop = True
+        GetNavigationTree.AllowDrop = True
+
+        GetPaletteManager.GlobalPaletteMode = CType(SettingsAccessor.GetSettings().PaleteModeManager, ComponentFactory.Krypton.Toolkit.PaletteModeManager)
+
+        ' เพิ่มรายชื่อ Status
+        cbo_Status.Items.Add("In Process")
+        cbo_Status.Items.Add("Waiting")
+        cbo_Status.Items.Add("Inactive")
+        cbo_Status.Items.Add("Out of date")
+        cbo_Status.Items.Add("On Hold")
+        cbo_Status.Text = "In Process"
+
+        pnc_ListFiles.Panel1Collapsed = True
+
+        ' ให้มี Icon วาดข้างหน้าชื่อ Folder 
+        GetNavigationTree.ImageList = il_SmileyStated
+
+        ' จะทำการดึงรายชื่อ Folder มาใส่ใน TreeView ด้วย
+        AddRootTreeNode()
+        ' This must run after AddRootTreeNode, because only nodes already in the tree get
+        ' expanded.
+        GetNavigationTree.ExpandAll()
+
+        ' ดึงไฟล์ทั้งหมดทันทีหลังเสร็จจาก Function --> AddRootTreeNode
+        LoadDocuments(0)
+
+        Dim MyDocList As DocumentList = DocumentList.GetDocumentList()
+        ' An empty document list is treated as a first start, so the profile offer appears again
+        ' on every start until at least one document exists.
+        If MyDocList.Count <= 0 Then
+            Dim Answer As String = String.Empty
+
+            Answer = MsgBox("Start with Using UserProfile. Do you want to be Administrator ?", MsgBoxStyle.YesNo, "Category License")
+            If Answer = MsgBoxResult.Yes Then
+                FormsHost.Forms.ChangeProfileForm.ShowDialog()
+            End If
+        End If
+    End Sub
+
+    Private Sub AddFolderNodes(ByVal Folders As FolderList, ByVal ParentNode As TreeNode)
+        Dim ChildNode As TreeNode
+        For Each fi As FolderInfo In Folders
+            ChildNode = New TreeNode
+            ChildNode.Text = fi.Name.ToString
+            ' Child tags hold the folder ID as a String, while the root tag is the Integer 0, so
+            ' code that reads Tag must accept both types.
+            ChildNode.Tag = CType(fi.FolderID.ToString, String)
+            ChildNode.ImageIndex = 1
+            ChildNode.SelectedImageIndex = 0
+            ChildNode.StateImageIndex = 1
+
+            ParentNode.Nodes.Add(ChildNode)
+            AddFolderNodesById(fi.FolderID, ChildNode)
+        Next
+    End Sub
+
+    Private Sub AddRootTreeNode()
+        ' Create Root Folder
+        Dim RootNode As TreeNode = New TreeNode
+        RootNode.Text = "My Library"
+        ' Root tag 0 matches the LoadDocuments(0) call in form load, which loads documents for the
+        ' root.
+        RootNode.Tag = 0
+        ' Image index 4 needs il_SmileyStated to hold at least five images.
+        RootNode.ImageIndex = 4
+        RootNode.SelectedImageIndex = 4
+        RootNode.StateImageIndex = 4
+        GetNavigationTree.Nodes.Add(RootNode)
+
+        ' Only this top level comes from _folderList. Every deeper level makes one GetFolderList
+        ' call per folder.
+        AddFolderNodes(_folderList, RootNode)
+    End Sub
+
+    Private Sub AddFolderNodesById(ByVal ParentID As Integer, ByVal ParentNode As TreeNode)
+        Dim Folders As FolderList = FolderList.GetFolderList(ParentID)
+        Dim ChildNode As TreeNode
+        For Each fi As FolderInfo In Folders
+            ChildNode = New TreeNode
+            ChildNode.Text = fi.Name
+            ChildNode.Tag = fi.FolderID.ToString
+            ChildNode.ImageIndex = 1
+            ChildNode.SelectedImageIndex = 0
+            ChildNode.StateImageIndex = 1
+
+            ParentNode.Nodes.Add(ChildNode)
+            ' The recursion stops only at folders with no children, so parent IDs must form a
+            ' tree. A folder listed under its own descendant would recurse without end.
+            AddFolderNodesById(fi.FolderID, ChildNode)
+        Next
+    End Sub
+
+    Private Sub HandleReloadRequest(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ShowOpenFileDialog()
+    End Sub
+
+    Private Sub HandleBlankClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub HandleRefreshRequest(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        DeleteSelectedDocuments()
+    End Sub
+
+    Private Sub ShowOpenFileDialog()
+        ofd.Title = "Select PDF file"
+        ofd.FileName = "*.pdf"
+        ofd.Filter = " Pdf File (*.pdf)|*.pdf|All files (*.*)|*.*"
+        ofd.RestoreDirectory = True
+        ofd.DefaultExt = "*.pdf"
+
+        ' A cancelled dialog imports nothing.
+        If ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then
+
+            ImportPdfFromDialog(ofd)
+        End If
+    End Sub
+
+End Class
