@@ -18,7 +18,7 @@ Public Class Categories
     ''' <summary>
     ''' Removes a <see cref="Category" /> item from the collection.
     ''' </summary>
-    Public Sub Remove(ByVal id As String)
+    Public Overloads Sub Remove(ByVal id As String)
 
         ' The string id is converted to a number to compare with the integer CategoryID, so an
         ' id that is not numeric throws InvalidCastException.
