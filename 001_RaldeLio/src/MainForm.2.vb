@@ -36,6 +36,7 @@ Partial Public Class MainForm
     Friend WithEvents Button05 As System.Windows.Forms.ToolStripButton
     Friend WithEvents Separator03 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Button06 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Button07 As System.Windows.Forms.ToolStripButton
     Friend WithEvents Separator04 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Separator05 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Updater As wyDay.Controls.AutomaticUpdater
@@ -113,7 +114,7 @@ Partial Public Class MainForm
 
             Answer = MsgBox("Start with Using UserProfile. Do you want to be Administrator ?", MsgBoxStyle.YesNo, "Category License")
             If Answer = MsgBoxResult.Yes Then
-                FormsHost.Forms.ChangeProfileForm.ShowDialog()
+                FormsHost.Forms.SettingsForm.ShowDialog()
             End If
         End If
     End Sub

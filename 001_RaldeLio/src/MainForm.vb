@@ -18,67 +18,67 @@ Partial Public Class MainForm
     ''' Controls are Friend WithEvents so that Handles clauses elsewhere in this partial class bind
     ''' to them. Renaming or removing one of these fields breaks those clauses at compile time.
     ''' </summary>
-    Friend WithEvents FilesToolStripDropDownButton As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents AddFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RemoveFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FoldersToolStripDropDownButton As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents AddNewFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EditFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DeleteFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuFolders As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents NewFolder_ContextMenuFolders As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RenameFolder_ContextMenuFolders As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DeleteFolder_ContextMenuFolders As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OpenFileDialog As Global.System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ToolStripDropDownButtonSettings As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItemOpenSettingsFolder As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpenSettingsFolder2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItemImport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemExport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemHilfe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStripTree As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripUpload As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDelete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripCreateFolder As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenDialog As Global.System.Windows.Forms.OpenFileDialog
     Friend WithEvents StatusLabel As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents ContextMenuFiles As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents AddFile_ContextMenuFiles As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStaus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ContextMenuStripList As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripAddDocuments As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RemoveFile_ContextMenuFiles As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NotifyIcon As System.Windows.Forms.NotifyIcon
-    Friend WithEvents OpenFile_ContextMenuFiles As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Properties_ContextMenuFiles As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents ToolstripOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripExportList As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents SeparatorToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolsToolStripDropDownButton As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents ConsolidateFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BackupPDFShelfDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BackupDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RestoreBackupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents UserGuideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OnlineTutorialsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButtonExtras As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItemChangeDatabase As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuPakExport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripEraseDB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSubscriptionInfo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripRefreshSession As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButton3 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemNew As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ReportABugToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItemFullReindex As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LizenzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3666 As System.Windows.Forms.ToolStripSeparator
     ''' <summary>
     ''' Items with numeric suffixes, such as CheckForUpdatesToolStripMenuItem1 and
     ''' CheckForUpdatesToolStripMenuItem2, are separate instances. A handler has to name each one it
     ''' serves.
     ''' </summary>
-    Friend WithEvents CheckForUpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutPDFShelfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuNotifyIcon As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents OpenPDFShelf_ContextMenuNotifyIcon As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Options_ContextMenuNotifyIcon As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Exit_ContextMenuNotifyIcon As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripUpdateVersion3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItemExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStripReminder As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItemReminderAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemReminderAddRepeated As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemReminderDelete As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents CheckForUpdatesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemReminderEdit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BottomToolStripPanel As System.Windows.Forms.ToolStripPanel
     Friend WithEvents TopToolStripPanel As System.Windows.Forms.ToolStripPanel
     Friend WithEvents RightToolStripPanel As System.Windows.Forms.ToolStripPanel
     Friend WithEvents LeftToolStripPanel As System.Windows.Forms.ToolStripPanel
     Friend WithEvents ContentPanel As System.Windows.Forms.ToolStripContentPanel
-    Friend WithEvents ToolStripContainer1 As System.Windows.Forms.ToolStripContainer
-    Friend WithEvents ToolStripPShelf As System.Windows.Forms.ToolStrip
-    Friend WithEvents ToolStripSearch As System.Windows.Forms.ToolStripButton
-    Friend WithEvents KryptonMainPanel As ComponentFactory.Krypton.Toolkit.KryptonPanel
-    Friend WithEvents KryptonSplitContainer1 As ComponentFactory.Krypton.Toolkit.KryptonSplitContainer
+    Friend WithEvents ToolStripContainer3 As System.Windows.Forms.ToolStripContainer
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KryptonPanel3 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents TopPanel As ComponentFactory.Krypton.Toolkit.KryptonSplitContainer
     Friend WithEvents DeleteShelfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PDFFileFinderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -111,7 +111,7 @@ Partial Public Class MainForm
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AutomaticUpdater1 As wyDay.Controls.AutomaticUpdater
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
 
     ''' <summary>
@@ -174,6 +174,81 @@ Partial Public Class MainForm
     End Sub
 
 #End Region
+
+#End Region
+
+
+#Region " Control accessors "
+
+    ' The handlers reach the designer's controls through these names.
+
+    Private Function GetDataView() As DevExpress.XtraGrid.Views.Grid.GridView
+        Return DataView
+    End Function
+
+    Private Function GetDataSource() As System.Windows.Forms.BindingSource
+        Return DataSource
+    End Function
+
+    Private Function GetNavigationTree() As System.Windows.Forms.TreeView
+        Return NavigationTree
+    End Function
+
+    Private Function GetHeaderGroup() As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+        Return HeaderGroup
+    End Function
+
+    Private Function GetSplitContainer() As ComponentFactory.Krypton.Toolkit.KryptonSplitContainer
+        Return SplitContainer
+    End Function
+
+    Private Function GetFilterComboBox() As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+        Return KryptonComboBox1
+    End Function
+
+    Private Function GetSearchTextBox() As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+        Return SearchTextBox
+    End Function
+
+    Private Function GetGridContextMenu() As System.Windows.Forms.ContextMenuStrip
+        Return ContextMenuStripList
+    End Function
+
+    Private Function GetTrayIcon() As System.Windows.Forms.NotifyIcon
+        Return NotifyIcon1
+    End Function
+
+    Private Function GetPaletteManager() As ComponentFactory.Krypton.Toolkit.KryptonManager
+        Return PaletteManager
+    End Function
+
+    Private Function DocumentGrid() As DevExpress.XtraGrid.GridControl
+        Return GridListDocs
+    End Function
+
+    Private Function TrayIcon() As System.Windows.Forms.NotifyIcon
+        Return NotifyIcon1
+    End Function
+
+    Private Function ofd() As System.Windows.Forms.OpenFileDialog
+        Return OpenDialog
+    End Function
+
+    Private Function il_SmileyStated() As System.Windows.Forms.ImageList
+        Return Imagelist1
+    End Function
+
+    Private Function pnc_ListFiles() As ComponentFactory.Krypton.Toolkit.KryptonSplitContainer
+        Return SplitContainer
+    End Function
+
+    Private Function cbo_Status() As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+        Return KryptonComboBox1
+    End Function
+
+    Private Sub SetCurrentFolder(ByVal folder As Folder)
+        CurrentFolder = folder
+    End Sub
 
 #End Region
 

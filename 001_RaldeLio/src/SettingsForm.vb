@@ -1,0 +1,20 @@
+Imports ComponentFactory.Krypton.Toolkit
+
+''' <summary>
+''' Edits the program's one setting, the palette mode; OK keeps the choice and applies it.
+''' </summary>
+Public Class SettingsForm
+
+    Private Sub SettingsForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cboPaletteMode.DataSource = [Enum].GetValues(GetType(PaletteModeManager))
+        cboPaletteMode.SelectedItem = CType(SettingsAccessor.GetSettings().PaleteModeManager, PaletteModeManager)
+    End Sub
+
+    Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        Dim manager As New KryptonManager
+        manager.GlobalPaletteMode = CType(cboPaletteMode.SelectedItem, PaletteModeManager)
+        SettingsAccessor.GetSettings().PaleteModeManager = CInt(manager.GlobalPaletteMode)
+        SettingsAccessor.GetSettings().Save()
+    End Sub
+
+End Class
