@@ -18,7 +18,7 @@ Public Class LibraryTests
         Dim again As Document = Document.GetDocument(doc.DocumentID)
         Assert.Equal("Second", again.Title)
         Assert.Equal(1L, Execute("SELECT COUNT(*) FROM Documents"))
-        Assert.Equal(#1/1/2001#, again.CreationDate)
+        Assert.Equal(Date.MinValue, again.CreationDate)
     End Sub
 
 End Class

@@ -123,8 +123,29 @@ Public Class DocumentMetaInformation
 
     End Sub
 
+    ''' <summary>
+    ''' Saves the edited title, subject, author, keywords and category to the stored document.
+    ''' </summary>
     Private Sub SaveMetaInfo(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
+        mDocument = Document.GetDocument(mDocumentID)
+        mDocument.Title = txtTitle.Text
+        mDocument.Subject = txtSubject.Text
+        mDocument.Author = txtAuthor.Text
+        mDocument.Keywords = txtKeywords.Text
+        mDocument.CategoryName = cboCategory.Text
+        mDocument.Save()
+        mDocument = Nothing
+    End Sub
 
+    ''' <summary>
+    ''' Picks the keywords from the keyword list.
+    ''' </summary>
+    Private Sub PickKeywords(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKeywords.DoubleClick
+        Dim selector As New KeywordSelector
+        selector.Keywords = txtKeywords.Text
+        If selector.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            txtKeywords.Text = selector.Keywords
+        End If
     End Sub
 
 #End Region

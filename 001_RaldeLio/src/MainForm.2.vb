@@ -172,14 +172,14 @@ Partial Public Class MainForm
         Next
     End Sub
 
-    Private Sub HandleReloadRequest(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleReloadRequest(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button02.Click
         ShowOpenFileDialog()
     End Sub
 
     Private Sub HandleBlankClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub HandleRefreshRequest(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleRefreshRequest(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button03.Click, MenuItemMerge.Click, ToolStripSearch.Click, ToolStripMenuItemOpenSettingsFolder2.Click
         DeleteSelectedDocuments()
     End Sub
 

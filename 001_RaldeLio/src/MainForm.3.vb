@@ -57,7 +57,7 @@ Partial Public Class MainForm
 #End Region '--- End Delete selected Documents
 
 #Region " Document Properties "
-    Private Sub OnPropertiesClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPropertiesClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripExportList.Click
         ShowDocumentProperties()
     End Sub
 
@@ -79,7 +79,7 @@ Partial Public Class MainForm
 #End Region '--- End Document Properties
 
 #Region " Open Documents "
-    Private Sub OnOpenFilesClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnOpenFilesClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpMenuItem.Click, ToolstripOpen.Click
         OpenSelectedFiles()
     End Sub
 
@@ -247,7 +247,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Closes the form
     ''' </summary>
-    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem22.Click, ToolStripMenuItem3.Click
         Me.Close()
     End Sub
 
@@ -257,7 +257,7 @@ Partial Public Class MainForm
 #End Region '--- End View Menu
 
 #Region " Shelves - Add "
-    Private Sub OnNewFolderClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnNewFolderClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportAllMenuItem.Click, Button04.Click, ToolStripUpload.Click, ToolStripMenuItemImport.Click
         AddFolderNode()
     End Sub
 
@@ -279,7 +279,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnRenameClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnRenameClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem01.Click, ToolStripDelete.Click, ToolStripMenuItemExport.Click
         BeginRenameNode()
     End Sub
 
@@ -298,13 +298,13 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnDeleteClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnDeleteClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem02.Click, Button05.Click, ToolStripCreateFolder.Click, ToolStripMenuItemHilfe.Click
         If GetNavigationTree().SelectedNode.Text <> StringDecoder.GetString(-1650036575) Then
             DeleteSelectedFolder()
         End If
     End Sub
 
-    Private Sub OnTreeKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnTreeKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles NavigationTree.KeyDown
         If e.KeyCode = Keys.Delete Then
             If GetNavigationTree().SelectedNode.Text <> StringDecoder.GetString(-1650036575) Then DeleteSelectedFolder()
         End If
@@ -327,7 +327,7 @@ Partial Public Class MainForm
     ''' Any exception in this handler is swallowed, so a failed save shows no message and the node
     ''' keeps its edited label.
     ''' </summary>
-    Private Sub OnFolderLabelEdited(ByVal sender As Object, ByVal e As NodeLabelEditEventArgs)
+    Private Sub OnFolderLabelEdited(ByVal sender As Object, ByVal e As NodeLabelEditEventArgs) Handles NavigationTree.AfterLabelEdit
         Try
             ' During the label edit the node still has its old text and e.Label holds the new one,
             ' so default text plus Tag 0 marks a node made by AddFolderNode that has no stored
@@ -389,19 +389,19 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnTrayIconDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnTrayIconDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIcon1.DoubleClick, ToolStripMenuItemReminderAdd.Click
         RestoreFromTray()
     End Sub
 
-    Private Sub OnTrayIconMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub OnTrayIconMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDown
         RestoreFromTray()
     End Sub
 
-    Private Sub OnTrayExitClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnTrayExitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemReminderDelete.Click
         Me.Close()
     End Sub
 
-    Private Sub OnAboutClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnAboutClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem13.Click
         MsgBox(StringDecoder.GetString(-1650035799), MsgBoxStyle.Information, StringDecoder.GetString(-1650036611))
     End Sub
 
@@ -409,7 +409,7 @@ Partial Public Class MainForm
     ''' Only drags carrying text are accepted, so a drag started from the grid must put text in the
     ''' data object.
     ''' </summary>
-    Private Sub OnTreeDragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnTreeDragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles NavigationTree.DragEnter
         Dim data As IDataObject = e.Data
         If data.GetDataPresent(DataFormats.Text) Then
             e.Effect = DragDropEffects.Move
@@ -421,7 +421,7 @@ Partial Public Class MainForm
 #End Region '--- End Minimise Application
 
 #Region " Shelves - Drag and drop "
-    Private Sub OnTreeDragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnTreeDragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles NavigationTree.DragDrop
 
         Dim DestinationTreeviewControl As Windows.Forms.TreeView = sender
         Dim DestinationTreeviewLocation As System.Drawing.Point
@@ -450,7 +450,7 @@ Partial Public Class MainForm
 #End Region '--- End Shelves - Drag and drop
 
 #Region " Closes the whole application "
-    Private Sub OnHideClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnHideClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button01.Click
         ' The tray icon is hidden before closing so it does not stay in the tray after the
         ' application exits.
         GetTrayIcon().Visible = False
@@ -458,7 +458,7 @@ Partial Public Class MainForm
     End Sub
 #End Region
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Repopulate the whole list
         GetFilterComboBox().Text = String.Empty
@@ -481,7 +481,7 @@ Partial Public Class MainForm
     ''' <param name="sender">The calling object</param>
     ''' <param name="e">The eventargs that is associated with sender</param>
     ''' <remarks></remarks>
-    Private Sub SearchDocuments(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SearchDocuments(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton.Click
         Dim oDocs As Ps.Library.DocumentList = Nothing
 
         GetDataSource().DataSource = Nothing
@@ -519,7 +519,7 @@ Partial Public Class MainForm
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub OnTogglePanelClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnTogglePanelClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click, Button07.Click, PrimaryButton.Click
         If GetSplitContainer().Panel1Collapsed = True Then
             GetSplitContainer().Panel1Collapsed = False
             ' The header text and image are set only when the panel opens.
@@ -538,7 +538,7 @@ Partial Public Class MainForm
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub OpenFocusedFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenFocusedFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMenuItem.Click, OpenMenuItem.Click
 
         If GetDataView().SelectedRowsCount > 0 Then
             Dim initRow As Integer = GetDataView().FocusedRowHandle
@@ -555,7 +555,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnCommandClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnCommandClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsMenuItem.Click, ToolStripAddDocuments.Click, ToolStripMenuItemOpenSettingsFolder.Click
         ShowOpenFileDialog()
     End Sub
 
@@ -571,7 +571,7 @@ Partial Public Class MainForm
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub OnFolderSelected(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub OnFolderSelected(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles NavigationTree.AfterSelect
 
         GetHeaderGroup().Text = GetNavigationTree().SelectedNode.FullPath
 
@@ -582,7 +582,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Enables the menu items that need a selected document
     ''' </summary>
-    Private Sub UpdateContextMenuState(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateContextMenuState(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextMenuStripList.Opening
         ' Items 0, 1, 3 and 4 need a selected row; item 2 is left as it is.
         If GetDataView().SelectedRowsCount > 0 And GetDataView().RowCount > 0 Then
             GetGridContextMenu().Items(0).Enabled = True
@@ -604,14 +604,14 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub OnSettingsClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSettingsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem05.Click, ToolStripRefreshSession.Click, ToolStripMenuItemReminderAddRepeated.Click
         My.Forms.SettingsForm.ShowDialog()
     End Sub
 #End Region '--- End Grid context menu
 
 #Region " Move Copy Document "
 
-    Private Sub DuplicateSelectedDocument(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DuplicateSelectedDocument(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportMenuItem.Click
         Try
 
             Dim nSourceDocumentID As Integer
@@ -667,7 +667,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Opens the document under the mouse with its default application
     ''' </summary>
-    Private Sub OnGridDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnGridDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridListDocs.DoubleClick
         ' The hit test uses the last stored mouse position, so double clicks outside a row are
         ' ignored.
         Dim hitInfo As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = GetDataView().CalcHitInfo(_mouseLocation)
@@ -688,5 +688,72 @@ Partial Public Class MainForm
         End If
     End Sub
 #End Region '--- End Grid double click
+
+#Region " Grid mouse, drag and drop "
+    ''' <summary>
+    ''' Keeps where the mouse was pressed, for the double click and for a drag.
+    ''' </summary>
+    Private Sub OnGridMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GridListDocs.MouseDown
+        _mouseLocation = e.Location
+        DragHitInfo = GetDataView().CalcHitInfo(e.Location)
+    End Sub
+
+    ''' <summary>
+    ''' Dragging rows starts a drag that carries text, the focused document's path, which the
+    ''' shelf tree accepts.
+    ''' </summary>
+    Private Sub OnGridMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GridListDocs.MouseMove
+        If e.Button = MouseButtons.Left AndAlso DragHitInfo IsNot Nothing AndAlso DragHitInfo.InRow Then
+            Dim dragSize As Size = SystemInformation.DragSize
+            Dim dragBox As New Rectangle(_mouseLocation.X - dragSize.Width \ 2, _mouseLocation.Y - dragSize.Height \ 2, dragSize.Width, dragSize.Height)
+            If Not dragBox.Contains(e.Location) Then
+                DragHitInfo = Nothing
+                DocumentGrid.DoDragDrop(GetDataView().GetRowCellDisplayText(GetDataView().FocusedRowHandle, GetDataView().Columns(15)), DragDropEffects.Move)
+            End If
+        End If
+    End Sub
+
+    Private Sub OnGridDragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles GridListDocs.DragEnter
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+            e.Effect = DragDropEffects.Copy
+        Else
+            e.Effect = DragDropEffects.None
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Imports each file dropped on the grid.
+    ''' </summary>
+    Private Sub OnGridDragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles GridListDocs.DragDrop
+        For Each pdfFile As String In CType(e.Data.GetData(DataFormats.FileDrop), String())
+            ImportPdf(pdfFile)
+        Next
+    End Sub
+#End Region '--- End Grid mouse, drag and drop
+
+#Region " Dialogs "
+    ''' <summary>
+    ''' Shows the meta information of the first selected document.
+    ''' </summary>
+    Private Sub OnDocumentMetaClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button06.Click, FindMenuItem.Click
+        If GetDataView().SelectedRowsCount > 0 Then
+            Dim nDocumentID As Integer = GetDataView().GetRowCellValue(GetDataView().GetSelectedRows(0), GetDataView().Columns(14))
+            Dim metaInfo As New DocumentMetaInformation(nDocumentID)
+            metaInfo.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub OnKeywordsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem04.Click
+        My.Forms.KeywordsEditor.ShowDialog()
+    End Sub
+
+    Private Sub OnRestoreClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem08.Click, ToolStripSubscriptionInfo.Click
+        My.Forms.RestoreForm.ShowDialog()
+    End Sub
+
+    Private Sub OnAboutMeClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItemExit.Click
+        My.Forms.AboutMe.ShowDialog()
+    End Sub
+#End Region '--- End Dialogs
 
 End Class

@@ -153,6 +153,11 @@ Partial Public Class MainForm
         'Application Specific
         '********************
         Me.GetPaletteManager().GlobalPaletteMode = CType(CInt(SettingsAccessor.GetSettings().PaleteModeManager), ComponentFactory.Krypton.Toolkit.PaletteModeManager)
+
+        ' The designer makes the tree's menu and the toolbar's drop-down menus but hands them to
+        ' no control.
+        NavigationTree.ContextMenuStrip = ContextMenuStripTree
+        ToolStrip2.Items.AddRange(New ToolStripItem() {ToolStripDropDownButtonSettings, ToolStripDropDownButton2, ToolStripDropDownButtonExtras, ToolStripDropDownButton3})
     End Sub
 
 #End Region
