@@ -55,25 +55,26 @@ Public Class Ui
     End Property
 
     Private Sub OnTick(ByVal sender As Object, ByVal e As EventArgs) Handles mTimer.Tick
-        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not open.Visible OrElse Not open.Modal Then Continue For
-            If mAnswers.Count > 0 AndAlso open.GetType().Name = mAnswers.Peek().Key Then
+        Dim dialogs As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(open) open.Visible AndAlso open.Modal).ToList()
+        If dialogs.Count = 0 Then Return
+        If mAnswers.Count > 0 Then
+            Dim match As Form = dialogs.FirstOrDefault(Function(open) open.GetType().Name = mAnswers.Peek().Key)
+            If match IsNot Nothing Then
                 Dim answer As KeyValuePair(Of String, Action(Of Form)) = mAnswers.Dequeue()
                 mSeen.Add(answer.Key)
                 mWaited = 0
-                answer.Value.Invoke(open)
+                answer.Value.Invoke(match)
                 Return
             End If
-            ' A dialog nobody expects is cancelled after five seconds, so that a test fails
-            ' instead of hanging.
-            mWaited += 1
-            If mWaited > 100 Then
-                mWaited = 0
-                mSeen.Add("unexpected " & open.GetType().Name)
-                open.DialogResult = DialogResult.Cancel
-            End If
-            Return
-        Next
+        End If
+        ' A dialog nobody expects is cancelled after five seconds, so that a test fails instead
+        ' of hanging.
+        mWaited += 1
+        If mWaited > 100 Then
+            mWaited = 0
+            mSeen.Add("unexpected " & dialogs.Last().GetType().Name)
+            dialogs.Last().DialogResult = DialogResult.Cancel
+        End If
     End Sub
 
     Public Shared Sub Pump()

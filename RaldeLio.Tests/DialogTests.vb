@@ -1,0 +1,154 @@
+Imports System.IO
+Imports Ps.Library
+Imports RaldeLio
+Imports Xunit
+
+''' <summary>
+''' The dialogs, each opened from the main window as the program opens it, on a real database
+''' and on PDF files the tests make.
+''' </summary>
+Public Class DialogTests
+    Inherits DatabaseTest
+
+    ''' <summary>
+    ''' The main window on a library holding one document for the given PDF, selected in the grid.
+    ''' </summary>
+    Private Shared Function OpenWithDocument(ByVal ui As Ui, ByVal pdf As String) As MainForm
+        MainFormTests.StoreDocument(pdf, 0)
+        Dim form As New MainForm()
+        form.Show()
+        Ui.Pump()
+        form.DataView.Columns(14).FieldName = "DocumentId"
+        MainFormTests.SelectRow(form, 0)
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub PropertiesShowThePdfTitleAndPages()
+        Dim pdf As String = Ui.MakePdf("props.pdf", "Properties title", "Pat", 4)
+        Dim title As String = Nothing
+        Dim pages As String = Nothing
+        Using ui As New Ui()
+            Dim form As MainForm = OpenWithDocument(ui, pdf)
+            ui.Expect("DocumentProperties", Sub(dialog)
+                                                title = CType(dialog, DocumentProperties).txtTitle.Text
+                                                pages = CType(dialog, DocumentProperties).txtPages.Text
+                                                dialog.DialogResult = DialogResult.Cancel
+                                            End Sub)
+            form.ToolStripExportList.PerformClick()
+        End Using
+        Assert.Equal("Properties title", title)
+        Assert.Equal("4", pages)
+    End Sub
+
+    <Fact>
+    Public Sub MetaInformationSavesTheEditedFields()
+        Execute("INSERT INTO Categories (CategoryName, Description) VALUES ('Science', '')")
+        Dim pdf As String = Ui.MakePdf("meta.pdf", "Old title", "Max", 1)
+        Using ui As New Ui()
+            Dim form As MainForm = OpenWithDocument(ui, pdf)
+            ui.Expect("DocumentMetaInformation", Sub(dialog)
+                                                     Dim meta As DocumentMetaInformation = CType(dialog, DocumentMetaInformation)
+                                                     meta.txtTitle.Text = "New title"
+                                                     meta.cboCategory.Text = "Science"
+                                                     meta.ButtonOK.PerformClick()
+                                                 End Sub)
+            form.Button06.PerformClick()
+        End Using
+        Dim doc As Document = Document.GetDocumentByFullPath(pdf)
+        Assert.Equal("New title", doc.Title)
+        Assert.Equal("Max", doc.Author)
+        Assert.Equal("Science", doc.CategoryName)
+    End Sub
+
+    <Fact>
+    Public Sub SelectorJoinsThePickedKeywords()
+        Execute("INSERT INTO Keywords (Name, Description) VALUES ('alpha', ''); INSERT INTO Keywords (Name, Description) VALUES ('beta', '')")
+        Dim pdf As String = Ui.MakePdf("keywords.pdf", "Keywords", "Kay", 1)
+        Dim picked As String = Nothing
+        Using ui As New Ui()
+            Dim form As MainForm = OpenWithDocument(ui, pdf)
+            ui.Expect("DocumentMetaInformation", Sub(dialog)
+                                                     Dim meta As DocumentMetaInformation = CType(dialog, DocumentMetaInformation)
+                                                     meta.txtKeywords.Text = "alpha"
+                                                     meta.BeginInvoke(New MethodInvoker(Sub() MainFormTests.Raise(meta.txtKeywords, "OnDoubleClick", EventArgs.Empty)))
+                                                 End Sub)
+            ui.Expect("KeywordSelector", Sub(dialog)
+                                             Dim selector As KeywordSelector = CType(dialog, KeywordSelector)
+                                             selector.lstKeywordList.SelectedItem = "beta"
+                                             selector.btnSelectKeyword.PerformClick()
+                                             selector.btnOK.PerformClick()
+                                         End Sub)
+            ui.Expect("DocumentMetaInformation", Sub(dialog)
+                                                     picked = CType(dialog, DocumentMetaInformation).txtKeywords.Text
+                                                     dialog.DialogResult = DialogResult.Cancel
+                                                 End Sub)
+            form.Button06.PerformClick()
+        End Using
+        Assert.Equal("alpha, beta", picked)
+    End Sub
+
+    <Fact>
+    Public Sub KeywordsEditorSavesANewKeyword()
+        Execute("INSERT INTO Keywords (Name, Description) VALUES ('alpha', '')")
+        Using ui As New Ui()
+            Dim form As MainForm = OpenWithDocument(ui, "/tmp/any.pdf")
+            ui.Expect("KeywordsEditor", Sub(dialog)
+                                            Dim editor As KeywordsEditor = CType(dialog, KeywordsEditor)
+                                            ' The row is added the way the grid's new row adds it; Mono's grid loses
+                                            ' text typed into its new row.
+                                            CType(editor.KeywordsBindingSource.AddNew(), Keyword).KeywordName = "optics"
+                                            editor.cmdSave.PerformClick()
+                                        End Sub)
+            form.MenuItem04.PerformClick()
+        End Using
+        KeywordList.InvalidateCache()
+        Assert.Contains("optics", KeywordList.GetList().Select(Function(pair) pair.Value))
+    End Sub
+
+    <Fact>
+    Public Sub RestoreCopiesTheChosenBackup()
+        Dim common As String = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData)
+        Dim backups As String = Path.Combine(common, "BACKUP")
+        Dim current As String = Path.Combine(common, "PDFShlf", "PDFShlfDat.accdb")
+        If Directory.Exists(backups) Then Directory.Delete(backups, True)
+        If Directory.Exists(Path.GetDirectoryName(current)) Then Directory.Delete(Path.GetDirectoryName(current), True)
+        Directory.CreateDirectory(backups)
+        Directory.CreateDirectory(Path.GetDirectoryName(current))
+        File.WriteAllText(Path.Combine(backups, "monday.accdb"), "monday's data")
+        File.WriteAllText(current, "today's data")
+        Using ui As New Ui()
+            Dim form As MainForm = OpenWithDocument(ui, "/tmp/any.pdf")
+            ui.Expect("RestoreForm", Sub(dialog)
+                                         Dim restore As RestoreForm = CType(dialog, RestoreForm)
+                                         restore.lstBackupFiles.Items(0).Selected = True
+                                         restore.BeginInvoke(New MethodInvoker(AddressOf restore.btnRestore.PerformClick))
+                                     End Sub)
+            ui.ExpectMessage(DialogResult.Yes)
+            ui.ExpectMessage(DialogResult.OK)
+            ui.Expect("RestoreForm", Sub(dialog) dialog.Close())
+            form.MenuItem08.PerformClick()
+            Assert.Equal({"RestoreForm", "MessageBoxForm", "MessageBoxForm", "RestoreForm"}, ui.Seen)
+        End Using
+        Assert.Equal("monday's data", File.ReadAllText(current))
+        Dim kept As String = Directory.GetFiles(Path.GetDirectoryName(current), "PDFShlfDat_*.accdb").Single()
+        Assert.Equal("today's data", File.ReadAllText(kept))
+    End Sub
+
+    <Fact>
+    Public Sub AboutMeWithoutLicenceFileIsFreeware()
+        Dim licence As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "PdfShelf", "license.licx")
+        Assert.False(File.Exists(licence))
+        Dim licensee As String = Nothing
+        Using ui As New Ui()
+            Dim form As MainForm = OpenWithDocument(ui, "/tmp/any.pdf")
+            ui.Expect("AboutMe", Sub(dialog)
+                                     licensee = CType(dialog, AboutMe).lblLicenseName.Text
+                                     dialog.Close()
+                                 End Sub)
+            form.MenuItemExit.PerformClick()
+        End Using
+        Assert.Equal("FREEWARE FULL VERSION", licensee)
+    End Sub
+
+End Class
