@@ -1,6 +1,9 @@
 Imports Ps.Library
 Imports Xunit
 
+''' <summary>
+''' The library's rules, through its own classes on a fresh database file.
+''' </summary>
 Public Class LibraryTests
     Inherits DatabaseTest
 
@@ -11,14 +14,137 @@ Public Class LibraryTests
         doc.FullName = "/tmp/a.pdf"
         doc.Title = "First"
         doc.Save()
-        Assert.True(doc.DocumentID > 0)
+        Assert.Equal(Execute("SELECT MAX(DocumentID) FROM Documents"), CLng(doc.DocumentID))
         Assert.False(doc.IsNew)
         doc.Title = "Second"
         doc.Save()
-        Dim again As Document = Document.GetDocument(doc.DocumentID)
-        Assert.Equal("Second", again.Title)
         Assert.Equal(1L, Execute("SELECT COUNT(*) FROM Documents"))
-        Assert.Equal(Date.MinValue, again.CreationDate)
+        Assert.Equal("Second", Document.GetDocument(doc.DocumentID).Title)
+    End Sub
+
+    <Fact>
+    Public Sub SavingAnUnchangedDocumentWritesNothing()
+        Dim doc As Document = MainFormTests.StoreDocument("/tmp/a.pdf", 0)
+        Dim fetched As Document = Document.GetDocument(doc.DocumentID)
+        Execute("UPDATE Documents SET Title='Changed elsewhere'")
+        fetched.Save()
+        Assert.Equal("Changed elsewhere", Execute("SELECT Title FROM Documents"))
+    End Sub
+
+    <Fact>
+    Public Sub NullColumnsReadAsEmptyValues()
+        Execute("INSERT INTO Documents (FullName) VALUES ('/tmp/bare.pdf')")
+        Dim doc As Document = Document.GetDocumentByFullPath("/tmp/bare.pdf")
+        Assert.Equal(String.Empty, doc.Title)
+        Assert.Equal(0, doc.Pages)
+        Assert.Equal(Date.MinValue, doc.CreationDate)
+    End Sub
+
+    <Fact>
+    Public Sub MissingDocumentFailsInThePortal()
+        Dim ex As Csla.DataPortalException = Assert.Throws(Of Csla.DataPortalException)(Function() Document.GetDocument(42))
+        Assert.NotNull(ex.BusinessException)
+    End Sub
+
+    <Fact>
+    Public Sub ExistsByPathAndById()
+        Dim doc As Document = MainFormTests.StoreDocument("/tmp/here.pdf", 0)
+        Assert.True(Document.Exists("/tmp/here.pdf"))
+        Assert.False(Document.Exists("/tmp/elsewhere.pdf"))
+        Assert.True(Document.Exists(doc.DocumentID))
+        Assert.False(Document.Exists(doc.DocumentID + 1))
+    End Sub
+
+    <Fact>
+    Public Sub DocumentListPicksTheQueryByCriteria()
+        Dim shelf As Folder = MainFormTests.StoreFolder("Papers", 0)
+        Dim loose As Document = MainFormTests.StoreDocument("/tmp/loose.pdf", 0)
+        Dim shelved As Document = MainFormTests.StoreDocument("/tmp/shelved.pdf", shelf.FolderID)
+        shelved.Author = "Grace Hopper"
+        shelved.Keywords = "compilers, cobol"
+        shelved.Save()
+        Assert.Equal({"loose.pdf"}, Names(DocumentList.GetDocumentList()))
+        Assert.Equal({"shelved.pdf"}, Names(DocumentList.GetDocumentListByShelfID(shelf.FolderID)))
+        Assert.Equal({"loose.pdf"}, Names(DocumentList.GetDocumentListByDocumentID(loose.DocumentID)))
+        Assert.Equal({"shelved.pdf"}, Names(DocumentList.GetDocumentListByAuthor("hopper")))
+        Assert.Equal({"shelved.pdf"}, Names(DocumentList.GetDocumentListByKeywords("cobol")))
+        Assert.Equal({"loose.pdf"}, Names(DocumentList.GetDocumentListByTitle("of loose")))
+        Assert.Equal({"loose.pdf", "shelved.pdf"}, Names(DocumentList.GetDocumentListByFileName(".pdf")))
+    End Sub
+
+    Private Shared Function Names(ByVal list As DocumentList) As String()
+        Return list.Select(Function(info) info.FileName).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ReadOnlyListRefusesChanges()
+        MainFormTests.StoreDocument("/tmp/a.pdf", 0)
+        Dim list As DocumentList = DocumentList.GetDocumentList()
+        Assert.Throws(Of NotSupportedException)(Sub() list.RemoveAt(0))
+    End Sub
+
+    <Fact>
+    Public Sub FolderGetsItsIdentityAndIsFetched()
+        Dim parent As Folder = MainFormTests.StoreFolder("Papers", 0)
+        Dim child As Folder = MainFormTests.StoreFolder("Physics", parent.FolderID)
+        Assert.Equal(Execute("SELECT MAX(FolderID) FROM Folders"), CLng(child.FolderID))
+        Assert.Equal("Physics", Folder.GetFolder(child.FolderID).Name)
+        Assert.Equal({"Papers"}, FolderList.GetFolderList().Select(Function(f) f.Name).ToArray())
+        Assert.Equal({"Physics"}, FolderList.GetFolderList(parent.FolderID).Select(Function(f) f.Name).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub DeletedFolderReturnsItsDocumentsToUnshelved()
+        Dim shelf As Folder = MainFormTests.StoreFolder("Papers", 0)
+        MainFormTests.StoreDocument("/tmp/shelved.pdf", shelf.FolderID)
+        Assert.Equal(0, DocumentList.GetDocumentList().Count)
+        Folder.DeleteFolder(shelf.FolderID)
+        Assert.Equal(1, DocumentList.GetDocumentList().Count)
+        Assert.Equal(0L, Execute("SELECT COUNT(*) FROM Folders"))
+    End Sub
+
+    <Fact>
+    Public Sub CategoriesAreSavedAndListed()
+        Dim list As Categories = Categories.GetCategories()
+        Dim added As Category = CType(CType(list, ComponentModel.IBindingList).AddNew(), Category)
+        added.CategoryName = "Science"
+        list.Save()
+        Dim stored As Categories = Categories.GetCategories()
+        Assert.Equal("Science", stored(0).CategoryName)
+        Assert.Equal(stored(0).CategoryID, CategoryList.GetList().Key("Science"))
+    End Sub
+
+    <Fact>
+    Public Sub KeywordsAreAddedRenamedAndRemoved()
+        Dim list As Keywords = Keywords.GetKeywords()
+        CType(CType(list, ComponentModel.IBindingList).AddNew(), Keyword).KeywordName = "optics"
+        CType(CType(list, ComponentModel.IBindingList).AddNew(), Keyword).KeywordName = "acoustics"
+        list.Save()
+        list = Keywords.GetKeywords()
+        list(0).KeywordName = "photonics"
+        list.Remove(list(1).KeywordID.ToString())
+        list.Save()
+        Assert.Equal({"photonics"}, Keywords.GetKeywords().Select(Function(k) k.KeywordName).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub KeywordListIsCachedUntilInvalidated()
+        Execute("INSERT INTO Keywords (Name, Description) VALUES ('alpha', '')")
+        Assert.Equal(1, KeywordList.GetList().Count)
+        Execute("INSERT INTO Keywords (Name, Description) VALUES ('beta', '')")
+        Assert.Equal(1, KeywordList.GetList().Count)
+        KeywordList.InvalidateCache()
+        Assert.Equal("beta", KeywordList.GetList().Value(2))
+    End Sub
+
+    <Fact>
+    Public Sub ShelfDocumentMovesItWithItsPath()
+        Dim shelf As Folder = MainFormTests.StoreFolder("Papers", 0)
+        Dim doc As Document = MainFormTests.StoreDocument("/tmp/a.pdf", 0)
+        Document.ShelfDocument(doc.DocumentID, shelf.FolderID, "My Library\Papers")
+        Dim moved As Document = Document.GetDocument(doc.DocumentID)
+        Assert.Equal(shelf.FolderID, moved.ShelfID)
+        Assert.Equal("My Library\Papers", moved.ShelvedAt)
     End Sub
 
 End Class

@@ -174,17 +174,27 @@ Namespace System.Data.SqlServerCe
         Inherits DbDataReader
 
         Private mReader As DbDataReader
+        Private mOnRow As Boolean
 
         Friend Sub New(ByVal reader As DbDataReader)
             mReader = reader
         End Sub
 
+        ''' <summary>
+        ''' As in SQL Server Compact, a column is read only from a row that Read reached.
+        ''' </summary>
+        Private Sub CheckRow()
+            If Not mOnRow Then Throw New InvalidOperationException("No data exists for the row/column.")
+        End Sub
+
         Public Overrides Function GetDateTime(ByVal ordinal As Integer) As Date
+            CheckRow()
             Return Date.Parse(mReader.GetString(ordinal), Globalization.CultureInfo.InvariantCulture)
         End Function
 
         Public Overrides Function Read() As Boolean
-            Return mReader.Read()
+            mOnRow = mReader.Read()
+            Return mOnRow
         End Function
 
         Public Overrides Function NextResult() As Boolean
@@ -192,6 +202,7 @@ Namespace System.Data.SqlServerCe
         End Function
 
         Public Overrides Function IsDBNull(ByVal ordinal As Integer) As Boolean
+            CheckRow()
             Return mReader.IsDBNull(ordinal)
         End Function
 
@@ -204,10 +215,12 @@ Namespace System.Data.SqlServerCe
         End Function
 
         Public Overrides Function GetString(ByVal ordinal As Integer) As String
+            CheckRow()
             Return mReader.GetString(ordinal)
         End Function
 
         Public Overrides Function GetInt32(ByVal ordinal As Integer) As Integer
+            CheckRow()
             Return mReader.GetInt32(ordinal)
         End Function
 
@@ -264,6 +277,7 @@ Namespace System.Data.SqlServerCe
         End Function
 
         Public Overrides Function GetValue(ByVal ordinal As Integer) As Object
+            CheckRow()
             Return mReader.GetValue(ordinal)
         End Function
 
