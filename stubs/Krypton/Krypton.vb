@@ -202,11 +202,15 @@ Namespace ComponentFactory.Krypton.Toolkit
     ''' The texts and image of a label or button; Text and Image are the owner's own.
     ''' </summary>
     Public Class ContentValues
-        Private mOwner As Object
+        Private mOwner As Control
+        Private mGetImage As Func(Of Image)
+        Private mSetImage As Action(Of Image)
         Private mImageStates As New ButtonImageStates()
 
-        Friend Sub New(ByVal owner As Object)
+        Friend Sub New(ByVal owner As Control, ByVal getImage As Func(Of Image), ByVal setImage As Action(Of Image))
             mOwner = owner
+            mGetImage = getImage
+            mSetImage = setImage
         End Sub
 
         Public Property Text() As String
@@ -222,10 +226,10 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Public Property Image() As Image
             Get
-                Return mOwner.Image
+                Return mGetImage()
             End Get
             Set(ByVal value As Image)
-                mOwner.Image = value
+                mSetImage(value)
             End Set
         End Property
 
@@ -275,7 +279,7 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Public Sub New()
             AutoSize = True
-            mValues = New ContentValues(Me)
+            mValues = New ContentValues(Me, Function() Image, Sub(value) Image = value)
             mStateNormal = New LabelState(Me)
         End Sub
 
@@ -298,7 +302,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         Private mValues As ContentValues
 
         Public Sub New()
-            mValues = New ContentValues(Me)
+            mValues = New ContentValues(Me, Function() Image, Sub(value) Image = value)
         End Sub
 
         Public ReadOnly Property Values() As ContentValues
