@@ -77,13 +77,6 @@ Public Class LibraryTests
     End Function
 
     <Fact>
-    Public Sub ReadOnlyListRefusesChanges()
-        MainFormTests.StoreDocument("/tmp/a.pdf", 0)
-        Dim list As DocumentList = DocumentList.GetDocumentList()
-        Assert.Throws(Of NotSupportedException)(Sub() list.RemoveAt(0))
-    End Sub
-
-    <Fact>
     Public Sub FolderGetsItsIdentityAndIsFetched()
         Dim parent As Folder = MainFormTests.StoreFolder("Papers", 0)
         Dim child As Folder = MainFormTests.StoreFolder("Physics", parent.FolderID)

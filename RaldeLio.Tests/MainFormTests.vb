@@ -321,6 +321,7 @@ Public Class MainFormTests
             form.MenuItem05.PerformClick()
             Assert.Equal(CInt(ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkOrange), SettingsAccessor.GetSettings().PaleteModeManager)
             SettingsAccessor.GetSettings().PaleteModeManager = 0
+            SettingsAccessor.GetSettings().Save()
         End Using
     End Sub
 
