@@ -125,14 +125,6 @@ Namespace Csla.Core
             MarkDirty()
         End Sub
 
-        ''' <summary>
-        ''' Marks a root object for deletion; the row goes on the next Save.
-        ''' </summary>
-        Public Sub Delete()
-            If IsChild Then Throw New NotSupportedException("Can not directly mark a child object for deletion - use its parent collection")
-            MarkDeleted()
-        End Sub
-
         Protected MustOverride Function GetIdValue() As Object
 
         Public Overrides Function ToString() As String

@@ -16,21 +16,15 @@ Namespace Csla
         Inherits Attribute
     End Class
 
+    ''' <summary>
+    ''' The portal runs a method marked with this inside a TransactionScope, the one kind there is.
+    ''' </summary>
     <AttributeUsage(AttributeTargets.Method)> _
     Public NotInheritable Class TransactionalAttribute
         Inherits Attribute
 
-        Private mType As TransactionalTypes
-
         Public Sub New(ByVal transactionType As TransactionalTypes)
-            mType = transactionType
         End Sub
-
-        Public ReadOnly Property TransactionType() As TransactionalTypes
-            Get
-                Return mType
-            End Get
-        End Property
     End Class
 
     ''' <summary>
