@@ -52,6 +52,9 @@ Public Class KeywordsEditor
         ' A failed load leaves _keywords Nothing and the grid unbound.
         If Not _keywords Is Nothing Then
             KeywordsBindingSource.DataSource = _keywords
+            ' Mono's DataGridView shows no values after the source changes from a type to a list.
+            DataGridView1.DataSource = Nothing
+            DataGridView1.DataSource = KeywordsBindingSource
         End If
     End Sub
 

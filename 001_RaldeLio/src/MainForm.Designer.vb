@@ -607,6 +607,7 @@ Partial Public Class MainForm
         '
         Me.KryptonComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.KryptonComboBox1.DropDownWidth = 150
+        Me.KryptonComboBox1.Items.AddRange(New Object() {StringDecoder.GetString(-1650034885), StringDecoder.GetString(-1650044647), StringDecoder.GetString(-1650034901), StringDecoder.GetString(-1650044652), StringDecoder.GetString(-1650044429)})
         Me.KryptonComboBox1.Location = New System.Drawing.Point(27, 31)
         Me.KryptonComboBox1.Name = StringDecoder.GetString(-1650047174)
         Me.KryptonComboBox1.Size = New System.Drawing.Size(150, 21)

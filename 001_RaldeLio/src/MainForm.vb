@@ -56,7 +56,7 @@ Partial Public Class MainForm
     Friend WithEvents LizenzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3666 As System.Windows.Forms.ToolStripSeparator
     ''' <summary>
-    ''' Items with numeric suffixes, such as CheckForUpdatesToolStripMenuItem1 and
+    ''' Items with numeric suffixes, such as ToolStripUpdateVersion3 and
     ''' CheckForUpdatesToolStripMenuItem2, are separate instances. A handler has to name each one it
     ''' serves.
     ''' </summary>

@@ -9,10 +9,7 @@ Imports System.Windows.Forms
 Namespace DevExpress.Utils
 
     Public Enum HorzAlignment
-        [Default]
-        Near
         Center
-        Far
     End Enum
 
     Public Class TextOptions
@@ -33,9 +30,7 @@ End Namespace
 Namespace DevExpress.Data
 
     Public Enum ColumnSortOrder
-        None
         Ascending
-        Descending
     End Enum
 
 End Namespace
