@@ -4,58 +4,47 @@ Imports RaldeLio
 Imports Xunit
 
 ''' <summary>
-''' The dialogs, each opened from the main window as the program opens it, on a real database
-''' and on PDF files the tests make.
+''' The dialogs, each opened as the program opens it, on a real database and on PDF files the
+''' tests make. The properties and meta information dialogs get a stored document's id, as the
+''' main window hands it on.
 ''' </summary>
 Public Class DialogTests
     Inherits DatabaseTest
 
     ''' <summary>
-    ''' The main window on a library holding one document for the given PDF, selected in the grid.
+    ''' The main window on a library holding one document, so that no first-start question is asked.
     ''' </summary>
-    Private Shared Function OpenWithDocument(ByVal ui As Ui, ByVal pdf As String) As MainForm
-        MainFormTests.StoreDocument(pdf, 0)
+    Private Shared Function OpenMainForm() As MainForm
+        MainFormTests.StoreDocument("/tmp/any.pdf", 0)
         Dim form As New MainForm()
         form.Show()
         Ui.Pump()
-        form.DataView.Columns(14).FieldName = "DocumentId"
-        MainFormTests.SelectRow(form, 0)
         Return form
     End Function
 
     <Fact>
     Public Sub PropertiesShowThePdfTitleAndPages()
-        Dim pdf As String = Ui.MakePdf("props.pdf", "Properties title", "Pat", 4)
-        Dim title As String = Nothing
-        Dim pages As String = Nothing
-        Using ui As New Ui()
-            Dim form As MainForm = OpenWithDocument(ui, pdf)
-            ui.Expect("DocumentProperties", Sub(dialog)
-                                                title = CType(dialog, DocumentProperties).txtTitle.Text
-                                                pages = CType(dialog, DocumentProperties).txtPages.Text
-                                                dialog.DialogResult = DialogResult.Cancel
-                                            End Sub)
-            form.ToolStripExportList.PerformClick()
+        Dim doc As Document = MainFormTests.StoreDocument(Ui.MakePdf("props.pdf", "Properties title", "Pat", 4), 0)
+        Using dialog As New DocumentProperties(doc.DocumentID)
+            Assert.Equal("Properties title", dialog.txtTitle.Text)
+            Assert.Equal("4", dialog.txtPages.Text)
         End Using
-        Assert.Equal("Properties title", title)
-        Assert.Equal("4", pages)
     End Sub
 
     <Fact>
     Public Sub MetaInformationSavesTheEditedFields()
-        Execute("INSERT INTO Categories (CategoryName, Description) VALUES ('Science', '')")
-        Dim pdf As String = Ui.MakePdf("meta.pdf", "Old title", "Max", 1)
+        Execute("INSERT INTO Categories (CategoryName, Description) VALUES (@p0, @p1)", "Science", "")
+        Dim doc As Document = MainFormTests.StoreDocument(Ui.MakePdf("meta.pdf", "Old title", "Max", 1), 0)
         Using ui As New Ui()
-            Dim form As MainForm = OpenWithDocument(ui, pdf)
             ui.Expect("DocumentMetaInformation", Sub(dialog)
                                                      Dim meta As DocumentMetaInformation = CType(dialog, DocumentMetaInformation)
                                                      meta.txtTitle.Text = "New title"
                                                      meta.cboCategory.Text = "Science"
                                                      meta.ButtonOK.PerformClick()
                                                  End Sub)
-            form.Button06.PerformClick()
+            Call New DocumentMetaInformation(doc.DocumentID).ShowDialog()
         End Using
-        Dim doc As Document = Document.GetDocumentByFullPath(pdf)
+        doc = Document.GetDocument(doc.DocumentID)
         Assert.Equal("New title", doc.Title)
         Assert.Equal("Max", doc.Author)
         Assert.Equal("Science", doc.CategoryName)
@@ -63,11 +52,11 @@ Public Class DialogTests
 
     <Fact>
     Public Sub SelectorJoinsThePickedKeywords()
-        Execute("INSERT INTO Keywords (Name, Description) VALUES ('alpha', ''); INSERT INTO Keywords (Name, Description) VALUES ('beta', '')")
-        Dim pdf As String = Ui.MakePdf("keywords.pdf", "Keywords", "Kay", 1)
+        Execute("INSERT INTO Keywords (Name, Description) VALUES (@p0, @p1)", "alpha", "")
+        Execute("INSERT INTO Keywords (Name, Description) VALUES (@p0, @p1)", "beta", "")
+        Dim doc As Document = MainFormTests.StoreDocument(Ui.MakePdf("keywords.pdf", "Keywords", "Kay", 1), 0)
         Dim picked As String = Nothing
         Using ui As New Ui()
-            Dim form As MainForm = OpenWithDocument(ui, pdf)
             ui.Expect("DocumentMetaInformation", Sub(dialog)
                                                      Dim meta As DocumentMetaInformation = CType(dialog, DocumentMetaInformation)
                                                      meta.txtKeywords.Text = "alpha"
@@ -83,18 +72,20 @@ Public Class DialogTests
                                                      picked = CType(dialog, DocumentMetaInformation).txtKeywords.Text
                                                      dialog.DialogResult = DialogResult.Cancel
                                                  End Sub)
-            form.Button06.PerformClick()
+            Call New DocumentMetaInformation(doc.DocumentID).ShowDialog()
         End Using
         Assert.Equal("alpha, beta", picked)
     End Sub
 
     <Fact>
     Public Sub KeywordsEditorSavesANewKeyword()
-        Execute("INSERT INTO Keywords (Name, Description) VALUES ('alpha', '')")
+        Execute("INSERT INTO Keywords (Name, Description) VALUES (@p0, @p1)", "alpha", "")
+        Dim shown As Object = Nothing
         Using ui As New Ui()
-            Dim form As MainForm = OpenWithDocument(ui, "/tmp/any.pdf")
+            Dim form As MainForm = OpenMainForm()
             ui.Expect("KeywordsEditor", Sub(dialog)
                                             Dim editor As KeywordsEditor = CType(dialog, KeywordsEditor)
+                                            shown = editor.DataGridView1.Rows(0).Cells(1).FormattedValue
                                             ' The row is added the way the grid's new row adds it; Mono's grid loses
                                             ' text typed into its new row.
                                             CType(editor.KeywordsBindingSource.AddNew(), Keyword).KeywordName = "optics"
@@ -102,6 +93,7 @@ Public Class DialogTests
                                         End Sub)
             form.MenuItem04.PerformClick()
         End Using
+        Assert.Equal("alpha", shown)
         KeywordList.InvalidateCache()
         Assert.Contains("optics", KeywordList.GetList().Select(Function(pair) pair.Value))
     End Sub
@@ -118,7 +110,7 @@ Public Class DialogTests
         File.WriteAllText(Path.Combine(backups, "monday.accdb"), "monday's data")
         File.WriteAllText(current, "today's data")
         Using ui As New Ui()
-            Dim form As MainForm = OpenWithDocument(ui, "/tmp/any.pdf")
+            Dim form As MainForm = OpenMainForm()
             ui.Expect("RestoreForm", Sub(dialog)
                                          Dim restore As RestoreForm = CType(dialog, RestoreForm)
                                          restore.lstBackupFiles.Items(0).Selected = True
@@ -141,7 +133,7 @@ Public Class DialogTests
         Assert.False(File.Exists(licence))
         Dim licensee As String = Nothing
         Using ui As New Ui()
-            Dim form As MainForm = OpenWithDocument(ui, "/tmp/any.pdf")
+            Dim form As MainForm = OpenMainForm()
             ui.Expect("AboutMe", Sub(dialog)
                                      licensee = CType(dialog, AboutMe).lblLicenseName.Text
                                      dialog.Close()

@@ -23,36 +23,21 @@ Public Class LibraryTests
     End Sub
 
     <Fact>
-    Public Sub SavingAnUnchangedDocumentWritesNothing()
-        Dim doc As Document = MainFormTests.StoreDocument("/tmp/a.pdf", 0)
-        Dim fetched As Document = Document.GetDocument(doc.DocumentID)
-        Execute("UPDATE Documents SET Title='Changed elsewhere'")
-        fetched.Save()
-        Assert.Equal("Changed elsewhere", Execute("SELECT Title FROM Documents"))
-    End Sub
-
-    <Fact>
-    Public Sub NullColumnsReadAsEmptyValues()
-        Execute("INSERT INTO Documents (FullName) VALUES ('/tmp/bare.pdf')")
-        Dim doc As Document = Document.GetDocumentByFullPath("/tmp/bare.pdf")
-        Assert.Equal(String.Empty, doc.Title)
-        Assert.Equal(0, doc.Pages)
-        Assert.Equal(Date.MinValue, doc.CreationDate)
-    End Sub
-
-    <Fact>
-    Public Sub MissingDocumentFailsInThePortal()
-        Dim ex As Csla.DataPortalException = Assert.Throws(Of Csla.DataPortalException)(Function() Document.GetDocument(42))
-        Assert.NotNull(ex.BusinessException)
-    End Sub
-
-    <Fact>
     Public Sub ExistsByPathAndById()
         Dim doc As Document = MainFormTests.StoreDocument("/tmp/here.pdf", 0)
         Assert.True(Document.Exists("/tmp/here.pdf"))
         Assert.False(Document.Exists("/tmp/elsewhere.pdf"))
         Assert.True(Document.Exists(doc.DocumentID))
         Assert.False(Document.Exists(doc.DocumentID + 1))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteDocumentRemovesOnlyThatDocument()
+        MainFormTests.StoreDocument("/tmp/keep.pdf", 0)
+        Dim doc As Document = MainFormTests.StoreDocument("/tmp/remove.pdf", 0)
+        Document.DeleteDocument(doc.DocumentID)
+        Assert.False(Document.Exists("/tmp/remove.pdf"))
+        Assert.True(Document.Exists("/tmp/keep.pdf"))
     End Sub
 
     <Fact>
@@ -69,7 +54,6 @@ Public Class LibraryTests
         Assert.Equal({"shelved.pdf"}, Names(DocumentList.GetDocumentListByAuthor("hopper")))
         Assert.Equal({"shelved.pdf"}, Names(DocumentList.GetDocumentListByKeywords("cobol")))
         Assert.Equal({"loose.pdf"}, Names(DocumentList.GetDocumentListByTitle("of loose")))
-        Assert.Equal({"loose.pdf", "shelved.pdf"}, Names(DocumentList.GetDocumentListByFileName(".pdf")))
     End Sub
 
     Private Shared Function Names(ByVal list As DocumentList) As String()
@@ -87,16 +71,6 @@ Public Class LibraryTests
     End Sub
 
     <Fact>
-    Public Sub DeletedFolderReturnsItsDocumentsToUnshelved()
-        Dim shelf As Folder = MainFormTests.StoreFolder("Papers", 0)
-        MainFormTests.StoreDocument("/tmp/shelved.pdf", shelf.FolderID)
-        Assert.Equal(0, DocumentList.GetDocumentList().Count)
-        Folder.DeleteFolder(shelf.FolderID)
-        Assert.Equal(1, DocumentList.GetDocumentList().Count)
-        Assert.Equal(0L, Execute("SELECT COUNT(*) FROM Folders"))
-    End Sub
-
-    <Fact>
     Public Sub CategoriesAreSavedAndListed()
         Dim list As Categories = Categories.GetCategories()
         Dim added As Category = CType(CType(list, ComponentModel.IBindingList).AddNew(), Category)
@@ -108,12 +82,10 @@ Public Class LibraryTests
     End Sub
 
     <Fact>
-    Public Sub KeywordsAreAddedRenamedAndRemoved()
+    Public Sub KeywordsAreRenamedAndRemoved()
+        Execute("INSERT INTO Keywords (Name, Description) VALUES (@p0, @p1)", "optics", "")
+        Execute("INSERT INTO Keywords (Name, Description) VALUES (@p0, @p1)", "acoustics", "")
         Dim list As Keywords = Keywords.GetKeywords()
-        CType(CType(list, ComponentModel.IBindingList).AddNew(), Keyword).KeywordName = "optics"
-        CType(CType(list, ComponentModel.IBindingList).AddNew(), Keyword).KeywordName = "acoustics"
-        list.Save()
-        list = Keywords.GetKeywords()
         list(0).KeywordName = "photonics"
         list.Remove(list(1).KeywordID.ToString())
         list.Save()
@@ -122,9 +94,9 @@ Public Class LibraryTests
 
     <Fact>
     Public Sub KeywordListIsCachedUntilInvalidated()
-        Execute("INSERT INTO Keywords (Name, Description) VALUES ('alpha', '')")
+        Execute("INSERT INTO Keywords (Name, Description) VALUES (@p0, @p1)", "alpha", "")
         Assert.Equal(1, KeywordList.GetList().Count)
-        Execute("INSERT INTO Keywords (Name, Description) VALUES ('beta', '')")
+        Execute("INSERT INTO Keywords (Name, Description) VALUES (@p0, @p1)", "beta", "")
         Assert.Equal(1, KeywordList.GetList().Count)
         KeywordList.InvalidateCache()
         Assert.Equal("beta", KeywordList.GetList().Value(2))

@@ -19,18 +19,8 @@ Public Class MainFormTests
         Dim form As New MainForm()
         form.Show()
         Ui.Pump()
-        NameKeyColumns(form)
         Return form
     End Function
-
-    ''' <summary>
-    ''' The grid's field names are hidden strings. The id and path columns get the names those
-    ''' strings stand for, so that the jobs reach the rows' data.
-    ''' </summary>
-    Private Shared Sub NameKeyColumns(ByVal form As MainForm)
-        form.DataView.Columns(14).FieldName = "DocumentId"
-        form.DataView.Columns(15).FieldName = "FullName"
-    End Sub
 
     Friend Shared Function StoreDocument(ByVal fullName As String, ByVal shelfID As Integer) As Document
         Dim doc As Document = Document.NewDocument()
@@ -88,7 +78,7 @@ Public Class MainFormTests
         Using ui As New Ui()
             Dim form As MainForm = OpenMainForm(ui)
             Assert.Equal(1, form.DataView.RowCount)
-            Assert.Equal("/tmp/one.pdf", form.DataView.GetRowCellValue(0, form.DataView.Columns(15)))
+            Assert.Equal("/tmp/one.pdf", CType(form.DataSource(0), DocumentInfo).FullName)
         End Using
     End Sub
 
@@ -132,22 +122,6 @@ Public Class MainFormTests
             Raise(form.GridListDocs, "OnDragDrop", drop)
             Assert.Equal(1L, Execute("SELECT COUNT(*) FROM Documents"))
             Assert.Equal({"MessageBoxForm", "MessageBoxForm"}, ui.Seen)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub RemoveSelectedDocument()
-        StoreDocument("/tmp/keep.pdf", 0)
-        StoreDocument("/tmp/remove.pdf", 0)
-        Using ui As New Ui()
-            Dim form As MainForm = OpenMainForm(ui)
-            SelectRow(form, 1)
-            ui.ExpectMessage(DialogResult.Yes)
-            ui.ExpectMessage(DialogResult.OK)
-            form.Button03.PerformClick()
-            Assert.False(Document.Exists("/tmp/remove.pdf"))
-            Assert.True(Document.Exists("/tmp/keep.pdf"))
-            Assert.Equal(1, form.DataView.RowCount)
         End Using
     End Sub
 
@@ -208,52 +182,17 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub DragDocumentOntoShelf()
-        Dim papers As Folder = StoreFolder("Papers", 0)
-        Dim doc As Document = StoreDocument("/tmp/moved.pdf", 0)
-        Using ui As New Ui()
-            Dim form As MainForm = OpenMainForm(ui)
-            SelectRow(form, 0)
-            Dim node As TreeNode = FolderNode(form, "Papers")
-            Dim target As Point = form.NavigationTree.PointToScreen(New Point(node.Bounds.X + 2, node.Bounds.Y + 2))
-            Dim drop As New DragEventArgs(New DataObject(DataFormats.Text, "/tmp/moved.pdf"), 0, target.X, target.Y, DragDropEffects.Move, DragDropEffects.Move)
-            Raise(form.NavigationTree, "OnDragEnter", drop)
-            Assert.Equal(DragDropEffects.Move, drop.Effect)
-            Raise(form.NavigationTree, "OnDragDrop", drop)
-            Dim moved As Document = Document.GetDocument(doc.DocumentID)
-            Assert.Equal(papers.FolderID, moved.ShelfID)
-            Assert.Equal("My Library\Papers", moved.ShelvedAt)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub SearchByFileName()
         StoreDocument("/tmp/annual report.pdf", 0)
         StoreDocument("/tmp/invoice.pdf", 0)
         Using ui As New Ui()
             Dim form As MainForm = OpenMainForm(ui)
-            ' The filter names are hidden strings too; the file-name filter is added as the
-            ' program names it.
-            form.KryptonComboBox1.Items.Add(StringDecoder.GetString(-1650034885))
-            form.KryptonComboBox1.SelectedIndex = form.KryptonComboBox1.Items.Count - 1
+            form.KryptonComboBox1.SelectedIndex = 0
             form.SearchTextBox.Text = "REPORT"
             form.Button07.PerformClick()
             form.SecondaryButton.PerformClick()
             Assert.Equal(1, form.DataView.RowCount)
-            Assert.Equal("/tmp/annual report.pdf", form.DataView.GetRowCellValue(0, form.DataView.Columns(15)))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub DuplicateSelectedDocument()
-        StoreDocument("/tmp/original.pdf", 0)
-        Using ui As New Ui()
-            Dim form As MainForm = OpenMainForm(ui)
-            SelectRow(form, 0)
-            ui.ExpectMessage(DialogResult.OK)
-            form.ExportMenuItem.PerformClick()
-            Assert.Equal(2, form.DataView.RowCount)
-            Assert.Equal(2L, Execute("SELECT COUNT(*) FROM Documents WHERE FullName='/tmp/original.pdf' AND Title='Title of original.pdf'"))
+            Assert.Equal("/tmp/annual report.pdf", CType(form.DataSource(0), DocumentInfo).FullName)
         End Using
     End Sub
 

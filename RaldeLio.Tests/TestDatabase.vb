@@ -23,11 +23,17 @@ Public MustInherit Class DatabaseTest
         Ps.Library.KeywordList.InvalidateCache()
     End Sub
 
-    Protected Shared Function Execute(ByVal sql As String) As Object
+    ''' <summary>
+    ''' Runs sql with the given values as its parameters @p0, @p1, ...
+    ''' </summary>
+    Protected Shared Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Object
         Using cn As New SqlCeConnection(Ps.Library.Database.PDFShelfDBConnection)
             cn.Open()
             Using cmd As SqlCeCommand = cn.CreateCommand()
                 cmd.CommandText = sql
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
                 Return cmd.ExecuteScalar()
             End Using
         End Using
