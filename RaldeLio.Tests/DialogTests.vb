@@ -14,12 +14,9 @@ Public Class DialogTests
     ''' <summary>
     ''' The main window on a library holding one document, so that no first-start question is asked.
     ''' </summary>
-    Private Shared Function OpenMainForm() As MainForm
+    Private Shared Function OpenMainForm(ByVal ui As Ui) As MainForm
         MainFormTests.StoreDocument("/tmp/any.pdf", 0)
-        Dim form As New MainForm()
-        form.Show()
-        Ui.Pump()
-        Return form
+        Return MainFormTests.OpenMainForm(ui)
     End Function
 
     <Fact>
@@ -82,7 +79,7 @@ Public Class DialogTests
         Execute("INSERT INTO Keywords (Name, Description) VALUES (@p0, @p1)", "alpha", "")
         Dim shown As Object = Nothing
         Using ui As New Ui()
-            Dim form As MainForm = OpenMainForm()
+            Dim form As MainForm = OpenMainForm(ui)
             ui.Expect("KeywordsEditor", Sub(dialog)
                                             Dim editor As KeywordsEditor = CType(dialog, KeywordsEditor)
                                             shown = editor.DataGridView1.Rows(0).Cells(1).FormattedValue
@@ -110,7 +107,7 @@ Public Class DialogTests
         File.WriteAllText(Path.Combine(backups, "monday.accdb"), "monday's data")
         File.WriteAllText(current, "today's data")
         Using ui As New Ui()
-            Dim form As MainForm = OpenMainForm()
+            Dim form As MainForm = OpenMainForm(ui)
             ui.Expect("RestoreForm", Sub(dialog)
                                          Dim restore As RestoreForm = CType(dialog, RestoreForm)
                                          restore.lstBackupFiles.Items(0).Selected = True
@@ -133,7 +130,7 @@ Public Class DialogTests
         Assert.False(File.Exists(licence))
         Dim licensee As String = Nothing
         Using ui As New Ui()
-            Dim form As MainForm = OpenMainForm()
+            Dim form As MainForm = OpenMainForm(ui)
             ui.Expect("AboutMe", Sub(dialog)
                                      licensee = CType(dialog, AboutMe).lblLicenseName.Text
                                      dialog.Close()

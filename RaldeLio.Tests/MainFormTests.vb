@@ -14,7 +14,7 @@ Public Class MainFormTests
     ''' The main window as the program opens it; on an empty library the first-start question is
     ''' answered No.
     ''' </summary>
-    Private Shared Function OpenMainForm(ByVal ui As Ui) As MainForm
+    Friend Shared Function OpenMainForm(ByVal ui As Ui) As MainForm
         If DocumentList.GetDocumentList().Count = 0 Then ui.ExpectMessage(DialogResult.No)
         Dim form As New MainForm()
         form.Show()

@@ -131,15 +131,6 @@ Namespace Csla.Core
             Return GetIdValue().ToString()
         End Function
 
-        Public Overrides Function Equals(ByVal obj As Object) As Boolean
-            Return obj IsNot Nothing AndAlso obj.GetType() Is Me.GetType() AndAlso _
-                CType(obj, BusinessBase).GetIdValue().Equals(GetIdValue())
-        End Function
-
-        Public Overrides Function GetHashCode() As Integer
-            Return GetIdValue().GetHashCode()
-        End Function
-
         Protected Overridable Sub DataPortal_Create()
             Throw New NotSupportedException("Create is not supported")
         End Sub

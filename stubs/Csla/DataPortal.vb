@@ -28,21 +28,12 @@ Namespace Csla
     End Class
 
     ''' <summary>
-    ''' Criteria that name the business class they are for.
+    ''' The base of the name/value lists' criteria; the type they are made with is not kept.
     ''' </summary>
     <Serializable()> _
     Public MustInherit Class CriteriaBase
-        Private mObjectType As Type
-
         Protected Sub New(ByVal type As Type)
-            mObjectType = type
         End Sub
-
-        Public ReadOnly Property ObjectType() As Type
-            Get
-                Return mObjectType
-            End Get
-        End Property
     End Class
 
     ''' <summary>
@@ -89,17 +80,10 @@ Namespace Csla
         End Function
 
         ''' <summary>
-        ''' The business class is the one the criteria names, or else the class the criteria
-        ''' class is nested in.
+        ''' The business class is the one the criteria class is nested in.
         ''' </summary>
         Public Shared Sub Delete(ByVal criteria As Object)
-            Dim objectType As Type
-            If TypeOf criteria Is CriteriaBase Then
-                objectType = CType(criteria, CriteriaBase).ObjectType
-            Else
-                objectType = criteria.GetType().DeclaringType
-            End If
-            Run(MakeObject(objectType), "DataPortal_Delete", criteria, True)
+            Run(MakeObject(criteria.GetType().DeclaringType), "DataPortal_Delete", criteria, True)
         End Sub
 
         Public Shared Function Execute(Of T As CommandBase)(ByVal command As T) As T

@@ -9,13 +9,8 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     Public Enum PaletteModeManager
         ProfessionalSystem
-        ProfessionalOffice2003
-        Office2007Blue
-        Office2007Silver
-        Office2007Black
         SparkBlue
         SparkOrange
-        SparkPurple
     End Enum
 
     Public Enum PaletteBackStyle

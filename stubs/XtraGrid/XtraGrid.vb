@@ -89,19 +89,6 @@ Namespace DevExpress.XtraGrid.Columns
         End Sub
     End Class
 
-    ''' <summary>
-    ''' The view's columns, by position or by field name.
-    ''' </summary>
-    Public Class GridColumnCollection
-        Inherits List(Of GridColumn)
-
-        Default Public Overloads ReadOnly Property Item(ByVal fieldName As String) As GridColumn
-            Get
-                Return Find(Function(column) column.FieldName = fieldName)
-            End Get
-        End Property
-    End Class
-
 End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
@@ -150,7 +137,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property GridControl() As GridControl
         Public Property Name() As String
         Public Property PaintStyleName() As String
-        Public ReadOnly Property Columns() As New Columns.GridColumnCollection()
+        Public ReadOnly Property Columns() As New List(Of Columns.GridColumn)
         Public ReadOnly Property SortInfo() As New List(Of Columns.GridColumnSortInfo)
         Public ReadOnly Property OptionsBehavior() As New OptionsBehavior()
         Public ReadOnly Property OptionsSelection() As New OptionsSelection()
