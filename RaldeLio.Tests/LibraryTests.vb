@@ -54,6 +54,9 @@ Public Class LibraryTests
         Assert.Equal({"shelved.pdf"}, Names(DocumentList.GetDocumentListByAuthor("hopper")))
         Assert.Equal({"shelved.pdf"}, Names(DocumentList.GetDocumentListByKeywords("cobol")))
         Assert.Equal({"loose.pdf"}, Names(DocumentList.GetDocumentListByTitle("of loose")))
+        shelved.CreationDate = New Date(2001, 6, 15)
+        shelved.Save()
+        Assert.Equal({"shelved.pdf"}, Names(DocumentList.GetDocumentListByCreationDate("2001-01-01", "2001-12-31")))
     End Sub
 
     Private Shared Function Names(ByVal list As DocumentList) As String()
@@ -79,6 +82,13 @@ Public Class LibraryTests
         Dim stored As Categories = Categories.GetCategories()
         Assert.Equal("Science", stored(0).CategoryName)
         Assert.Equal(stored(0).CategoryID, CategoryList.GetList().Key("Science"))
+        ' The saved category is changed, then removed by its id, through the same list.
+        added.CategoryName = "Physics"
+        list.Save()
+        Assert.Equal("Physics", Categories.GetCategories()(0).CategoryName)
+        list.Remove(added.CategoryID.ToString())
+        list.Save()
+        Assert.Empty(Categories.GetCategories())
     End Sub
 
     <Fact>
@@ -88,8 +98,13 @@ Public Class LibraryTests
         Dim list As Keywords = Keywords.GetKeywords()
         list(0).KeywordName = "photonics"
         list.Remove(list(1).KeywordID.ToString())
+        Dim added As Keyword = CType(CType(list, ComponentModel.IBindingList).AddNew(), Keyword)
+        added.KeywordName = "optcs"
         list.Save()
-        Assert.Equal({"photonics"}, Keywords.GetKeywords().Select(Function(k) k.KeywordName).ToArray())
+        ' A keyword saved in this session is renamed through the same list.
+        added.KeywordName = "optics"
+        list.Save()
+        Assert.Equal({"photonics", "optics"}, Keywords.GetKeywords().Select(Function(k) k.KeywordName).ToArray())
     End Sub
 
     <Fact>

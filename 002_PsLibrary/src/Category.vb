@@ -15,7 +15,8 @@ Public Class Category
 #Region " Private Fields "
 
     ''' <summary>
-    ''' This stays 0 for objects made by NewCategory. Only the reader constructor sets it.
+    ''' This is 0 for objects made by NewCategory until Insert reads back the ID the database
+    ''' assigned. The reader constructor sets it for loaded objects.
     ''' </summary>
     Private mCategoryID As Int32 = 0
     Private mCategoryName As String = String.Empty
@@ -75,8 +76,7 @@ Public Class Category
     ''' </summary>
     ''' <remarks></remarks>
     Protected Overrides Function GetIdValue() As Object
-        ' CSLA uses this for ToString and equality. Objects that were not loaded from the
-        ' database all report 0.
+        ' CSLA uses this for ToString and equality. Objects not yet inserted all report 0.
         Return mCategoryID
     End Function
 
@@ -158,14 +158,18 @@ Public Class Category
         ' so save via the parent by doing nothing here
 
         Using cm As SqlCeCommand = cn.CreateCommand()
-            ' CategoryID is left out so the database can assign it. This object does not read
-            ' that value back.
+            ' CategoryID is left out so the database can assign it; it is read back below.
             cm.CommandText = "INSERT INTO Categories(CategoryName, Description) values(@CategoryName, @Description)"
             cm.CommandType = CommandType.Text
 
             cm.Parameters.AddWithValue("@CategoryName", mCategoryName)
             cm.Parameters.AddWithValue("@Description", mDescription)
             cm.ExecuteNonQuery()
+            ' @@IDENTITY is read on this same connection, so a later update or delete finds the row.
+            Using cmi As SqlCeCommand = cn.CreateCommand()
+                cmi.CommandText = "Select @@IDENTITY"
+                mCategoryID = CInt(cmi.ExecuteScalar())
+            End Using
 
             ' IsNew and IsDirty are cleared, so a second Save does not insert the row again.
             MarkOld()

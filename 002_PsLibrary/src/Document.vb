@@ -206,14 +206,12 @@ Public Class Document
         End Set
     End Property
     ''' <summary>
-    ''' Reads return only the date part, but the setter compares the full value and saves write it
-    ''' with its time. A value at 14:30 reads back as midnight of the same day, and setting that
-    ''' midnight value afterwards counts as a change.
+    ''' Reads return the full value with its time, so a value read and set back is no change.
     ''' </summary>
     Public Property CreationDate() As Date
         Get
             CanReadProperty("CreationDate", True)
-            Return mCreationDate.Date
+            Return mCreationDate
         End Get
         Set(ByVal value As Date)
             CanWriteProperty("CreationDate", True)
@@ -226,7 +224,7 @@ Public Class Document
     Public Property ModificationDate() As Date
         Get
             CanReadProperty("ModificationDate", True)
-            Return mModificationDate.Date
+            Return mModificationDate
         End Get
         Set(ByVal value As Date)
             CanWriteProperty("ModificationDate", True)
@@ -551,7 +549,7 @@ Public Class Document
                 ' A Date left at its default is not later than the time-only literal it is
                 ' compared with, so the fixed string is sent in its place. IIf evaluates both
                 ' branches and returns Object, so the parameter type follows whichever value is
-                ' chosen. Update applies no such substitution.
+                ' chosen. Update applies the same substitution.
                 cmd.Parameters.AddWithValue("@CreationDate", IIf(mCreationDate > "12:00:00 AM", mCreationDate, "01/01/01 12:00:00 AM"))
                 cmd.Parameters.AddWithValue("@ModificationDate", IIf(mModificationDate > "12:00:00 AM", mModificationDate, "01/01/01 12:00:00 AM"))
                 cmd.Parameters.AddWithValue("@Producer", mProducer)
@@ -573,6 +571,7 @@ Public Class Document
                 cmdi.CommandType = CommandType.Text
                 cmdi.CommandText = "Select @@IDENTITY"
                 id = cmdi.ExecuteScalar()
+                cmdi.Dispose()
                 ' This replaces the -1 given at creation.
                 mDocumentID = CInt(id)
 
@@ -624,9 +623,10 @@ Public Class Document
                     cmd.Parameters.AddWithValue("@Title", mTitle)
                     cmd.Parameters.AddWithValue("@Subject", mSubject)
                     cmd.Parameters.AddWithValue("@Author", mAuthor)
-                    ' Unlike Insert, a default Date is passed through here unchanged.
-                    cmd.Parameters.AddWithValue("@CreationDate", mCreationDate)
-                    cmd.Parameters.AddWithValue("@ModificationDate", mModificationDate)
+                    ' As in Insert, a default Date, which the database can not hold, is sent as
+                    ' the fixed string.
+                    cmd.Parameters.AddWithValue("@CreationDate", IIf(mCreationDate > "12:00:00 AM", mCreationDate, "01/01/01 12:00:00 AM"))
+                    cmd.Parameters.AddWithValue("@ModificationDate", IIf(mModificationDate > "12:00:00 AM", mModificationDate, "01/01/01 12:00:00 AM"))
                     cmd.Parameters.AddWithValue("@Producer", mProducer)
                     cmd.Parameters.AddWithValue("@Keywords", mKeywords)
                     cmd.Parameters.AddWithValue("@Pages", mPages)

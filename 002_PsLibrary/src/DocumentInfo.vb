@@ -90,8 +90,7 @@ Public Class DocumentInfo
         End Set
     End Property
     ''' <summary>
-    ''' As in Document, reads return only the date part of the stored value, and the time is kept
-    ''' but hidden.
+    ''' Reads return only the date part of the stored value, and the time is kept but hidden.
     ''' </summary>
     Public Property CreationDate() As Date
         Get

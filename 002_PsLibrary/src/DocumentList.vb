@@ -513,12 +513,12 @@ Public Class DocumentList
         Dim sSQL As String = String.Empty
         Dim sWhere As String = String.Empty
 
-        ' This chooses between an exact match on @StartDate and a Between range. The parameter
-        ' binding further down repeats this exact test and must stay in step with it.
+        ' Two valid dates give a Between range, anything else an exact match on @StartDate. The
+        ' parameter binding further down repeats this exact test and must stay in step with it.
         If IsDate(criteria.StartDate) And IsDate(criteria.EndDate) Then
-            sSQL = sSelect & " where CreationDate = @StartDate Order By FileName;"
-        Else
             sSQL = sSelect & " where CreationDate Between @StartDate and @EndDate Order By FileName;"
+        Else
+            sSQL = sSelect & " where CreationDate = @StartDate Order By FileName;"
         End If
 
         RaiseListChangedEvents = False
@@ -532,7 +532,7 @@ Public Class DocumentList
                 ' @EndDate is bound only when the Between text above names it. If this test
                 ' and the one above drift apart, the SQL either names @EndDate with no value
                 ' bound or is sent a value it never uses.
-                If Not (IsDate(criteria.StartDate) And IsDate(criteria.EndDate)) Then
+                If IsDate(criteria.StartDate) And IsDate(criteria.EndDate) Then
                     cm.Parameters.AddWithValue("@EndDate", criteria.EndDate)
                 End If
                 Using dr As New SafeDataReader(cm.ExecuteReader)

@@ -270,6 +270,7 @@ Public Class Folder
                 ' the value that insert generated.
                 cmget.CommandText = "Select @@IDENTITY"
                 newPK = cmget.ExecuteScalar
+                cmget.Dispose()
 
                 mFolderID = CType(newPK, Integer)
 

@@ -58,8 +58,8 @@ Public Class Keyword
 #Region " Validation Rules "
 
     ''' <summary>
-    ''' CSLA uses this value as the object's identity. Every keyword added in this session has 0
-    ''' here, because Insert does not read back the generated ID.
+    ''' CSLA uses this value as the object's identity. A keyword added in this session has 0
+    ''' here until Insert reads back the generated ID.
     ''' </summary>
     Protected Overrides Function GetIdValue() As Object
         Return mKeywordID
@@ -122,6 +122,11 @@ Public Class Keyword
             cm.Parameters.AddWithValue("@KeywordName", mKeywordName)
             cm.Parameters.AddWithValue("@Description", mDescription)
             cm.ExecuteNonQuery()
+            ' @@IDENTITY is read on this same connection, so a later update or delete finds the row.
+            Using cmi As SqlCeCommand = cn.CreateCommand()
+                cmi.CommandText = "Select @@IDENTITY"
+                mKeywordID = CInt(cmi.ExecuteScalar())
+            End Using
             ' After the insert the object counts as existing, so a later save issues an Update
             ' instead of inserting a second row.
             MarkOld()
