@@ -32,15 +32,18 @@ Public Class DialogTests
     Public Sub MetaInformationSavesTheEditedFields()
         Execute("INSERT INTO Categories (CategoryName, Description) VALUES (@p0, @p1)", "Science", "")
         Dim doc As Document = MainFormTests.StoreDocument(Ui.MakePdf("meta.pdf", "Old title", "Max", 1), 0)
+        Dim version As String = Nothing
         Using ui As New Ui()
             ui.Expect("DocumentMetaInformation", Sub(dialog)
                                                      Dim meta As DocumentMetaInformation = CType(dialog, DocumentMetaInformation)
+                                                     version = meta.lblPDFVersionData.Text
                                                      meta.txtTitle.Text = "New title"
                                                      meta.cboCategory.Text = "Science"
                                                      meta.ButtonOK.PerformClick()
                                                  End Sub)
             Call New DocumentMetaInformation(doc.DocumentID).ShowDialog()
         End Using
+        Assert.Equal("1.4 - PDF-1.4, Acrobat 5.x", version)
         doc = Document.GetDocument(doc.DocumentID)
         Assert.Equal("New title", doc.Title)
         Assert.Equal("Max", doc.Author)
@@ -122,6 +125,23 @@ Public Class DialogTests
         Assert.Equal("monday's data", File.ReadAllText(current))
         Dim kept As String = Directory.GetFiles(Path.GetDirectoryName(current), "PDFShlfDat_*.accdb").Single()
         Assert.Equal("today's data", File.ReadAllText(kept))
+
+        ' No restores without keeping a copy of the current data.
+        File.WriteAllText(current, "tuesday's data")
+        Using ui As New Ui()
+            Dim form As MainForm = OpenMainForm(ui)
+            ui.Expect("RestoreForm", Sub(dialog)
+                                         Dim restore As RestoreForm = CType(dialog, RestoreForm)
+                                         restore.lstBackupFiles.Items(0).Selected = True
+                                         restore.BeginInvoke(New MethodInvoker(AddressOf restore.btnRestore.PerformClick))
+                                     End Sub)
+            ui.ExpectMessage(DialogResult.No)
+            ui.ExpectMessage(DialogResult.OK)
+            ui.Expect("RestoreForm", Sub(dialog) dialog.Close())
+            form.MenuItem08.PerformClick()
+        End Using
+        Assert.Equal("monday's data", File.ReadAllText(current))
+        Assert.Equal(kept, Directory.GetFiles(Path.GetDirectoryName(current), "PDFShlfDat_*.accdb").Single())
     End Sub
 
     <Fact>

@@ -149,6 +149,10 @@ Public Class MainFormTests
             Dim stored As Folder = Folder.GetFolder(node.Tag)
             Assert.Equal("Reports", stored.Name)
             Assert.Equal(papers.FolderID, stored.ParentID)
+            ' A cancelled edit of a new shelf leaves no unstored node behind.
+            form.Button04.PerformClick()
+            Raise(form.NavigationTree, "OnAfterLabelEdit", New NodeLabelEditEventArgs(FolderNode(form, "Papers").Nodes(1)))
+            Assert.Equal(1, FolderNode(form, "Papers").Nodes.Count)
         End Using
     End Sub
 
@@ -239,7 +243,8 @@ Public Class MainFormTests
         Using ui As New Ui()
             Dim form As MainForm = OpenMainForm(ui)
             form.PaletteManager.GlobalPaletteMode = ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkBlue
-            Raise(form, "OnLeave", EventArgs.Empty)
+            form.Close()
+            Assert.False(form.NotifyIcon1.Visible)
             Assert.Equal(CInt(ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkBlue), SettingsAccessor.GetSettings().PaleteModeManager)
             form.PaletteManager.GlobalPaletteMode = ComponentFactory.Krypton.Toolkit.PaletteModeManager.ProfessionalSystem
             ui.ExpectMessage(DialogResult.No)

@@ -51,43 +51,48 @@ Public Class DocumentMetaInformation
         ' False for a missing or unreadable path, including an empty one.
         If System.IO.File.Exists(mFullName) Then
             Dim vPdfReader As New PdfReader(mFullName)
-            lblFileNameData.Text = System.IO.Path.GetFileName(mFullName)
-            lblFolderPathData.Text = System.IO.Path.GetDirectoryName(mFullName)
-            txtTitle.Text = vPdfReader.Info.Item("Title")
-            txtSubject.Text = vPdfReader.Info.Item("Subject")
-            txtAuthor.Text = vPdfReader.Info.Item("Author")
-            txtKeywords.Text = vPdfReader.Info.Item("Keywords")
-            lblCreationDateData.Text = PdfDate.Decode(CStr(vPdfReader.Info.Item("CreationDate")))
-            lblPagesData.Text = vPdfReader.NumberOfPages
-            lblModificationDateData.Text = PdfDate.Decode(CStr(vPdfReader.Info.Item("ModDate")))
-            lblCreatorData.Text = vPdfReader.Info.Item("Creator")
-            lblProducerData.Text = vPdfReader.Info.Item("Producer")
+            Try
+                lblFileNameData.Text = System.IO.Path.GetFileName(mFullName)
+                lblFolderPathData.Text = System.IO.Path.GetDirectoryName(mFullName)
+                txtTitle.Text = vPdfReader.Info.Item("Title")
+                txtSubject.Text = vPdfReader.Info.Item("Subject")
+                txtAuthor.Text = vPdfReader.Info.Item("Author")
+                txtKeywords.Text = vPdfReader.Info.Item("Keywords")
+                lblCreationDateData.Text = PdfDate.Decode(CStr(vPdfReader.Info.Item("CreationDate")))
+                lblPagesData.Text = vPdfReader.NumberOfPages
+                lblModificationDateData.Text = PdfDate.Decode(CStr(vPdfReader.Info.Item("ModDate")))
+                lblCreatorData.Text = vPdfReader.Info.Item("Creator")
+                lblProducerData.Text = vPdfReader.Info.Item("Producer")
 
-            'PDF Version conversion to displayable value
-            PDF_Version = CStr(vPdfReader.PdfVersion)
-            Select Case CInt(PDF_Version) / 10
-                Case "1.2"
-                    lblPDFVersionData.Text = "1.2 - PDF-1.2, Acrobat 3.x"
-                Case "1.3"
-                    lblPDFVersionData.Text = "1.3 - PDF-1.3, Acrobat 4.x"
-                Case "1.4"
-                    lblPDFVersionData.Text = "1.4 - PDF-1.4, Acrobat 5.x"
-                Case "1.5"
-                    lblPDFVersionData.Text = "1.5 - PDF-1.5, Acrobat 6.x"
-                Case "1.6"
-                    lblPDFVersionData.Text = "1.6 - PDF-1.6, Acrobat 7.0"
-                Case "1.2"
-                    lblPDFVersionData.Text = "1.7 - PDF-1.7, Vista 6.x"
-                Case "1.0"
-                    lblPDFVersionData.Text = "2.0 - PDF-2.0, .Net 7.1.8?"
-                Case "1.1"
-                    lblPDFVersionData.Text = "2.1 - PDF-2.1, .Net 7.1.8"
-                Case Else
-                    lblPDFVersionData.Text = CStr(vPdfReader.PdfVersion)
-            End Select
+                'PDF Version conversion to displayable value
+                ' The reader gives the minor version digit, for example 4 for version 1.4.
+                PDF_Version = CStr(vPdfReader.PdfVersion)
+                Select Case "1." & PDF_Version
+                    Case "1.2"
+                        lblPDFVersionData.Text = "1.2 - PDF-1.2, Acrobat 3.x"
+                    Case "1.3"
+                        lblPDFVersionData.Text = "1.3 - PDF-1.3, Acrobat 4.x"
+                    Case "1.4"
+                        lblPDFVersionData.Text = "1.4 - PDF-1.4, Acrobat 5.x"
+                    Case "1.5"
+                        lblPDFVersionData.Text = "1.5 - PDF-1.5, Acrobat 6.x"
+                    Case "1.6"
+                        lblPDFVersionData.Text = "1.6 - PDF-1.6, Acrobat 7.0"
+                    Case "1.7"
+                        lblPDFVersionData.Text = "1.7 - PDF-1.7, Vista 6.x"
+                    Case "1.0"
+                        lblPDFVersionData.Text = "1.0 - PDF-1.0, Acrobat 1.x"
+                    Case "1.1"
+                        lblPDFVersionData.Text = "1.1 - PDF-1.1, Acrobat 2.x"
+                    Case Else
+                        lblPDFVersionData.Text = CStr(vPdfReader.PdfVersion)
+                End Select
 
-            ' Closing here frees the file before the category list is loaded.
-            vPdfReader.Close()
+            Finally
+                ' Closing here frees the file before the category list is loaded, also when a
+                ' read above fails.
+                vPdfReader.Close()
+            End Try
 
             cboCategory.Items.Add(String.Empty)
             cboCategory.DataSource = CategoryList.GetList()

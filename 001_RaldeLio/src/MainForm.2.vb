@@ -70,7 +70,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub HandleHideAndSavePalette(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
+    Private Sub HandleHideAndSavePalette(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
         TrayIcon.Visible = False
         ' The mode is stored as an Integer and form load casts it back to PaletteModeManager, so
         ' both sides depend on the same enum numbering.

@@ -168,6 +168,7 @@ Partial Public Class MainForm
             LoadDocuments()
         Catch ex As Exception
             ' Any failure, from an unreadable PDF to a failed save, ends up in this one message.
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(StringDecoder.GetString(-1650035991) & fileName, MsgBoxStyle.OkOnly)
         End Try
     End Sub
@@ -210,12 +211,14 @@ Partial Public Class MainForm
                 doc = Nothing
                 reader.Close()
             Else
+                reader.Close()
                 MsgBox(StringDecoder.GetString(-1650036211) & fileName & StringDecoder.GetString(-1650036164), MsgBoxStyle.OkOnly, StringDecoder.GetString(-1650042037))
                 ' Leaving inside the Try skips the reload, since nothing changed.
                 Exit Sub
             End If
             LoadDocuments()
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(StringDecoder.GetString(-1650036143) & fileName, MsgBoxStyle.OkOnly)
         End Try
     End Sub
@@ -324,8 +327,8 @@ Partial Public Class MainForm
 #End Region '--- End Shelves - Delete
 
     ''' <summary>
-    ''' Any exception in this handler is swallowed, so a failed save shows no message and the node
-    ''' keeps its edited label.
+    ''' A failed save is shown, the edited label is undone and a new node that was never stored is
+    ''' removed, so the tree shows only stored folders.
     ''' </summary>
     Private Sub OnFolderLabelEdited(ByVal sender As Object, ByVal e As NodeLabelEditEventArgs) Handles NavigationTree.AfterLabelEdit
         Try
@@ -333,6 +336,8 @@ Partial Public Class MainForm
             ' so default text plus Tag 0 marks a node made by AddFolderNode that has no stored
             ' folder yet.
             If e.Node.Text = StringDecoder.GetString(-1650036100) And e.Node.Tag = 0 Then
+                ' A cancelled edit stores no folder, so the new node goes.
+                If e.Label Is Nothing Then e.Node.Remove() : Exit Sub
                 SetCurrentFolder(Ps.Library.Folder.NewFolder())
                 CurrentFolder().Name = e.Label.ToString
                 ' The parent node's Tag is the parent folder's ID.
@@ -355,6 +360,9 @@ Partial Public Class MainForm
             End If
 
         Catch ex As Exception
+            e.CancelEdit = True
+            If e.Node.Text = StringDecoder.GetString(-1650036100) And e.Node.Tag = 0 Then e.Node.Remove()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 

@@ -69,13 +69,14 @@ Public Class RestoreForm
                     "PDFShlfDat_<Current Date-Time>.accdb and is placed in the common users ApplicationData " & _
                     "folder.", MsgBoxStyle.YesNoCancel, "Alert"))
 
-        ' Only Yes renames and restores. No and Cancel both return without touching any file.
-        If result = vbYes Then
+        ' Yes renames the current file and restores, No restores over it, and Cancel returns
+        ' without touching any file.
+        If result <> vbCancel Then
             'Rename current PDF Shelf .accdb database file to the backup file
-            My.Computer.FileSystem.RenameFile(strCurrentDBPath, strNewFileName)
+            If result = vbYes Then My.Computer.FileSystem.RenameFile(strCurrentDBPath, strNewFileName)
 
             'Copy the backup file into the PDF Shelf's folder
-            My.Computer.FileSystem.CopyFile(strRestoreFilePath, strCurrentDBPath)
+            My.Computer.FileSystem.CopyFile(strRestoreFilePath, strCurrentDBPath, True)
 
             MsgBox("Data restored successfully.  You must now quit and restart PDF Shelf to view " & _
                    "the restored data.", MsgBoxStyle.Information, "PDF Shelf")
