@@ -109,25 +109,23 @@ Public Class DialogTests
         Directory.CreateDirectory(Path.GetDirectoryName(current))
         File.WriteAllText(Path.Combine(backups, "monday.accdb"), "monday's data")
         File.WriteAllText(current, "today's data")
-        Using ui As New Ui()
-            Dim form As MainForm = OpenMainForm(ui)
-            ui.Expect("RestoreForm", Sub(dialog)
-                                         Dim restore As RestoreForm = CType(dialog, RestoreForm)
-                                         restore.lstBackupFiles.Items(0).Selected = True
-                                         restore.BeginInvoke(New MethodInvoker(AddressOf restore.btnRestore.PerformClick))
-                                     End Sub)
-            ui.ExpectMessage(DialogResult.Yes)
-            ui.ExpectMessage(DialogResult.OK)
-            ui.Expect("RestoreForm", Sub(dialog) dialog.Close())
-            form.MenuItem08.PerformClick()
-            Assert.Equal({"RestoreForm", "MessageBoxForm", "MessageBoxForm", "RestoreForm"}, ui.Seen)
-        End Using
+        Assert.Equal({"RestoreForm", "MessageBoxForm", "MessageBoxForm", "RestoreForm"}, RestoreFromMenu(DialogResult.Yes))
         Assert.Equal("monday's data", File.ReadAllText(current))
         Dim kept As String = Directory.GetFiles(Path.GetDirectoryName(current), "PDFShlfDat_*.accdb").Single()
         Assert.Equal("today's data", File.ReadAllText(kept))
 
         ' No restores without keeping a copy of the current data.
         File.WriteAllText(current, "tuesday's data")
+        RestoreFromMenu(DialogResult.No)
+        Assert.Equal("monday's data", File.ReadAllText(current))
+        Assert.Equal(kept, Directory.GetFiles(Path.GetDirectoryName(current), "PDFShlfDat_*.accdb").Single())
+    End Sub
+
+    ''' <summary>
+    ''' Restores the first backup through the main window's menu, giving answer to the question
+    ''' whether to keep the current data; returns the windows seen.
+    ''' </summary>
+    Private Shared Function RestoreFromMenu(ByVal answer As DialogResult) As String()
         Using ui As New Ui()
             Dim form As MainForm = OpenMainForm(ui)
             ui.Expect("RestoreForm", Sub(dialog)
@@ -135,14 +133,13 @@ Public Class DialogTests
                                          restore.lstBackupFiles.Items(0).Selected = True
                                          restore.BeginInvoke(New MethodInvoker(AddressOf restore.btnRestore.PerformClick))
                                      End Sub)
-            ui.ExpectMessage(DialogResult.No)
+            ui.ExpectMessage(answer)
             ui.ExpectMessage(DialogResult.OK)
             ui.Expect("RestoreForm", Sub(dialog) dialog.Close())
             form.MenuItem08.PerformClick()
+            Return ui.Seen.ToArray()
         End Using
-        Assert.Equal("monday's data", File.ReadAllText(current))
-        Assert.Equal(kept, Directory.GetFiles(Path.GetDirectoryName(current), "PDFShlfDat_*.accdb").Single())
-    End Sub
+    End Function
 
     <Fact>
     Public Sub AboutMeWithoutLicenceFileIsFreeware()
