@@ -91,7 +91,7 @@ Public Class DialogTests
                                             CType(editor.KeywordsBindingSource.AddNew(), Keyword).KeywordName = "optics"
                                             editor.cmdSave.PerformClick()
                                         End Sub)
-            form.MenuItem04.PerformClick()
+            form.PDFFileFinderToolStripMenuItem.PerformClick()
         End Using
         Assert.Equal("alpha", shown)
         KeywordList.InvalidateCache()
@@ -136,7 +136,7 @@ Public Class DialogTests
             ui.ExpectMessage(answer)
             ui.ExpectMessage(DialogResult.OK)
             ui.Expect("RestoreForm", Sub(dialog) dialog.Close())
-            form.MenuItem08.PerformClick()
+            form.RestoreDatabaseToolStripMenuItem.PerformClick()
             Return ui.Seen.ToArray()
         End Using
     End Function
@@ -152,7 +152,7 @@ Public Class DialogTests
                                      licensee = CType(dialog, AboutMe).lblLicenseName.Text
                                      dialog.Close()
                                  End Sub)
-            form.MenuItemExit.PerformClick()
+            form.AboutPDFShelfToolStripMenuItem.PerformClick()
         End Using
         Assert.Equal("FREEWARE FULL VERSION", licensee)
     End Sub

@@ -100,7 +100,7 @@ Public Class MainFormTests
         Using ui As New Ui()
             Dim form As MainForm = OpenMainForm(ui)
             ui.ExpectOpenFile(pdf)
-            form.Button02.PerformClick()
+            form.ToolStripButton_AddFile.PerformClick()
             Ui.Pump()
             Assert.Equal(1, form.DataView.RowCount)
             Dim doc As Document = Document.GetDocumentByFullPath(pdf)
@@ -132,7 +132,7 @@ Public Class MainFormTests
             Dim form As MainForm = OpenMainForm(ui)
             SelectRow(form, 0)
             ui.ExpectMessage(DialogResult.OK)
-            form.HelpMenuItem.PerformClick()
+            form.openDocumentToolStripMenuItem.PerformClick()
             Assert.Equal({"MessageBoxForm"}, ui.Seen)
         End Using
     End Sub
@@ -143,14 +143,14 @@ Public Class MainFormTests
         Using ui As New Ui()
             Dim form As MainForm = OpenMainForm(ui)
             form.NavigationTree.SelectedNode = FolderNode(form, "Papers")
-            form.Button04.PerformClick()
+            form.ToolStripButton_AddShelf.PerformClick()
             Dim node As TreeNode = FolderNode(form, "Papers").Nodes(0)
             Raise(form.NavigationTree, "OnAfterLabelEdit", New NodeLabelEditEventArgs(node, "Reports"))
             Dim stored As Folder = Folder.GetFolder(node.Tag)
             Assert.Equal("Reports", stored.Name)
             Assert.Equal(papers.FolderID, stored.ParentID)
             ' A cancelled edit of a new shelf leaves no unstored node behind.
-            form.Button04.PerformClick()
+            form.ToolStripButton_AddShelf.PerformClick()
             Raise(form.NavigationTree, "OnAfterLabelEdit", New NodeLabelEditEventArgs(FolderNode(form, "Papers").Nodes(1)))
             Assert.Equal(1, FolderNode(form, "Papers").Nodes.Count)
         End Using
@@ -164,7 +164,7 @@ Public Class MainFormTests
             Dim node As TreeNode = FolderNode(form, "Papers")
             form.NavigationTree.SelectedNode = node
             Assert.Equal("My Library\Papers", form.HeaderGroup.Text)
-            form.MenuItem01.PerformClick()
+            form.renameShelfToolStripMenuItem.PerformClick()
             Raise(form.NavigationTree, "OnAfterLabelEdit", New NodeLabelEditEventArgs(node, "Articles"))
             Assert.Equal("Articles", Folder.GetFolder(papers.FolderID).Name)
         End Using
@@ -178,7 +178,7 @@ Public Class MainFormTests
             Dim form As MainForm = OpenMainForm(ui)
             form.NavigationTree.SelectedNode = FolderNode(form, "Papers")
             ui.ExpectMessage(DialogResult.Yes)
-            form.Button05.PerformClick()
+            form.ToolStripButton_RemoveShelf.PerformClick()
             Assert.Equal(0, form.NavigationTree.Nodes(0).Nodes.Count)
             Assert.Equal(0L, Execute("SELECT COUNT(*) FROM Folders"))
             Assert.Equal(1, DocumentList.GetDocumentList().Count)
@@ -191,10 +191,10 @@ Public Class MainFormTests
         StoreDocument("/tmp/invoice.pdf", 0)
         Using ui As New Ui()
             Dim form As MainForm = OpenMainForm(ui)
-            form.KryptonComboBox1.SelectedIndex = 0
+            form.cboSearchBy.SelectedIndex = 0
             form.SearchTextBox.Text = "REPORT"
-            form.Button07.PerformClick()
-            form.SecondaryButton.PerformClick()
+            form.ToolStripSearch.PerformClick()
+            form.btnSearch.PerformClick()
             Assert.Equal(1, form.DataView.RowCount)
             Assert.Equal("/tmp/annual report.pdf", CType(form.DataSource(0), DocumentInfo).FullName)
         End Using
@@ -205,14 +205,14 @@ Public Class MainFormTests
         Using ui As New Ui()
             Dim form As MainForm = OpenMainForm(ui)
             Assert.True(form.SplitContainer.Panel1Collapsed)
-            form.ExitMenuItem.PerformClick()
+            form.searchDocumentsToolStripMenuItem.PerformClick()
             Assert.False(form.SplitContainer.Panel1Collapsed)
-            form.PrimaryButton.PerformClick()
+            form.btnClose.PerformClick()
             Assert.True(form.SplitContainer.Panel1Collapsed)
-            form.ContextMenuStripList.Show(form.GridListDocs, New Point(5, 5))
-            Assert.False(form.ContextMenuStripList.Items(0).Enabled)
-            Assert.True(form.ContextMenuStripList.Items(2).Enabled)
-            form.ContextMenuStripList.Close()
+            form.ContextMenuFiles.Show(form.GridListDocs, New Point(5, 5))
+            Assert.False(form.ContextMenuFiles.Items(0).Enabled)
+            Assert.True(form.ContextMenuFiles.Items(2).Enabled)
+            form.ContextMenuFiles.Close()
         End Using
     End Sub
 
@@ -229,11 +229,11 @@ Public Class MainFormTests
             ' Shown while still minimised, Mono would hide the window again at once.
             form.WindowState = FormWindowState.Normal
             ui.ExpectMessage(DialogResult.No)
-            form.ToolStripMenuItemReminderAdd.PerformClick()
+            form.OpenPDFShelf_ContextMenuNotifyIcon.PerformClick()
             Assert.True(form.Visible)
             Assert.Equal(FormWindowState.Normal, form.WindowState)
             Assert.False(form.NotifyIcon1.Visible)
-            form.ToolStripMenuItemReminderDelete.PerformClick()
+            form.Exit_ContextMenuNotifyIcon.PerformClick()
             Assert.True(form.IsDisposed)
         End Using
     End Sub
@@ -262,7 +262,7 @@ Public Class MainFormTests
                                           CType(dialog, SettingsForm).cboPaletteMode.SelectedItem = ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkOrange
                                           CType(dialog, SettingsForm).btnOK.PerformClick()
                                       End Sub)
-            form.MenuItem05.PerformClick()
+            form.OptionsToolStripMenuItem1.PerformClick()
             Assert.Equal(CInt(ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkOrange), SettingsAccessor.GetSettings().PaleteModeManager)
             SettingsAccessor.GetSettings().PaleteModeManager = 0
             SettingsAccessor.GetSettings().Save()
@@ -274,7 +274,7 @@ Public Class MainFormTests
         Using ui As New Ui()
             Dim form As MainForm = OpenMainForm(ui)
             ui.ExpectMessage(DialogResult.OK)
-            form.MenuItem13.PerformClick()
+            form.AboutPDFShelfToolStripMenuItem1.PerformClick()
             Assert.Equal({"MessageBoxForm", "MessageBoxForm"}, ui.Seen)
         End Using
     End Sub

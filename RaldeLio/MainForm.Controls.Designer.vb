@@ -7,19 +7,19 @@ Partial Class MainForm
     Friend WithEvents DetailsGroup As ComponentFactory.Krypton.Toolkit.KryptonGroup
     Friend WithEvents TitleLabel As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents SecondaryLabel As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonComboBox1 As ComponentFactory.Krypton.Toolkit.KryptonComboBox
-    Friend WithEvents PrimaryButton As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents SecondaryButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents cboSearchBy As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents btnClose As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnSearch As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents SearchTextBox As ComponentFactory.Krypton.Toolkit.KryptonTextBox
     Friend WithEvents GridGroup As ComponentFactory.Krypton.Toolkit.KryptonGroup
-    Friend WithEvents OpenMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents openFileLocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents addNewFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusBar As System.Windows.Forms.StatusStrip
     Friend WithEvents ToolStripStatus2 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents progressBar As System.Windows.Forms.ToolStripProgressBar
     Friend WithEvents HeaderGroup As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
     Friend WithEvents PaletteManager As ComponentFactory.Krypton.Toolkit.KryptonManager
-    Friend WithEvents ExportMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents createDocumentCopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GridListDocs As DevExpress.XtraGrid.GridControl
     Friend WithEvents DataView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents DataSource As System.Windows.Forms.BindingSource
@@ -37,20 +37,20 @@ Partial Class MainForm
     Friend WithEvents TwelfthColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents ThirteenthColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents FourteenthColumn As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents FifteenthColumn As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents SixteenthColumn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDocumentId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFullName As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents MenuStripMain As System.Windows.Forms.MenuStrip
-    Friend WithEvents ToolStripMenuItemPage As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EditMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ViewMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SettingsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItemMerge As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FindMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExportAllMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents documentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents shelvesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents helpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents openDocumentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents openDocumentLocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents addNewDocumentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents searchDocumentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents removeDocumentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents documentMetaDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents newShelfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents renameShelfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -5,31 +5,31 @@ Partial Public Class MainForm
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
-        Me.ContextMenuStripTree = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.ToolStripUpload = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ContextMenuFolders = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.NewFolder_ContextMenuFolders = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripDelete = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripCreateFolder = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RenameFolder_ContextMenuFolders = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteFolder_ContextMenuFolders = New System.Windows.Forms.ToolStripMenuItem()
         Me.Imagelist1 = New System.Windows.Forms.ImageList(Me._components)
-        Me.ContextMenuStripList = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.ToolstripOpen = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OpenMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripAddDocuments = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripSearch = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripExportList = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripStaus = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.ContextMenuFiles = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.OpenFile_ContextMenuFiles = New System.Windows.Forms.ToolStripMenuItem()
+        Me.openFileLocationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddFile_ContextMenuFiles = New System.Windows.Forms.ToolStripMenuItem()
+        Me.createDocumentCopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RemoveFile_ContextMenuFiles = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Properties_ContextMenuFiles = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripStatus2 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.PaletteManager = New ComponentFactory.Krypton.Toolkit.KryptonManager(Me._components)
         Me.OpenDialog = New System.Windows.Forms.OpenFileDialog()
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me._components)
-        Me.ContextMenuStripReminder = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.ToolStripMenuItemReminderAdd = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItemReminderAddRepeated = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ContextMenuNotifyIcon = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.OpenPDFShelf_ContextMenuNotifyIcon = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Options_ContextMenuNotifyIcon = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItemReminderEdit = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CheckForUpdatesToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItemReminderDelete = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Exit_ContextMenuNotifyIcon = New System.Windows.Forms.ToolStripMenuItem()
         Me.BottomToolStripPanel = New System.Windows.Forms.ToolStripPanel()
         Me.TopToolStripPanel = New System.Windows.Forms.ToolStripPanel()
         Me.RightToolStripPanel = New System.Windows.Forms.ToolStripPanel()
@@ -37,17 +37,17 @@ Partial Public Class MainForm
         Me.ContentPanel = New System.Windows.Forms.ToolStripContentPanel()
         Me.ToolStripContainer3 = New System.Windows.Forms.ToolStripContainer()
         Me.ToolStrip2 = New System.Windows.Forms.ToolStrip()
-        Me.Button02 = New System.Windows.Forms.ToolStripButton()
-        Me.Button03 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton_AddFile = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton_RemoveFile = New System.Windows.Forms.ToolStripButton()
         Me.Separator02 = New System.Windows.Forms.ToolStripSeparator()
-        Me.Button04 = New System.Windows.Forms.ToolStripButton()
-        Me.Button05 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton_AddShelf = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton_RemoveShelf = New System.Windows.Forms.ToolStripButton()
         Me.Separator03 = New System.Windows.Forms.ToolStripSeparator()
-        Me.Button06 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton_ViewDocumentMeta = New System.Windows.Forms.ToolStripButton()
         Me.Separator04 = New System.Windows.Forms.ToolStripSeparator()
-        Me.Button07 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSearch = New System.Windows.Forms.ToolStripButton()
         Me.Separator01 = New System.Windows.Forms.ToolStripSeparator()
-        Me.Button01 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButtonExit = New System.Windows.Forms.ToolStripButton()
         Me.KryptonPanel3 = New ComponentFactory.Krypton.Toolkit.KryptonPanel()
         Me.TopPanel = New ComponentFactory.Krypton.Toolkit.KryptonSplitContainer()
         Me.TreeGroup = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
@@ -56,9 +56,9 @@ Partial Public Class MainForm
         Me.DetailsGroup = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
         Me.TitleLabel = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.SecondaryLabel = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.KryptonComboBox1 = New ComponentFactory.Krypton.Toolkit.KryptonComboBox()
-        Me.PrimaryButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
-        Me.SecondaryButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.cboSearchBy = New ComponentFactory.Krypton.Toolkit.KryptonComboBox()
+        Me.btnClose = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.btnSearch = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.SearchTextBox = New ComponentFactory.Krypton.Toolkit.KryptonTextBox()
         Me.GridGroup = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
         Me.HeaderGroup = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup()
@@ -79,59 +79,59 @@ Partial Public Class MainForm
         Me.EleventhColumn = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.FourteenthColumn = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.ThirteenthColumn = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.FifteenthColumn = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.SixteenthColumn = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.Updater = New wyDay.Controls.AutomaticUpdater()
-        Me.MenuItem12 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.colDocumentId = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colFullName = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.AutomaticUpdater1 = New wyDay.Controls.AutomaticUpdater()
+        Me.CheckForUpdatesToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusBar = New System.Windows.Forms.StatusStrip()
         Me.ProgressBar = New System.Windows.Forms.ToolStripProgressBar()
         Me.StatusLabel = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.ToolStripDropDownButtonSettings = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.ToolStripMenuItemOpenSettingsFolder = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItemOpenSettingsFolder2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FilesToolStripDropDownButton = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.AddFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RemoveFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripDropDownButton2 = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.ToolStripMenuItemImport = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItemExport = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItemHilfe = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripDropDownButtonExtras = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.ToolStripMenuItemChangeDatabase = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuPakExport = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripEraseDB = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripSubscriptionInfo = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripRefreshSession = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripDropDownButton3 = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.ToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItemNew = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FoldersToolStripDropDownButton = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.AddNewFolderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EditFolderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteFolderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolsToolStripDropDownButton = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.ConsolidateFilesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BackupPDFShelfDatabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BackupDatabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RestoreBackupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripDropDownButton = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.UserGuideToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OnlineTutorialsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItemFullReindex = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LizenzToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripSeparator3666 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripUpdateVersion3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItemExit = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SupportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReportABugToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CheckForUpdatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutPDFShelfToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStripMain = New System.Windows.Forms.MenuStrip()
-        Me.ToolStripMenuItemPage = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SettingsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItemMerge = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FindMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.documentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.openDocumentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.openDocumentLocationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.addNewDocumentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.searchDocumentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.removeDocumentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.documentMetaDataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Separator06 = New System.Windows.Forms.ToolStripSeparator()
-        Me.MenuItem22 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExportAllMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItem01 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItem02 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ViewMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItem03 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItem07 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItem08 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItem04 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItem05 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItem06 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.shelvesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.newShelfToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.renameShelfToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteShelfToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.toolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DatabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BackupDatabaseToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RestoreDatabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PDFFileFinderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OptionsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SkinsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem14 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem15 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem16 = New System.Windows.Forms.ToolStripMenuItem()
@@ -140,15 +140,15 @@ Partial Public Class MainForm
         Me.MenuItem19 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem20 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem21 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItem09 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItem10 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItem11 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.helpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UserGuideToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BuyALicenseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReportABugToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Separator05 = New System.Windows.Forms.ToolStripSeparator()
-        Me.MenuItem13 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ContextMenuStripTree.SuspendLayout()
-        Me.ContextMenuStripList.SuspendLayout()
-        Me.ContextMenuStripReminder.SuspendLayout()
+        Me.AboutPDFShelfToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ContextMenuFolders.SuspendLayout()
+        Me.ContextMenuFiles.SuspendLayout()
+        Me.ContextMenuNotifyIcon.SuspendLayout()
         Me.ToolStripContainer3.SuspendLayout()
         Me.ToolStrip2.SuspendLayout()
         CType(Me.KryptonPanel3, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -173,7 +173,7 @@ Partial Public Class MainForm
         CType(Me.DetailsGroup.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.DetailsGroup.Panel.SuspendLayout()
         Me.DetailsGroup.SuspendLayout()
-        CType(Me.KryptonComboBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cboSearchBy, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridGroup.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GridGroup.Panel.SuspendLayout()
@@ -185,24 +185,24 @@ Partial Public Class MainForm
         CType(Me.GridListDocs, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataView, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Updater, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AutomaticUpdater1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.StatusBar.SuspendLayout()
         Me.MenuStripMain.SuspendLayout()
         Me.SuspendLayout()
         '
-        'ContextMenuStripTree
+        'ContextMenuFolders
         '
-        Me.ContextMenuStripTree.Font = New System.Drawing.Font(StringDecoder.GetString(-1650045435), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World)
-        Me.ContextMenuStripTree.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripUpload, Me.SaveMenuItem, Me.ToolStripDelete, Me.ToolStripCreateFolder})
-        Me.ContextMenuStripTree.Name = StringDecoder.GetString(-1650045386)
-        Me.ContextMenuStripTree.Size = New System.Drawing.Size(153, 92)
+        Me.ContextMenuFolders.Font = New System.Drawing.Font(StringDecoder.GetString(-1650045435), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World)
+        Me.ContextMenuFolders.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewFolder_ContextMenuFolders, Me.SaveMenuItem, Me.RenameFolder_ContextMenuFolders, Me.DeleteFolder_ContextMenuFolders})
+        Me.ContextMenuFolders.Name = StringDecoder.GetString(-1650045386)
+        Me.ContextMenuFolders.Size = New System.Drawing.Size(153, 92)
         '
-        'ToolStripUpload
+        'NewFolder_ContextMenuFolders
         '
-        Me.ToolStripUpload.Image = ImageResources.GetImage29()
-        Me.ToolStripUpload.Name = StringDecoder.GetString(-1650045345)
-        Me.ToolStripUpload.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripUpload.Text = StringDecoder.GetString(-1650045316)
+        Me.NewFolder_ContextMenuFolders.Image = ImageResources.GetImage29()
+        Me.NewFolder_ContextMenuFolders.Name = StringDecoder.GetString(-1650045345)
+        Me.NewFolder_ContextMenuFolders.Size = New System.Drawing.Size(152, 22)
+        Me.NewFolder_ContextMenuFolders.Text = StringDecoder.GetString(-1650045316)
         '
         'SaveMenuItem
         '
@@ -211,19 +211,19 @@ Partial Public Class MainForm
         Me.SaveMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.SaveMenuItem.Text = StringDecoder.GetString(-1650044963)
         '
-        'ToolStripDelete
+        'RenameFolder_ContextMenuFolders
         '
-        Me.ToolStripDelete.Image = ImageResources.GetImage30()
-        Me.ToolStripDelete.Name = StringDecoder.GetString(-1650044990)
-        Me.ToolStripDelete.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripDelete.Text = StringDecoder.GetString(-1650044956)
+        Me.RenameFolder_ContextMenuFolders.Image = ImageResources.GetImage30()
+        Me.RenameFolder_ContextMenuFolders.Name = StringDecoder.GetString(-1650044990)
+        Me.RenameFolder_ContextMenuFolders.Size = New System.Drawing.Size(152, 22)
+        Me.RenameFolder_ContextMenuFolders.Text = StringDecoder.GetString(-1650044956)
         '
-        'ToolStripCreateFolder
+        'DeleteFolder_ContextMenuFolders
         '
-        Me.ToolStripCreateFolder.Image = ImageResources.GetImage14()
-        Me.ToolStripCreateFolder.Name = StringDecoder.GetString(-1650045176)
-        Me.ToolStripCreateFolder.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripCreateFolder.Text = StringDecoder.GetString(-1650045150)
+        Me.DeleteFolder_ContextMenuFolders.Image = ImageResources.GetImage14()
+        Me.DeleteFolder_ContextMenuFolders.Name = StringDecoder.GetString(-1650045176)
+        Me.DeleteFolder_ContextMenuFolders.Size = New System.Drawing.Size(152, 22)
+        Me.DeleteFolder_ContextMenuFolders.Text = StringDecoder.GetString(-1650045150)
         '
         'Imagelist1
         '
@@ -235,59 +235,59 @@ Partial Public Class MainForm
         Me.Imagelist1.Images.SetKeyName(3, StringDecoder.GetString(-1650046795))
         Me.Imagelist1.Images.SetKeyName(4, StringDecoder.GetString(-1650046753))
         '
-        'ContextMenuStripList
+        'ContextMenuFiles
         '
-        Me.ContextMenuStripList.Font = New System.Drawing.Font(StringDecoder.GetString(-1650045435), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World)
-        Me.ContextMenuStripList.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolstripOpen, Me.OpenMenuItem, Me.ToolStripAddDocuments, Me.ExportMenuItem, Me.ToolStripSearch, Me.ToolStripExportList})
-        Me.ContextMenuStripList.Name = StringDecoder.GetString(-1650046769)
-        Me.ContextMenuStripList.Size = New System.Drawing.Size(212, 136)
+        Me.ContextMenuFiles.Font = New System.Drawing.Font(StringDecoder.GetString(-1650045435), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World)
+        Me.ContextMenuFiles.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenFile_ContextMenuFiles, Me.openFileLocationToolStripMenuItem, Me.AddFile_ContextMenuFiles, Me.createDocumentCopyToolStripMenuItem, Me.RemoveFile_ContextMenuFiles, Me.Properties_ContextMenuFiles})
+        Me.ContextMenuFiles.Name = StringDecoder.GetString(-1650046769)
+        Me.ContextMenuFiles.Size = New System.Drawing.Size(212, 136)
         '
-        'ToolstripOpen
+        'OpenFile_ContextMenuFiles
         '
-        Me.ToolstripOpen.Image = CType(resources.GetObject(StringDecoder.GetString(-1650046741)), System.Drawing.Image)
-        Me.ToolstripOpen.Name = StringDecoder.GetString(-1650046963)
-        Me.ToolstripOpen.Size = New System.Drawing.Size(211, 22)
-        Me.ToolstripOpen.Text = StringDecoder.GetString(-1650046931)
+        Me.OpenFile_ContextMenuFiles.Image = CType(resources.GetObject(StringDecoder.GetString(-1650046741)), System.Drawing.Image)
+        Me.OpenFile_ContextMenuFiles.Name = StringDecoder.GetString(-1650046963)
+        Me.OpenFile_ContextMenuFiles.Size = New System.Drawing.Size(211, 22)
+        Me.OpenFile_ContextMenuFiles.Text = StringDecoder.GetString(-1650046931)
         '
-        'OpenMenuItem
+        'openFileLocationToolStripMenuItem
         '
-        Me.OpenMenuItem.Image = ImageResources.GetImage22()
-        Me.OpenMenuItem.Name = StringDecoder.GetString(-1650046895)
-        Me.OpenMenuItem.Size = New System.Drawing.Size(211, 22)
-        Me.OpenMenuItem.Text = StringDecoder.GetString(-1650046871)
+        Me.openFileLocationToolStripMenuItem.Image = ImageResources.GetImage22()
+        Me.openFileLocationToolStripMenuItem.Name = StringDecoder.GetString(-1650046895)
+        Me.openFileLocationToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.openFileLocationToolStripMenuItem.Text = StringDecoder.GetString(-1650046871)
         '
-        'ToolStripAddDocuments
+        'AddFile_ContextMenuFiles
         '
-        Me.ToolStripAddDocuments.Image = CType(resources.GetObject(StringDecoder.GetString(-1650046572)), System.Drawing.Image)
-        Me.ToolStripAddDocuments.Name = StringDecoder.GetString(-1650046545)
-        Me.ToolStripAddDocuments.Size = New System.Drawing.Size(211, 22)
-        Me.ToolStripAddDocuments.Text = StringDecoder.GetString(-1650046520)
+        Me.AddFile_ContextMenuFiles.Image = CType(resources.GetObject(StringDecoder.GetString(-1650046572)), System.Drawing.Image)
+        Me.AddFile_ContextMenuFiles.Name = StringDecoder.GetString(-1650046545)
+        Me.AddFile_ContextMenuFiles.Size = New System.Drawing.Size(211, 22)
+        Me.AddFile_ContextMenuFiles.Text = StringDecoder.GetString(-1650046520)
         '
-        'ExportMenuItem
+        'createDocumentCopyToolStripMenuItem
         '
-        Me.ExportMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650046479)), System.Drawing.Image)
-        Me.ExportMenuItem.Name = StringDecoder.GetString(-1650046719)
-        Me.ExportMenuItem.Size = New System.Drawing.Size(211, 22)
-        Me.ExportMenuItem.Text = StringDecoder.GetString(-1650046625)
+        Me.createDocumentCopyToolStripMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650046479)), System.Drawing.Image)
+        Me.createDocumentCopyToolStripMenuItem.Name = StringDecoder.GetString(-1650046719)
+        Me.createDocumentCopyToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.createDocumentCopyToolStripMenuItem.Text = StringDecoder.GetString(-1650046625)
         '
-        'ToolStripSearch
+        'RemoveFile_ContextMenuFiles
         '
-        Me.ToolStripSearch.Image = CType(resources.GetObject(StringDecoder.GetString(-1650046652)), System.Drawing.Image)
-        Me.ToolStripSearch.Name = StringDecoder.GetString(-1650046308)
-        Me.ToolStripSearch.Size = New System.Drawing.Size(211, 22)
-        Me.ToolStripSearch.Text = StringDecoder.GetString(-1650046286)
+        Me.RemoveFile_ContextMenuFiles.Image = CType(resources.GetObject(StringDecoder.GetString(-1650046652)), System.Drawing.Image)
+        Me.RemoveFile_ContextMenuFiles.Name = StringDecoder.GetString(-1650046308)
+        Me.RemoveFile_ContextMenuFiles.Size = New System.Drawing.Size(211, 22)
+        Me.RemoveFile_ContextMenuFiles.Text = StringDecoder.GetString(-1650046286)
         '
-        'ToolStripExportList
+        'Properties_ContextMenuFiles
         '
-        Me.ToolStripExportList.Image = CType(resources.GetObject(StringDecoder.GetString(-1650046300)), System.Drawing.Image)
-        Me.ToolStripExportList.Name = StringDecoder.GetString(-1650046212)
-        Me.ToolStripExportList.Size = New System.Drawing.Size(211, 22)
-        Me.ToolStripExportList.Text = StringDecoder.GetString(-1650046446)
+        Me.Properties_ContextMenuFiles.Image = CType(resources.GetObject(StringDecoder.GetString(-1650046300)), System.Drawing.Image)
+        Me.Properties_ContextMenuFiles.Name = StringDecoder.GetString(-1650046212)
+        Me.Properties_ContextMenuFiles.Size = New System.Drawing.Size(211, 22)
+        Me.Properties_ContextMenuFiles.Text = StringDecoder.GetString(-1650046446)
         '
-        'ToolStripStaus
+        'ToolStripStatusLabel1
         '
-        Me.ToolStripStaus.Name = StringDecoder.GetString(-1650046407)
-        Me.ToolStripStaus.Size = New System.Drawing.Size(23, 23)
+        Me.ToolStripStatusLabel1.Name = StringDecoder.GetString(-1650046407)
+        Me.ToolStripStatusLabel1.Size = New System.Drawing.Size(23, 23)
         '
         'ToolStripStatus2
         '
@@ -306,57 +306,57 @@ Partial Public Class MainForm
         'NotifyIcon1
         '
         Me.NotifyIcon1.BalloonTipTitle = StringDecoder.GetString(-1650042037)
-        Me.NotifyIcon1.ContextMenuStrip = Me.ContextMenuStripReminder
+        Me.NotifyIcon1.ContextMenuStrip = Me.ContextMenuNotifyIcon
         Me.NotifyIcon1.Icon = CType(resources.GetObject(StringDecoder.GetString(-1650046338)), System.Drawing.Icon)
         Me.NotifyIcon1.Text = StringDecoder.GetString(-1650042037)
         Me.NotifyIcon1.Visible = True
         '
-        'ContextMenuStripReminder
+        'ContextMenuNotifyIcon
         '
-        Me.ContextMenuStripReminder.Font = New System.Drawing.Font(StringDecoder.GetString(-1650045435), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World)
-        Me.ContextMenuStripReminder.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemReminderAdd, Me.ToolStripMenuItemReminderAddRepeated, Me.ToolStripSeparator4, Me.ToolStripMenuItemReminderEdit, Me.ToolStripSeparator5, Me.ToolStripMenuItemReminderDelete})
-        Me.ContextMenuStripReminder.Name = StringDecoder.GetString(-1650046368)
-        Me.ContextMenuStripReminder.Size = New System.Drawing.Size(174, 104)
+        Me.ContextMenuNotifyIcon.Font = New System.Drawing.Font(StringDecoder.GetString(-1650045435), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World)
+        Me.ContextMenuNotifyIcon.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenPDFShelf_ContextMenuNotifyIcon, Me.Options_ContextMenuNotifyIcon, Me.ToolStripSeparator4, Me.CheckForUpdatesToolStripMenuItem1, Me.ToolStripSeparator5, Me.Exit_ContextMenuNotifyIcon})
+        Me.ContextMenuNotifyIcon.Name = StringDecoder.GetString(-1650046368)
+        Me.ContextMenuNotifyIcon.Size = New System.Drawing.Size(174, 104)
         '
-        'ToolStripMenuItemReminderAdd
+        'OpenPDFShelf_ContextMenuNotifyIcon
         '
-        Me.ToolStripMenuItemReminderAdd.Image = ImageResources.GetImage30()
-        Me.ToolStripMenuItemReminderAdd.Name = StringDecoder.GetString(-1650046073)
-        Me.ToolStripMenuItemReminderAdd.Size = New System.Drawing.Size(173, 22)
-        Me.ToolStripMenuItemReminderAdd.Text = StringDecoder.GetString(-1650045986)
+        Me.OpenPDFShelf_ContextMenuNotifyIcon.Image = ImageResources.GetImage30()
+        Me.OpenPDFShelf_ContextMenuNotifyIcon.Name = StringDecoder.GetString(-1650046073)
+        Me.OpenPDFShelf_ContextMenuNotifyIcon.Size = New System.Drawing.Size(173, 22)
+        Me.OpenPDFShelf_ContextMenuNotifyIcon.Text = StringDecoder.GetString(-1650045986)
         '
-        'ToolStripMenuItemReminderAddRepeated
+        'Options_ContextMenuNotifyIcon
         '
-        Me.ToolStripMenuItemReminderAddRepeated.Image = ImageResources.GetImage06()
-        Me.ToolStripMenuItemReminderAddRepeated.Name = StringDecoder.GetString(-1650046014)
-        Me.ToolStripMenuItemReminderAddRepeated.Size = New System.Drawing.Size(173, 22)
-        Me.ToolStripMenuItemReminderAddRepeated.Text = StringDecoder.GetString(-1650045978)
-        Me.ToolStripMenuItemReminderAddRepeated.Visible = False
+        Me.Options_ContextMenuNotifyIcon.Image = ImageResources.GetImage06()
+        Me.Options_ContextMenuNotifyIcon.Name = StringDecoder.GetString(-1650046014)
+        Me.Options_ContextMenuNotifyIcon.Size = New System.Drawing.Size(173, 22)
+        Me.Options_ContextMenuNotifyIcon.Text = StringDecoder.GetString(-1650045978)
+        Me.Options_ContextMenuNotifyIcon.Visible = False
         '
         'ToolStripSeparator4
         '
         Me.ToolStripSeparator4.Name = StringDecoder.GetString(-1650046192)
         Me.ToolStripSeparator4.Size = New System.Drawing.Size(170, 6)
         '
-        'ToolStripMenuItemReminderEdit
+        'CheckForUpdatesToolStripMenuItem1
         '
-        Me.ToolStripMenuItemReminderEdit.Image = ImageResources.GetImage34()
-        Me.ToolStripMenuItemReminderEdit.Name = StringDecoder.GetString(-1650046146)
-        Me.ToolStripMenuItemReminderEdit.Size = New System.Drawing.Size(173, 22)
-        Me.ToolStripMenuItemReminderEdit.Text = StringDecoder.GetString(-1650046122)
-        Me.ToolStripMenuItemReminderEdit.Visible = False
+        Me.CheckForUpdatesToolStripMenuItem1.Image = ImageResources.GetImage34()
+        Me.CheckForUpdatesToolStripMenuItem1.Name = StringDecoder.GetString(-1650046146)
+        Me.CheckForUpdatesToolStripMenuItem1.Size = New System.Drawing.Size(173, 22)
+        Me.CheckForUpdatesToolStripMenuItem1.Text = StringDecoder.GetString(-1650046122)
+        Me.CheckForUpdatesToolStripMenuItem1.Visible = False
         '
         'ToolStripSeparator5
         '
         Me.ToolStripSeparator5.Name = StringDecoder.GetString(-1650046082)
         Me.ToolStripSeparator5.Size = New System.Drawing.Size(170, 6)
         '
-        'ToolStripMenuItemReminderDelete
+        'Exit_ContextMenuNotifyIcon
         '
-        Me.ToolStripMenuItemReminderDelete.Image = ImageResources.GetImage10()
-        Me.ToolStripMenuItemReminderDelete.Name = StringDecoder.GetString(-1650046108)
-        Me.ToolStripMenuItemReminderDelete.Size = New System.Drawing.Size(173, 22)
-        Me.ToolStripMenuItemReminderDelete.Text = StringDecoder.GetString(-1650047813)
+        Me.Exit_ContextMenuNotifyIcon.Image = ImageResources.GetImage10()
+        Me.Exit_ContextMenuNotifyIcon.Name = StringDecoder.GetString(-1650046108)
+        Me.Exit_ContextMenuNotifyIcon.Size = New System.Drawing.Size(173, 22)
+        Me.Exit_ContextMenuNotifyIcon.Text = StringDecoder.GetString(-1650047813)
         '
         'BottomToolStripPanel
         '
@@ -410,88 +410,88 @@ Partial Public Class MainForm
         'ToolStrip2
         '
         Me.ToolStrip2.Font = New System.Drawing.Font(StringDecoder.GetString(-1650045435), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World)
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Button02, Me.Button03, Me.Separator02, Me.Button04, Me.Button05, Me.Separator03, Me.Button06, Me.Separator04, Me.Button07, Me.Separator01, Me.Button01})
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton_AddFile, Me.ToolStripButton_RemoveFile, Me.Separator02, Me.ToolStripButton_AddShelf, Me.ToolStripButton_RemoveShelf, Me.Separator03, Me.ToolStripButton_ViewDocumentMeta, Me.Separator04, Me.ToolStripSearch, Me.Separator01, Me.ToolStripButtonExit})
         Me.ToolStrip2.Location = New System.Drawing.Point(4, 4)
         Me.ToolStrip2.Name = StringDecoder.GetString(-1650047953)
         Me.ToolStrip2.Size = New System.Drawing.Size(944, 25)
         Me.ToolStrip2.TabIndex = 0
         Me.ToolStrip2.Text = StringDecoder.GetString(-1650047919)
         '
-        'Button02
+        'ToolStripButton_AddFile
         '
-        Me.Button02.Image = CType(resources.GetObject(StringDecoder.GetString(-1650047936)), System.Drawing.Image)
-        Me.Button02.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.Button02.Name = StringDecoder.GetString(-1650047900)
-        Me.Button02.Size = New System.Drawing.Size(135, 22)
-        Me.Button02.Text = StringDecoder.GetString(-1650046520)
+        Me.ToolStripButton_AddFile.Image = CType(resources.GetObject(StringDecoder.GetString(-1650047936)), System.Drawing.Image)
+        Me.ToolStripButton_AddFile.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton_AddFile.Name = StringDecoder.GetString(-1650047900)
+        Me.ToolStripButton_AddFile.Size = New System.Drawing.Size(135, 22)
+        Me.ToolStripButton_AddFile.Text = StringDecoder.GetString(-1650046520)
         '
-        'Button03
+        'ToolStripButton_RemoveFile
         '
-        Me.Button03.Image = CType(resources.GetObject(StringDecoder.GetString(-1650047610)), System.Drawing.Image)
-        Me.Button03.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.Button03.Name = StringDecoder.GetString(-1650047521)
-        Me.Button03.Size = New System.Drawing.Size(129, 22)
-        Me.Button03.Text = StringDecoder.GetString(-1650046286)
+        Me.ToolStripButton_RemoveFile.Image = CType(resources.GetObject(StringDecoder.GetString(-1650047610)), System.Drawing.Image)
+        Me.ToolStripButton_RemoveFile.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton_RemoveFile.Name = StringDecoder.GetString(-1650047521)
+        Me.ToolStripButton_RemoveFile.Size = New System.Drawing.Size(129, 22)
+        Me.ToolStripButton_RemoveFile.Text = StringDecoder.GetString(-1650046286)
         '
         'Separator02
         '
         Me.Separator02.Name = StringDecoder.GetString(-1650047490)
         Me.Separator02.Size = New System.Drawing.Size(6, 25)
         '
-        'Button04
+        'ToolStripButton_AddShelf
         '
-        Me.Button04.Image = ImageResources.GetImage29()
-        Me.Button04.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.Button04.Name = StringDecoder.GetString(-1650047516)
-        Me.Button04.Size = New System.Drawing.Size(105, 22)
-        Me.Button04.Text = StringDecoder.GetString(-1650047739)
+        Me.ToolStripButton_AddShelf.Image = ImageResources.GetImage29()
+        Me.ToolStripButton_AddShelf.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton_AddShelf.Name = StringDecoder.GetString(-1650047516)
+        Me.ToolStripButton_AddShelf.Size = New System.Drawing.Size(105, 22)
+        Me.ToolStripButton_AddShelf.Text = StringDecoder.GetString(-1650047739)
         '
-        'Button05
+        'ToolStripButton_RemoveShelf
         '
-        Me.Button05.Image = ImageResources.GetImage14()
-        Me.Button05.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.Button05.Name = StringDecoder.GetString(-1650047703)
-        Me.Button05.Size = New System.Drawing.Size(89, 22)
-        Me.Button05.Text = StringDecoder.GetString(-1650047665)
+        Me.ToolStripButton_RemoveShelf.Image = ImageResources.GetImage14()
+        Me.ToolStripButton_RemoveShelf.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton_RemoveShelf.Name = StringDecoder.GetString(-1650047703)
+        Me.ToolStripButton_RemoveShelf.Size = New System.Drawing.Size(89, 22)
+        Me.ToolStripButton_RemoveShelf.Text = StringDecoder.GetString(-1650047665)
         '
         'Separator03
         '
         Me.Separator03.Name = StringDecoder.GetString(-1650047620)
         Me.Separator03.Size = New System.Drawing.Size(6, 25)
         '
-        'Button06
+        'ToolStripButton_ViewDocumentMeta
         '
-        Me.Button06.Image = CType(resources.GetObject(StringDecoder.GetString(-1650047334)), System.Drawing.Image)
-        Me.Button06.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.Button06.Name = StringDecoder.GetString(-1650047307)
-        Me.Button06.Size = New System.Drawing.Size(140, 22)
-        Me.Button06.Text = StringDecoder.GetString(-1650046446)
+        Me.ToolStripButton_ViewDocumentMeta.Image = CType(resources.GetObject(StringDecoder.GetString(-1650047334)), System.Drawing.Image)
+        Me.ToolStripButton_ViewDocumentMeta.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton_ViewDocumentMeta.Name = StringDecoder.GetString(-1650047307)
+        Me.ToolStripButton_ViewDocumentMeta.Size = New System.Drawing.Size(140, 22)
+        Me.ToolStripButton_ViewDocumentMeta.Text = StringDecoder.GetString(-1650046446)
         '
         'Separator04
         '
         Me.Separator04.Name = StringDecoder.GetString(-1650047282)
         Me.Separator04.Size = New System.Drawing.Size(6, 25)
         '
-        'Button07
+        'ToolStripSearch
         '
-        Me.Button07.Image = CType(resources.GetObject(StringDecoder.GetString(-1650047244)), System.Drawing.Image)
-        Me.Button07.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.Button07.Name = StringDecoder.GetString(-1650047472)
-        Me.Button07.Size = New System.Drawing.Size(126, 22)
-        Me.Button07.Text = StringDecoder.GetString(-1650047430)
+        Me.ToolStripSearch.Image = CType(resources.GetObject(StringDecoder.GetString(-1650047244)), System.Drawing.Image)
+        Me.ToolStripSearch.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripSearch.Name = StringDecoder.GetString(-1650047472)
+        Me.ToolStripSearch.Size = New System.Drawing.Size(126, 22)
+        Me.ToolStripSearch.Text = StringDecoder.GetString(-1650047430)
         '
         'Separator01
         '
         Me.Separator01.Name = StringDecoder.GetString(-1650047453)
         Me.Separator01.Size = New System.Drawing.Size(6, 25)
         '
-        'Button01
+        'ToolStripButtonExit
         '
-        Me.Button01.Image = ImageResources.GetImage10()
-        Me.Button01.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.Button01.Name = StringDecoder.GetString(-1650047415)
-        Me.Button01.Size = New System.Drawing.Size(45, 22)
-        Me.Button01.Text = StringDecoder.GetString(-1650047369)
+        Me.ToolStripButtonExit.Image = ImageResources.GetImage10()
+        Me.ToolStripButtonExit.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButtonExit.Name = StringDecoder.GetString(-1650047415)
+        Me.ToolStripButtonExit.Size = New System.Drawing.Size(45, 22)
+        Me.ToolStripButtonExit.Text = StringDecoder.GetString(-1650047369)
         '
         'KryptonPanel3
         '
@@ -580,9 +580,9 @@ Partial Public Class MainForm
         '
         Me.DetailsGroup.Panel.Controls.Add(Me.TitleLabel)
         Me.DetailsGroup.Panel.Controls.Add(Me.SecondaryLabel)
-        Me.DetailsGroup.Panel.Controls.Add(Me.KryptonComboBox1)
-        Me.DetailsGroup.Panel.Controls.Add(Me.PrimaryButton)
-        Me.DetailsGroup.Panel.Controls.Add(Me.SecondaryButton)
+        Me.DetailsGroup.Panel.Controls.Add(Me.cboSearchBy)
+        Me.DetailsGroup.Panel.Controls.Add(Me.btnClose)
+        Me.DetailsGroup.Panel.Controls.Add(Me.btnSearch)
         Me.DetailsGroup.Panel.Controls.Add(Me.SearchTextBox)
         Me.DetailsGroup.Size = New System.Drawing.Size(690, 73)
         Me.DetailsGroup.TabIndex = 0
@@ -603,31 +603,31 @@ Partial Public Class MainForm
         Me.SecondaryLabel.TabIndex = 18
         Me.SecondaryLabel.Values.Text = StringDecoder.GetString(-1650047222)
         '
-        'KryptonComboBox1
+        'cboSearchBy
         '
-        Me.KryptonComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.KryptonComboBox1.DropDownWidth = 150
-        Me.KryptonComboBox1.Items.AddRange(New Object() {StringDecoder.GetString(-1650034885), StringDecoder.GetString(-1650044647), StringDecoder.GetString(-1650034901), StringDecoder.GetString(-1650044652), StringDecoder.GetString(-1650044429)})
-        Me.KryptonComboBox1.Location = New System.Drawing.Point(27, 31)
-        Me.KryptonComboBox1.Name = StringDecoder.GetString(-1650047174)
-        Me.KryptonComboBox1.Size = New System.Drawing.Size(150, 21)
-        Me.KryptonComboBox1.TabIndex = 17
+        Me.cboSearchBy.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboSearchBy.DropDownWidth = 150
+        Me.cboSearchBy.Items.AddRange(New Object() {StringDecoder.GetString(-1650034885), StringDecoder.GetString(-1650044647), StringDecoder.GetString(-1650034901), StringDecoder.GetString(-1650044652), StringDecoder.GetString(-1650044429)})
+        Me.cboSearchBy.Location = New System.Drawing.Point(27, 31)
+        Me.cboSearchBy.Name = StringDecoder.GetString(-1650047174)
+        Me.cboSearchBy.Size = New System.Drawing.Size(150, 21)
+        Me.cboSearchBy.TabIndex = 17
         '
-        'PrimaryButton
+        'btnClose
         '
-        Me.PrimaryButton.Location = New System.Drawing.Point(420, 28)
-        Me.PrimaryButton.Name = StringDecoder.GetString(-1650047192)
-        Me.PrimaryButton.Size = New System.Drawing.Size(66, 25)
-        Me.PrimaryButton.TabIndex = 16
-        Me.PrimaryButton.Values.Text = StringDecoder.GetString(-1650044148)
+        Me.btnClose.Location = New System.Drawing.Point(420, 28)
+        Me.btnClose.Name = StringDecoder.GetString(-1650047192)
+        Me.btnClose.Size = New System.Drawing.Size(66, 25)
+        Me.btnClose.TabIndex = 16
+        Me.btnClose.Values.Text = StringDecoder.GetString(-1650044148)
         '
-        'SecondaryButton
+        'btnSearch
         '
-        Me.SecondaryButton.Location = New System.Drawing.Point(345, 28)
-        Me.SecondaryButton.Name = StringDecoder.GetString(-1650047143)
-        Me.SecondaryButton.Size = New System.Drawing.Size(69, 25)
-        Me.SecondaryButton.TabIndex = 15
-        Me.SecondaryButton.Values.Text = StringDecoder.GetString(-1650047159)
+        Me.btnSearch.Location = New System.Drawing.Point(345, 28)
+        Me.btnSearch.Name = StringDecoder.GetString(-1650047143)
+        Me.btnSearch.Size = New System.Drawing.Size(69, 25)
+        Me.btnSearch.TabIndex = 15
+        Me.btnSearch.Values.Text = StringDecoder.GetString(-1650047159)
         '
         'SearchTextBox
         '
@@ -665,7 +665,7 @@ Partial Public Class MainForm
         '
         'GridListDocs
         '
-        Me.GridListDocs.ContextMenuStrip = Me.ContextMenuStripList
+        Me.GridListDocs.ContextMenuStrip = Me.ContextMenuFiles
         Me.GridListDocs.DataSource = Me.DataSource
         Me.GridListDocs.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridListDocs.Location = New System.Drawing.Point(0, 0)
@@ -681,7 +681,7 @@ Partial Public Class MainForm
         '
         'DataView
         '
-        Me.DataView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.FirstColumn, Me.ThirdColumn, Me.SecondColumn, Me.FourthColumn, Me.FifthColumn, Me.SixthColumn, Me.SeventhColumn, Me.EighthColumn, Me.NinthColumn, Me.TwelfthColumn, Me.TenthColumn, Me.EleventhColumn, Me.FourteenthColumn, Me.ThirteenthColumn, Me.FifteenthColumn, Me.SixteenthColumn})
+        Me.DataView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.FirstColumn, Me.ThirdColumn, Me.SecondColumn, Me.FourthColumn, Me.FifthColumn, Me.SixthColumn, Me.SeventhColumn, Me.EighthColumn, Me.NinthColumn, Me.TwelfthColumn, Me.TenthColumn, Me.EleventhColumn, Me.FourteenthColumn, Me.ThirteenthColumn, Me.colDocumentId, Me.colFullName})
         Me.DataView.GridControl = Me.GridListDocs
         Me.DataView.Name = StringDecoder.GetString(-1650048850)
         Me.DataView.OptionsBehavior.AllowIncrementalSearch = True
@@ -844,45 +844,45 @@ Partial Public Class MainForm
         Me.ThirteenthColumn.OptionsColumn.ReadOnly = True
         Me.ThirteenthColumn.Width = 65
         '
-        'FifteenthColumn
+        'colDocumentId
         '
-        Me.FifteenthColumn.AppearanceHeader.Options.UseTextOptions = True
-        Me.FifteenthColumn.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.FifteenthColumn.FieldName = StringDecoder.GetString(-1650048656)
-        Me.FifteenthColumn.Name = StringDecoder.GetString(-1650048665)
-        Me.FifteenthColumn.OptionsColumn.ReadOnly = True
-        Me.FifteenthColumn.OptionsColumn.ShowInCustomizationForm = False
-        Me.FifteenthColumn.Width = 74
+        Me.colDocumentId.AppearanceHeader.Options.UseTextOptions = True
+        Me.colDocumentId.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.colDocumentId.FieldName = StringDecoder.GetString(-1650048656)
+        Me.colDocumentId.Name = StringDecoder.GetString(-1650048665)
+        Me.colDocumentId.OptionsColumn.ReadOnly = True
+        Me.colDocumentId.OptionsColumn.ShowInCustomizationForm = False
+        Me.colDocumentId.Width = 74
         '
-        'SixteenthColumn
+        'colFullName
         '
-        Me.SixteenthColumn.AppearanceHeader.Options.UseTextOptions = True
-        Me.SixteenthColumn.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.SixteenthColumn.FieldName = StringDecoder.GetString(-1650048373)
-        Me.SixteenthColumn.Name = StringDecoder.GetString(-1650048380)
-        Me.SixteenthColumn.OptionsColumn.ReadOnly = True
-        Me.SixteenthColumn.OptionsColumn.ShowInCustomizationForm = False
-        Me.SixteenthColumn.Width = 60
+        Me.colFullName.AppearanceHeader.Options.UseTextOptions = True
+        Me.colFullName.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.colFullName.FieldName = StringDecoder.GetString(-1650048373)
+        Me.colFullName.Name = StringDecoder.GetString(-1650048380)
+        Me.colFullName.OptionsColumn.ReadOnly = True
+        Me.colFullName.OptionsColumn.ShowInCustomizationForm = False
+        Me.colFullName.Width = 60
         '
-        'Updater
+        'AutomaticUpdater1
         '
-        Me.Updater.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Updater.BackColor = System.Drawing.SystemColors.Control
-        Me.Updater.ContainerForm = Me
-        Me.Updater.GUID = StringDecoder.GetString(-1650048342)
-        Me.Updater.Location = New System.Drawing.Point(927, 4)
-        Me.Updater.Name = StringDecoder.GetString(-1650048313)
-        Me.Updater.Size = New System.Drawing.Size(16, 16)
-        Me.Updater.TabIndex = 5
-        Me.Updater.ToolStripItem = Me.MenuItem12
-        Me.Updater.wyUpdateCommandline = Nothing
+        Me.AutomaticUpdater1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AutomaticUpdater1.BackColor = System.Drawing.SystemColors.Control
+        Me.AutomaticUpdater1.ContainerForm = Me
+        Me.AutomaticUpdater1.GUID = StringDecoder.GetString(-1650048342)
+        Me.AutomaticUpdater1.Location = New System.Drawing.Point(927, 4)
+        Me.AutomaticUpdater1.Name = StringDecoder.GetString(-1650048313)
+        Me.AutomaticUpdater1.Size = New System.Drawing.Size(16, 16)
+        Me.AutomaticUpdater1.TabIndex = 5
+        Me.AutomaticUpdater1.ToolStripItem = Me.CheckForUpdatesToolStripMenuItem2
+        Me.AutomaticUpdater1.wyUpdateCommandline = Nothing
         '
-        'MenuItem12
+        'CheckForUpdatesToolStripMenuItem2
         '
-        Me.MenuItem12.Image = ImageResources.GetImage34()
-        Me.MenuItem12.Name = StringDecoder.GetString(-1650048273)
-        Me.MenuItem12.Size = New System.Drawing.Size(173, 22)
-        Me.MenuItem12.Text = StringDecoder.GetString(-1650046122)
+        Me.CheckForUpdatesToolStripMenuItem2.Image = ImageResources.GetImage34()
+        Me.CheckForUpdatesToolStripMenuItem2.Name = StringDecoder.GetString(-1650048273)
+        Me.CheckForUpdatesToolStripMenuItem2.Size = New System.Drawing.Size(173, 22)
+        Me.CheckForUpdatesToolStripMenuItem2.Text = StringDecoder.GetString(-1650046122)
         '
         'StatusBar
         '
@@ -907,337 +907,337 @@ Partial Public Class MainForm
         Me.StatusLabel.Size = New System.Drawing.Size(16, 17)
         Me.StatusLabel.Text = StringDecoder.GetString(-1650044009)
         '
-        'ToolStripDropDownButtonSettings
+        'FilesToolStripDropDownButton
         '
-        Me.ToolStripDropDownButtonSettings.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemOpenSettingsFolder, Me.ToolStripMenuItemOpenSettingsFolder2, Me.ToolStripSeparator3, Me.ToolStripMenuItem3})
-        Me.ToolStripDropDownButtonSettings.Image = CType(resources.GetObject(StringDecoder.GetString(-1650048433)), System.Drawing.Image)
-        Me.ToolStripDropDownButtonSettings.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripDropDownButtonSettings.Name = StringDecoder.GetString(-1650048410)
-        Me.ToolStripDropDownButtonSettings.Size = New System.Drawing.Size(59, 22)
-        Me.ToolStripDropDownButtonSettings.Text = StringDecoder.GetString(-1650048069)
+        Me.FilesToolStripDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddFileToolStripMenuItem, Me.RemoveFileToolStripMenuItem, Me.ToolStripSeparator3, Me.ExitToolStripMenuItem})
+        Me.FilesToolStripDropDownButton.Image = CType(resources.GetObject(StringDecoder.GetString(-1650048433)), System.Drawing.Image)
+        Me.FilesToolStripDropDownButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.FilesToolStripDropDownButton.Name = StringDecoder.GetString(-1650048410)
+        Me.FilesToolStripDropDownButton.Size = New System.Drawing.Size(59, 22)
+        Me.FilesToolStripDropDownButton.Text = StringDecoder.GetString(-1650048069)
         '
-        'ToolStripMenuItemOpenSettingsFolder
+        'AddFileToolStripMenuItem
         '
-        Me.ToolStripMenuItemOpenSettingsFolder.Image = CType(resources.GetObject(StringDecoder.GetString(-1650048073)), System.Drawing.Image)
-        Me.ToolStripMenuItemOpenSettingsFolder.Name = StringDecoder.GetString(-1650048054)
-        Me.ToolStripMenuItemOpenSettingsFolder.Size = New System.Drawing.Size(138, 22)
-        Me.ToolStripMenuItemOpenSettingsFolder.Text = StringDecoder.GetString(-1650048021)
+        Me.AddFileToolStripMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650048073)), System.Drawing.Image)
+        Me.AddFileToolStripMenuItem.Name = StringDecoder.GetString(-1650048054)
+        Me.AddFileToolStripMenuItem.Size = New System.Drawing.Size(138, 22)
+        Me.AddFileToolStripMenuItem.Text = StringDecoder.GetString(-1650048021)
         '
-        'ToolStripMenuItemOpenSettingsFolder2
+        'RemoveFileToolStripMenuItem
         '
-        Me.ToolStripMenuItemOpenSettingsFolder2.Image = CType(resources.GetObject(StringDecoder.GetString(-1650048028)), System.Drawing.Image)
-        Me.ToolStripMenuItemOpenSettingsFolder2.Name = StringDecoder.GetString(-1650048196)
-        Me.ToolStripMenuItemOpenSettingsFolder2.Size = New System.Drawing.Size(138, 22)
-        Me.ToolStripMenuItemOpenSettingsFolder2.Text = StringDecoder.GetString(-1650048174)
+        Me.RemoveFileToolStripMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650048028)), System.Drawing.Image)
+        Me.RemoveFileToolStripMenuItem.Name = StringDecoder.GetString(-1650048196)
+        Me.RemoveFileToolStripMenuItem.Size = New System.Drawing.Size(138, 22)
+        Me.RemoveFileToolStripMenuItem.Text = StringDecoder.GetString(-1650048174)
         '
         'ToolStripSeparator3
         '
         Me.ToolStripSeparator3.Name = StringDecoder.GetString(-1650048192)
         Me.ToolStripSeparator3.Size = New System.Drawing.Size(135, 6)
         '
-        'ToolStripMenuItem3
+        'ExitToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Image = ImageResources.GetImage10()
-        Me.ToolStripMenuItem3.Name = StringDecoder.GetString(-1650048153)
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(138, 22)
-        Me.ToolStripMenuItem3.Text = StringDecoder.GetString(-1650047369)
+        Me.ExitToolStripMenuItem.Image = ImageResources.GetImage10()
+        Me.ExitToolStripMenuItem.Name = StringDecoder.GetString(-1650048153)
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(138, 22)
+        Me.ExitToolStripMenuItem.Text = StringDecoder.GetString(-1650047369)
         '
-        'ToolStripDropDownButton2
+        'FoldersToolStripDropDownButton
         '
-        Me.ToolStripDropDownButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemImport, Me.ToolStripMenuItemExport, Me.ToolStripMenuItemHilfe})
-        Me.ToolStripDropDownButton2.Image = ImageResources.GetImage05()
-        Me.ToolStripDropDownButton2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripDropDownButton2.Name = StringDecoder.GetString(-1650033533)
-        Me.ToolStripDropDownButton2.Size = New System.Drawing.Size(74, 22)
-        Me.ToolStripDropDownButton2.Text = StringDecoder.GetString(-1650033498)
+        Me.FoldersToolStripDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddNewFolderToolStripMenuItem, Me.EditFolderToolStripMenuItem, Me.DeleteFolderToolStripMenuItem})
+        Me.FoldersToolStripDropDownButton.Image = ImageResources.GetImage05()
+        Me.FoldersToolStripDropDownButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.FoldersToolStripDropDownButton.Name = StringDecoder.GetString(-1650033533)
+        Me.FoldersToolStripDropDownButton.Size = New System.Drawing.Size(74, 22)
+        Me.FoldersToolStripDropDownButton.Text = StringDecoder.GetString(-1650033498)
         '
-        'ToolStripMenuItemImport
+        'AddNewFolderToolStripMenuItem
         '
-        Me.ToolStripMenuItemImport.Image = ImageResources.GetImage29()
-        Me.ToolStripMenuItemImport.Name = StringDecoder.GetString(-1650033456)
-        Me.ToolStripMenuItemImport.Size = New System.Drawing.Size(143, 22)
-        Me.ToolStripMenuItemImport.Text = StringDecoder.GetString(-1650033420)
+        Me.AddNewFolderToolStripMenuItem.Image = ImageResources.GetImage29()
+        Me.AddNewFolderToolStripMenuItem.Name = StringDecoder.GetString(-1650033456)
+        Me.AddNewFolderToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
+        Me.AddNewFolderToolStripMenuItem.Text = StringDecoder.GetString(-1650033420)
         '
-        'ToolStripMenuItemExport
+        'EditFolderToolStripMenuItem
         '
-        Me.ToolStripMenuItemExport.Image = ImageResources.GetImage30()
-        Me.ToolStripMenuItemExport.Name = StringDecoder.GetString(-1650033637)
-        Me.ToolStripMenuItemExport.Size = New System.Drawing.Size(143, 22)
-        Me.ToolStripMenuItemExport.Text = StringDecoder.GetString(-1650033607)
+        Me.EditFolderToolStripMenuItem.Image = ImageResources.GetImage30()
+        Me.EditFolderToolStripMenuItem.Name = StringDecoder.GetString(-1650033637)
+        Me.EditFolderToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
+        Me.EditFolderToolStripMenuItem.Text = StringDecoder.GetString(-1650033607)
         '
-        'ToolStripMenuItemHilfe
+        'DeleteFolderToolStripMenuItem
         '
-        Me.ToolStripMenuItemHilfe.Image = ImageResources.GetImage14()
-        Me.ToolStripMenuItemHilfe.Name = StringDecoder.GetString(-1650033617)
-        Me.ToolStripMenuItemHilfe.Size = New System.Drawing.Size(143, 22)
-        Me.ToolStripMenuItemHilfe.Text = StringDecoder.GetString(-1650033597)
+        Me.DeleteFolderToolStripMenuItem.Image = ImageResources.GetImage14()
+        Me.DeleteFolderToolStripMenuItem.Name = StringDecoder.GetString(-1650033617)
+        Me.DeleteFolderToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
+        Me.DeleteFolderToolStripMenuItem.Text = StringDecoder.GetString(-1650033597)
         '
-        'ToolStripDropDownButtonExtras
+        'ToolsToolStripDropDownButton
         '
-        Me.ToolStripDropDownButtonExtras.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemChangeDatabase, Me.ToolStripMenuPakExport, Me.ToolStripRefreshSession})
-        Me.ToolStripDropDownButtonExtras.Image = ImageResources.GetImage23()
-        Me.ToolStripDropDownButtonExtras.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripDropDownButtonExtras.Name = StringDecoder.GetString(-1650033545)
-        Me.ToolStripDropDownButtonExtras.Size = New System.Drawing.Size(65, 22)
-        Me.ToolStripDropDownButtonExtras.Text = StringDecoder.GetString(-1650033260)
+        Me.ToolsToolStripDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ConsolidateFilesToolStripMenuItem, Me.BackupPDFShelfDatabaseToolStripMenuItem, Me.OptionsToolStripMenuItem})
+        Me.ToolsToolStripDropDownButton.Image = ImageResources.GetImage23()
+        Me.ToolsToolStripDropDownButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolsToolStripDropDownButton.Name = StringDecoder.GetString(-1650033545)
+        Me.ToolsToolStripDropDownButton.Size = New System.Drawing.Size(65, 22)
+        Me.ToolsToolStripDropDownButton.Text = StringDecoder.GetString(-1650033260)
         '
-        'ToolStripMenuItemChangeDatabase
+        'ConsolidateFilesToolStripMenuItem
         '
-        Me.ToolStripMenuItemChangeDatabase.Image = ImageResources.GetImage35()
-        Me.ToolStripMenuItemChangeDatabase.Name = StringDecoder.GetString(-1650033280)
-        Me.ToolStripMenuItemChangeDatabase.Size = New System.Drawing.Size(175, 22)
-        Me.ToolStripMenuItemChangeDatabase.Text = StringDecoder.GetString(-1650033192)
+        Me.ConsolidateFilesToolStripMenuItem.Image = ImageResources.GetImage35()
+        Me.ConsolidateFilesToolStripMenuItem.Name = StringDecoder.GetString(-1650033280)
+        Me.ConsolidateFilesToolStripMenuItem.Size = New System.Drawing.Size(175, 22)
+        Me.ConsolidateFilesToolStripMenuItem.Text = StringDecoder.GetString(-1650033192)
         '
-        'ToolStripMenuPakExport
+        'BackupPDFShelfDatabaseToolStripMenuItem
         '
-        Me.ToolStripMenuPakExport.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripEraseDB, Me.ToolStripSubscriptionInfo})
-        Me.ToolStripMenuPakExport.Image = ImageResources.GetImage11()
-        Me.ToolStripMenuPakExport.Name = StringDecoder.GetString(-1650033212)
-        Me.ToolStripMenuPakExport.Size = New System.Drawing.Size(175, 22)
-        Me.ToolStripMenuPakExport.Text = StringDecoder.GetString(-1650033386)
+        Me.BackupPDFShelfDatabaseToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackupDatabaseToolStripMenuItem, Me.RestoreBackupToolStripMenuItem})
+        Me.BackupPDFShelfDatabaseToolStripMenuItem.Image = ImageResources.GetImage11()
+        Me.BackupPDFShelfDatabaseToolStripMenuItem.Name = StringDecoder.GetString(-1650033212)
+        Me.BackupPDFShelfDatabaseToolStripMenuItem.Size = New System.Drawing.Size(175, 22)
+        Me.BackupPDFShelfDatabaseToolStripMenuItem.Text = StringDecoder.GetString(-1650033386)
         '
-        'ToolStripEraseDB
+        'BackupDatabaseToolStripMenuItem
         '
-        Me.ToolStripEraseDB.Image = ImageResources.GetImage13()
-        Me.ToolStripEraseDB.Name = StringDecoder.GetString(-1650033401)
-        Me.ToolStripEraseDB.Size = New System.Drawing.Size(176, 22)
-        Me.ToolStripEraseDB.Text = StringDecoder.GetString(-1650033319)
+        Me.BackupDatabaseToolStripMenuItem.Image = ImageResources.GetImage13()
+        Me.BackupDatabaseToolStripMenuItem.Name = StringDecoder.GetString(-1650033401)
+        Me.BackupDatabaseToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.BackupDatabaseToolStripMenuItem.Text = StringDecoder.GetString(-1650033319)
         '
-        'ToolStripSubscriptionInfo
+        'RestoreBackupToolStripMenuItem
         '
-        Me.ToolStripSubscriptionInfo.Image = ImageResources.GetImage12()
-        Me.ToolStripSubscriptionInfo.Name = StringDecoder.GetString(-1650033337)
-        Me.ToolStripSubscriptionInfo.Size = New System.Drawing.Size(176, 22)
-        Me.ToolStripSubscriptionInfo.Text = StringDecoder.GetString(-1650032998)
+        Me.RestoreBackupToolStripMenuItem.Image = ImageResources.GetImage12()
+        Me.RestoreBackupToolStripMenuItem.Name = StringDecoder.GetString(-1650033337)
+        Me.RestoreBackupToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.RestoreBackupToolStripMenuItem.Text = StringDecoder.GetString(-1650032998)
         '
-        'ToolStripRefreshSession
+        'OptionsToolStripMenuItem
         '
-        Me.ToolStripRefreshSession.Image = ImageResources.GetImage06()
-        Me.ToolStripRefreshSession.Name = StringDecoder.GetString(-1650033023)
-        Me.ToolStripRefreshSession.Size = New System.Drawing.Size(175, 22)
-        Me.ToolStripRefreshSession.Text = StringDecoder.GetString(-1650045978)
+        Me.OptionsToolStripMenuItem.Image = ImageResources.GetImage06()
+        Me.OptionsToolStripMenuItem.Name = StringDecoder.GetString(-1650033023)
+        Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(175, 22)
+        Me.OptionsToolStripMenuItem.Text = StringDecoder.GetString(-1650045978)
         '
-        'ToolStripDropDownButton3
+        'HelpToolStripDropDownButton
         '
-        Me.ToolStripDropDownButton3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem9, Me.ToolStripMenuItemNew, Me.ToolStripSeparator7, Me.ToolStripMenuItem2, Me.ToolStripMenuItemFullReindex, Me.LizenzToolStripMenuItem, Me.ToolStripSeparator3666, Me.ToolStripUpdateVersion3, Me.MenuItemExit})
-        Me.ToolStripDropDownButton3.Image = ImageResources.GetImage26()
-        Me.ToolStripDropDownButton3.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripDropDownButton3.Name = StringDecoder.GetString(-1650032990)
-        Me.ToolStripDropDownButton3.Size = New System.Drawing.Size(61, 22)
-        Me.ToolStripDropDownButton3.Text = StringDecoder.GetString(-1650032949)
+        Me.HelpToolStripDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UserGuideToolStripMenuItem, Me.OnlineTutorialsToolStripMenuItem, Me.ToolStripSeparator7, Me.SupportToolStripMenuItem, Me.SalesToolStripMenuItem, Me.ReportABugToolStripMenuItem, Me.ToolStripSeparator2, Me.CheckForUpdatesToolStripMenuItem, Me.AboutPDFShelfToolStripMenuItem})
+        Me.HelpToolStripDropDownButton.Image = ImageResources.GetImage26()
+        Me.HelpToolStripDropDownButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.HelpToolStripDropDownButton.Name = StringDecoder.GetString(-1650032990)
+        Me.HelpToolStripDropDownButton.Size = New System.Drawing.Size(61, 22)
+        Me.HelpToolStripDropDownButton.Text = StringDecoder.GetString(-1650032949)
         '
-        'ToolStripMenuItem9
+        'UserGuideToolStripMenuItem
         '
-        Me.ToolStripMenuItem9.Image = ImageResources.GetImage24()
-        Me.ToolStripMenuItem9.Name = StringDecoder.GetString(-1650032960)
-        Me.ToolStripMenuItem9.Size = New System.Drawing.Size(183, 22)
-        Me.ToolStripMenuItem9.Text = StringDecoder.GetString(-1650032921)
+        Me.UserGuideToolStripMenuItem.Image = ImageResources.GetImage24()
+        Me.UserGuideToolStripMenuItem.Name = StringDecoder.GetString(-1650032960)
+        Me.UserGuideToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.UserGuideToolStripMenuItem.Text = StringDecoder.GetString(-1650032921)
         '
-        'ToolStripMenuItemNew
+        'OnlineTutorialsToolStripMenuItem
         '
-        Me.ToolStripMenuItemNew.Image = ImageResources.GetImage32()
-        Me.ToolStripMenuItemNew.Name = StringDecoder.GetString(-1650033130)
-        Me.ToolStripMenuItemNew.Size = New System.Drawing.Size(183, 22)
-        Me.ToolStripMenuItemNew.Text = StringDecoder.GetString(-1650033105)
+        Me.OnlineTutorialsToolStripMenuItem.Image = ImageResources.GetImage32()
+        Me.OnlineTutorialsToolStripMenuItem.Name = StringDecoder.GetString(-1650033130)
+        Me.OnlineTutorialsToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.OnlineTutorialsToolStripMenuItem.Text = StringDecoder.GetString(-1650033105)
         '
         'ToolStripSeparator7
         '
         Me.ToolStripSeparator7.Name = StringDecoder.GetString(-1650033072)
         Me.ToolStripSeparator7.Size = New System.Drawing.Size(180, 6)
         '
-        'ToolStripMenuItem2
+        'SupportToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Image = ImageResources.GetImage39()
-        Me.ToolStripMenuItem2.Name = StringDecoder.GetString(-1650033026)
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(183, 22)
-        Me.ToolStripMenuItem2.Text = StringDecoder.GetString(-1650032737)
+        Me.SupportToolStripMenuItem.Image = ImageResources.GetImage39()
+        Me.SupportToolStripMenuItem.Name = StringDecoder.GetString(-1650033026)
+        Me.SupportToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.SupportToolStripMenuItem.Text = StringDecoder.GetString(-1650032737)
         '
-        'ToolStripMenuItemFullReindex
+        'SalesToolStripMenuItem
         '
-        Me.ToolStripMenuItemFullReindex.Image = ImageResources.GetImage09()
-        Me.ToolStripMenuItemFullReindex.Name = StringDecoder.GetString(-1650032759)
-        Me.ToolStripMenuItemFullReindex.Size = New System.Drawing.Size(183, 22)
-        Me.ToolStripMenuItemFullReindex.Text = StringDecoder.GetString(-1650032716)
+        Me.SalesToolStripMenuItem.Image = ImageResources.GetImage09()
+        Me.SalesToolStripMenuItem.Name = StringDecoder.GetString(-1650032759)
+        Me.SalesToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.SalesToolStripMenuItem.Text = StringDecoder.GetString(-1650032716)
         '
-        'LizenzToolStripMenuItem
+        'ReportABugToolStripMenuItem
         '
-        Me.LizenzToolStripMenuItem.Image = ImageResources.GetImage03()
-        Me.LizenzToolStripMenuItem.Name = StringDecoder.GetString(-1650032736)
-        Me.LizenzToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
-        Me.LizenzToolStripMenuItem.Text = StringDecoder.GetString(-1650032698)
+        Me.ReportABugToolStripMenuItem.Image = ImageResources.GetImage03()
+        Me.ReportABugToolStripMenuItem.Name = StringDecoder.GetString(-1650032736)
+        Me.ReportABugToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.ReportABugToolStripMenuItem.Text = StringDecoder.GetString(-1650032698)
         '
-        'ToolStripSeparator3666
+        'ToolStripSeparator2
         '
-        Me.ToolStripSeparator3666.Name = StringDecoder.GetString(-1650032661)
-        Me.ToolStripSeparator3666.Size = New System.Drawing.Size(180, 6)
+        Me.ToolStripSeparator2.Name = StringDecoder.GetString(-1650032661)
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(180, 6)
         '
-        'ToolStripUpdateVersion3
+        'CheckForUpdatesToolStripMenuItem
         '
-        Me.ToolStripUpdateVersion3.Image = ImageResources.GetImage34()
-        Me.ToolStripUpdateVersion3.Name = StringDecoder.GetString(-1650032879)
-        Me.ToolStripUpdateVersion3.Size = New System.Drawing.Size(183, 22)
-        Me.ToolStripUpdateVersion3.Text = StringDecoder.GetString(-1650032854)
+        Me.CheckForUpdatesToolStripMenuItem.Image = ImageResources.GetImage34()
+        Me.CheckForUpdatesToolStripMenuItem.Name = StringDecoder.GetString(-1650032879)
+        Me.CheckForUpdatesToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.CheckForUpdatesToolStripMenuItem.Text = StringDecoder.GetString(-1650032854)
         '
-        'MenuItemExit
+        'AboutPDFShelfToolStripMenuItem
         '
-        Me.MenuItemExit.Image = ImageResources.GetImage25()
-        Me.MenuItemExit.Name = StringDecoder.GetString(-1650032810)
-        Me.MenuItemExit.Size = New System.Drawing.Size(183, 22)
-        Me.MenuItemExit.Text = StringDecoder.GetString(-1650032791)
+        Me.AboutPDFShelfToolStripMenuItem.Image = ImageResources.GetImage25()
+        Me.AboutPDFShelfToolStripMenuItem.Name = StringDecoder.GetString(-1650032810)
+        Me.AboutPDFShelfToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.AboutPDFShelfToolStripMenuItem.Text = StringDecoder.GetString(-1650032791)
         '
         'MenuStripMain
         '
         Me.MenuStripMain.Font = New System.Drawing.Font(StringDecoder.GetString(-1650045435), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.World)
-        Me.MenuStripMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemPage, Me.EditMenuItem, Me.ViewMenuItem, Me.ToolsMenuItem})
+        Me.MenuStripMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.documentsToolStripMenuItem, Me.shelvesToolStripMenuItem, Me.toolsToolStripMenuItem, Me.helpToolStripMenuItem})
         Me.MenuStripMain.Location = New System.Drawing.Point(0, 0)
         Me.MenuStripMain.Name = StringDecoder.GetString(-1650034532)
         Me.MenuStripMain.Size = New System.Drawing.Size(952, 24)
         Me.MenuStripMain.TabIndex = 4
         Me.MenuStripMain.Text = StringDecoder.GetString(-1650034532)
         '
-        'ToolStripMenuItemPage
+        'documentsToolStripMenuItem
         '
-        Me.ToolStripMenuItemPage.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpMenuItem, Me.AboutMenuItem, Me.SettingsMenuItem, Me.ExitMenuItem, Me.MenuItemMerge, Me.FindMenuItem, Me.Separator06, Me.MenuItem22})
-        Me.ToolStripMenuItemPage.Image = CType(resources.GetObject(StringDecoder.GetString(-1650034557)), System.Drawing.Image)
-        Me.ToolStripMenuItemPage.Name = StringDecoder.GetString(-1650034524)
-        Me.ToolStripMenuItemPage.Size = New System.Drawing.Size(96, 20)
-        Me.ToolStripMenuItemPage.Text = StringDecoder.GetString(-1650034437)
+        Me.documentsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.openDocumentToolStripMenuItem, Me.openDocumentLocationToolStripMenuItem, Me.addNewDocumentToolStripMenuItem, Me.searchDocumentsToolStripMenuItem, Me.removeDocumentsToolStripMenuItem, Me.documentMetaDataToolStripMenuItem, Me.Separator06, Me.ExitToolStripMenuItem1})
+        Me.documentsToolStripMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650034557)), System.Drawing.Image)
+        Me.documentsToolStripMenuItem.Name = StringDecoder.GetString(-1650034524)
+        Me.documentsToolStripMenuItem.Size = New System.Drawing.Size(96, 20)
+        Me.documentsToolStripMenuItem.Text = StringDecoder.GetString(-1650034437)
         '
-        'HelpMenuItem
+        'openDocumentToolStripMenuItem
         '
-        Me.HelpMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650034454)), System.Drawing.Image)
-        Me.HelpMenuItem.Name = StringDecoder.GetString(-1650034688)
-        Me.HelpMenuItem.Size = New System.Drawing.Size(211, 22)
-        Me.HelpMenuItem.Text = StringDecoder.GetString(-1650046931)
+        Me.openDocumentToolStripMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650034454)), System.Drawing.Image)
+        Me.openDocumentToolStripMenuItem.Name = StringDecoder.GetString(-1650034688)
+        Me.openDocumentToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.openDocumentToolStripMenuItem.Text = StringDecoder.GetString(-1650046931)
         '
-        'AboutMenuItem
+        'openDocumentLocationToolStripMenuItem
         '
-        Me.AboutMenuItem.Image = ImageResources.GetImage22()
-        Me.AboutMenuItem.Name = StringDecoder.GetString(-1650034652)
-        Me.AboutMenuItem.Size = New System.Drawing.Size(211, 22)
-        Me.AboutMenuItem.Text = StringDecoder.GetString(-1650046871)
+        Me.openDocumentLocationToolStripMenuItem.Image = ImageResources.GetImage22()
+        Me.openDocumentLocationToolStripMenuItem.Name = StringDecoder.GetString(-1650034652)
+        Me.openDocumentLocationToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.openDocumentLocationToolStripMenuItem.Text = StringDecoder.GetString(-1650046871)
         '
-        'SettingsMenuItem
+        'addNewDocumentToolStripMenuItem
         '
-        Me.SettingsMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650034576)), System.Drawing.Image)
-        Me.SettingsMenuItem.Name = StringDecoder.GetString(-1650034292)
-        Me.SettingsMenuItem.Size = New System.Drawing.Size(211, 22)
-        Me.SettingsMenuItem.Text = StringDecoder.GetString(-1650046520)
+        Me.addNewDocumentToolStripMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650034576)), System.Drawing.Image)
+        Me.addNewDocumentToolStripMenuItem.Name = StringDecoder.GetString(-1650034292)
+        Me.addNewDocumentToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.addNewDocumentToolStripMenuItem.Text = StringDecoder.GetString(-1650046520)
         '
-        'ExitMenuItem
+        'searchDocumentsToolStripMenuItem
         '
-        Me.ExitMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650034266)), System.Drawing.Image)
-        Me.ExitMenuItem.Name = StringDecoder.GetString(-1650034191)
-        Me.ExitMenuItem.Size = New System.Drawing.Size(211, 22)
-        Me.ExitMenuItem.Text = StringDecoder.GetString(-1650047430)
+        Me.searchDocumentsToolStripMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650034266)), System.Drawing.Image)
+        Me.searchDocumentsToolStripMenuItem.Name = StringDecoder.GetString(-1650034191)
+        Me.searchDocumentsToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.searchDocumentsToolStripMenuItem.Text = StringDecoder.GetString(-1650047430)
         '
-        'MenuItemMerge
+        'removeDocumentsToolStripMenuItem
         '
-        Me.MenuItemMerge.Image = CType(resources.GetObject(StringDecoder.GetString(-1650034422)), System.Drawing.Image)
-        Me.MenuItemMerge.Name = StringDecoder.GetString(-1650034395)
-        Me.MenuItemMerge.Size = New System.Drawing.Size(211, 22)
-        Me.MenuItemMerge.Text = StringDecoder.GetString(-1650046286)
+        Me.removeDocumentsToolStripMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650034422)), System.Drawing.Image)
+        Me.removeDocumentsToolStripMenuItem.Name = StringDecoder.GetString(-1650034395)
+        Me.removeDocumentsToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.removeDocumentsToolStripMenuItem.Text = StringDecoder.GetString(-1650046286)
         '
-        'FindMenuItem
+        'documentMetaDataToolStripMenuItem
         '
-        Me.FindMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650034306)), System.Drawing.Image)
-        Me.FindMenuItem.Name = StringDecoder.GetString(-1650034040)
-        Me.FindMenuItem.Size = New System.Drawing.Size(211, 22)
-        Me.FindMenuItem.Text = StringDecoder.GetString(-1650046446)
+        Me.documentMetaDataToolStripMenuItem.Image = CType(resources.GetObject(StringDecoder.GetString(-1650034306)), System.Drawing.Image)
+        Me.documentMetaDataToolStripMenuItem.Name = StringDecoder.GetString(-1650034040)
+        Me.documentMetaDataToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.documentMetaDataToolStripMenuItem.Text = StringDecoder.GetString(-1650046446)
         '
         'Separator06
         '
         Me.Separator06.Name = StringDecoder.GetString(-1650034016)
         Me.Separator06.Size = New System.Drawing.Size(208, 6)
         '
-        'MenuItem22
+        'ExitToolStripMenuItem1
         '
-        Me.MenuItem22.Image = ImageResources.GetImage10()
-        Me.MenuItem22.Name = StringDecoder.GetString(-1650033969)
-        Me.MenuItem22.Size = New System.Drawing.Size(211, 22)
-        Me.MenuItem22.Text = StringDecoder.GetString(-1650047369)
+        Me.ExitToolStripMenuItem1.Image = ImageResources.GetImage10()
+        Me.ExitToolStripMenuItem1.Name = StringDecoder.GetString(-1650033969)
+        Me.ExitToolStripMenuItem1.Size = New System.Drawing.Size(211, 22)
+        Me.ExitToolStripMenuItem1.Text = StringDecoder.GetString(-1650047369)
         '
-        'EditMenuItem
+        'shelvesToolStripMenuItem
         '
-        Me.EditMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExportAllMenuItem, Me.MenuItem01, Me.MenuItem02})
-        Me.EditMenuItem.Image = ImageResources.GetImage05()
-        Me.EditMenuItem.Name = StringDecoder.GetString(-1650033942)
-        Me.EditMenuItem.Size = New System.Drawing.Size(74, 20)
-        Me.EditMenuItem.Text = StringDecoder.GetString(-1650034165)
+        Me.shelvesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.newShelfToolStripMenuItem, Me.renameShelfToolStripMenuItem, Me.DeleteShelfToolStripMenuItem})
+        Me.shelvesToolStripMenuItem.Image = ImageResources.GetImage05()
+        Me.shelvesToolStripMenuItem.Name = StringDecoder.GetString(-1650033942)
+        Me.shelvesToolStripMenuItem.Size = New System.Drawing.Size(74, 20)
+        Me.shelvesToolStripMenuItem.Text = StringDecoder.GetString(-1650034165)
         '
-        'ExportAllMenuItem
+        'newShelfToolStripMenuItem
         '
-        Me.ExportAllMenuItem.Image = ImageResources.GetImage29()
-        Me.ExportAllMenuItem.Name = StringDecoder.GetString(-1650034172)
-        Me.ExportAllMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.ExportAllMenuItem.Text = StringDecoder.GetString(-1650047739)
+        Me.newShelfToolStripMenuItem.Image = ImageResources.GetImage29()
+        Me.newShelfToolStripMenuItem.Name = StringDecoder.GetString(-1650034172)
+        Me.newShelfToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.newShelfToolStripMenuItem.Text = StringDecoder.GetString(-1650047739)
         '
-        'MenuItem01
+        'renameShelfToolStripMenuItem
         '
-        Me.MenuItem01.Image = ImageResources.GetImage30()
-        Me.MenuItem01.Name = StringDecoder.GetString(-1650034140)
-        Me.MenuItem01.Size = New System.Drawing.Size(152, 22)
-        Me.MenuItem01.Text = StringDecoder.GetString(-1650034055)
+        Me.renameShelfToolStripMenuItem.Image = ImageResources.GetImage30()
+        Me.renameShelfToolStripMenuItem.Name = StringDecoder.GetString(-1650034140)
+        Me.renameShelfToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.renameShelfToolStripMenuItem.Text = StringDecoder.GetString(-1650034055)
         '
-        'MenuItem02
+        'DeleteShelfToolStripMenuItem
         '
-        Me.MenuItem02.Image = ImageResources.GetImage14()
-        Me.MenuItem02.Name = StringDecoder.GetString(-1650034066)
-        Me.MenuItem02.Size = New System.Drawing.Size(152, 22)
-        Me.MenuItem02.Text = StringDecoder.GetString(-1650047665)
+        Me.DeleteShelfToolStripMenuItem.Image = ImageResources.GetImage14()
+        Me.DeleteShelfToolStripMenuItem.Name = StringDecoder.GetString(-1650034066)
+        Me.DeleteShelfToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.DeleteShelfToolStripMenuItem.Text = StringDecoder.GetString(-1650047665)
         '
-        'ViewMenuItem
+        'toolsToolStripMenuItem
         '
-        Me.ViewMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuItem03, Me.MenuItem04, Me.MenuItem05})
-        Me.ViewMenuItem.Image = ImageResources.GetImage23()
-        Me.ViewMenuItem.Name = StringDecoder.GetString(-1650033789)
-        Me.ViewMenuItem.Size = New System.Drawing.Size(64, 20)
-        Me.ViewMenuItem.Text = StringDecoder.GetString(-1650033746)
+        Me.toolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DatabaseToolStripMenuItem, Me.PDFFileFinderToolStripMenuItem, Me.OptionsToolStripMenuItem1})
+        Me.toolsToolStripMenuItem.Image = ImageResources.GetImage23()
+        Me.toolsToolStripMenuItem.Name = StringDecoder.GetString(-1650033789)
+        Me.toolsToolStripMenuItem.Size = New System.Drawing.Size(64, 20)
+        Me.toolsToolStripMenuItem.Text = StringDecoder.GetString(-1650033746)
         '
-        'MenuItem03
+        'DatabaseToolStripMenuItem
         '
-        Me.MenuItem03.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuItem07, Me.MenuItem08})
-        Me.MenuItem03.Image = ImageResources.GetImage11()
-        Me.MenuItem03.Name = StringDecoder.GetString(-1650033703)
-        Me.MenuItem03.Size = New System.Drawing.Size(152, 22)
-        Me.MenuItem03.Text = StringDecoder.GetString(-1650033386)
+        Me.DatabaseToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackupDatabaseToolStripMenuItem1, Me.RestoreDatabaseToolStripMenuItem})
+        Me.DatabaseToolStripMenuItem.Image = ImageResources.GetImage11()
+        Me.DatabaseToolStripMenuItem.Name = StringDecoder.GetString(-1650033703)
+        Me.DatabaseToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.DatabaseToolStripMenuItem.Text = StringDecoder.GetString(-1650033386)
         '
-        'MenuItem07
+        'BackupDatabaseToolStripMenuItem1
         '
-        Me.MenuItem07.Image = ImageResources.GetImage13()
-        Me.MenuItem07.Name = StringDecoder.GetString(-1650033671)
-        Me.MenuItem07.Size = New System.Drawing.Size(173, 22)
-        Me.MenuItem07.Text = StringDecoder.GetString(-1650033902)
+        Me.BackupDatabaseToolStripMenuItem1.Image = ImageResources.GetImage13()
+        Me.BackupDatabaseToolStripMenuItem1.Name = StringDecoder.GetString(-1650033671)
+        Me.BackupDatabaseToolStripMenuItem1.Size = New System.Drawing.Size(173, 22)
+        Me.BackupDatabaseToolStripMenuItem1.Text = StringDecoder.GetString(-1650033902)
         '
-        'MenuItem08
+        'RestoreDatabaseToolStripMenuItem
         '
-        Me.MenuItem08.Image = ImageResources.GetImage12()
-        Me.MenuItem08.Name = StringDecoder.GetString(-1650033916)
-        Me.MenuItem08.Size = New System.Drawing.Size(173, 22)
-        Me.MenuItem08.Text = StringDecoder.GetString(-1650033827)
+        Me.RestoreDatabaseToolStripMenuItem.Image = ImageResources.GetImage12()
+        Me.RestoreDatabaseToolStripMenuItem.Name = StringDecoder.GetString(-1650033916)
+        Me.RestoreDatabaseToolStripMenuItem.Size = New System.Drawing.Size(173, 22)
+        Me.RestoreDatabaseToolStripMenuItem.Text = StringDecoder.GetString(-1650033827)
         '
-        'MenuItem04
+        'PDFFileFinderToolStripMenuItem
         '
-        Me.MenuItem04.Image = ImageResources.GetImage21()
-        Me.MenuItem04.Name = StringDecoder.GetString(-1650033797)
-        Me.MenuItem04.Size = New System.Drawing.Size(152, 22)
-        Me.MenuItem04.Text = StringDecoder.GetString(-1650035554)
+        Me.PDFFileFinderToolStripMenuItem.Image = ImageResources.GetImage21()
+        Me.PDFFileFinderToolStripMenuItem.Name = StringDecoder.GetString(-1650033797)
+        Me.PDFFileFinderToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.PDFFileFinderToolStripMenuItem.Text = StringDecoder.GetString(-1650035554)
         '
-        'MenuItem05
+        'OptionsToolStripMenuItem1
         '
-        Me.MenuItem05.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuItem06})
-        Me.MenuItem05.Image = ImageResources.GetImage06()
-        Me.MenuItem05.Name = StringDecoder.GetString(-1650035584)
-        Me.MenuItem05.Size = New System.Drawing.Size(152, 22)
-        Me.MenuItem05.Text = StringDecoder.GetString(-1650045978)
+        Me.OptionsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SkinsToolStripMenuItem1})
+        Me.OptionsToolStripMenuItem1.Image = ImageResources.GetImage06()
+        Me.OptionsToolStripMenuItem1.Name = StringDecoder.GetString(-1650035584)
+        Me.OptionsToolStripMenuItem1.Size = New System.Drawing.Size(152, 22)
+        Me.OptionsToolStripMenuItem1.Text = StringDecoder.GetString(-1650045978)
         '
-        'MenuItem06
+        'SkinsToolStripMenuItem1
         '
-        Me.MenuItem06.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuItem14, Me.MenuItem15, Me.MenuItem16, Me.MenuItem17, Me.MenuItem18, Me.MenuItem19, Me.MenuItem20, Me.MenuItem21})
-        Me.MenuItem06.Image = ImageResources.GetImage31()
-        Me.MenuItem06.Name = StringDecoder.GetString(-1650035552)
-        Me.MenuItem06.Size = New System.Drawing.Size(101, 22)
-        Me.MenuItem06.Text = StringDecoder.GetString(-1650035518)
+        Me.SkinsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuItem14, Me.MenuItem15, Me.MenuItem16, Me.MenuItem17, Me.MenuItem18, Me.MenuItem19, Me.MenuItem20, Me.MenuItem21})
+        Me.SkinsToolStripMenuItem1.Image = ImageResources.GetImage31()
+        Me.SkinsToolStripMenuItem1.Name = StringDecoder.GetString(-1650035552)
+        Me.SkinsToolStripMenuItem1.Size = New System.Drawing.Size(101, 22)
+        Me.SkinsToolStripMenuItem1.Text = StringDecoder.GetString(-1650035518)
         '
         'MenuItem14
         '
@@ -1287,46 +1287,46 @@ Partial Public Class MainForm
         Me.MenuItem21.Size = New System.Drawing.Size(200, 22)
         Me.MenuItem21.Text = StringDecoder.GetString(-1650034983)
         '
-        'ToolsMenuItem
+        'helpToolStripMenuItem
         '
-        Me.ToolsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuItem09, Me.MenuItem10, Me.MenuItem11, Me.MenuItem12, Me.Separator05, Me.MenuItem13})
-        Me.ToolsMenuItem.Image = ImageResources.GetImage26()
-        Me.ToolsMenuItem.Name = StringDecoder.GetString(-1650034996)
-        Me.ToolsMenuItem.Size = New System.Drawing.Size(60, 20)
-        Me.ToolsMenuItem.Text = StringDecoder.GetString(-1650034968)
+        Me.helpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UserGuideToolStripMenuItem1, Me.BuyALicenseToolStripMenuItem, Me.ReportABugToolStripMenuItem1, Me.CheckForUpdatesToolStripMenuItem2, Me.Separator05, Me.AboutPDFShelfToolStripMenuItem1})
+        Me.helpToolStripMenuItem.Image = ImageResources.GetImage26()
+        Me.helpToolStripMenuItem.Name = StringDecoder.GetString(-1650034996)
+        Me.helpToolStripMenuItem.Size = New System.Drawing.Size(60, 20)
+        Me.helpToolStripMenuItem.Text = StringDecoder.GetString(-1650034968)
         '
-        'MenuItem09
+        'UserGuideToolStripMenuItem1
         '
-        Me.MenuItem09.Image = ImageResources.GetImage24()
-        Me.MenuItem09.Name = StringDecoder.GetString(-1650034972)
-        Me.MenuItem09.Size = New System.Drawing.Size(173, 22)
-        Me.MenuItem09.Text = StringDecoder.GetString(-1650032921)
+        Me.UserGuideToolStripMenuItem1.Image = ImageResources.GetImage24()
+        Me.UserGuideToolStripMenuItem1.Name = StringDecoder.GetString(-1650034972)
+        Me.UserGuideToolStripMenuItem1.Size = New System.Drawing.Size(173, 22)
+        Me.UserGuideToolStripMenuItem1.Text = StringDecoder.GetString(-1650032921)
         '
-        'MenuItem10
+        'BuyALicenseToolStripMenuItem
         '
-        Me.MenuItem10.Image = ImageResources.GetImage09()
-        Me.MenuItem10.Name = StringDecoder.GetString(-1650035142)
-        Me.MenuItem10.Size = New System.Drawing.Size(173, 22)
-        Me.MenuItem10.Text = StringDecoder.GetString(-1650035105)
+        Me.BuyALicenseToolStripMenuItem.Image = ImageResources.GetImage09()
+        Me.BuyALicenseToolStripMenuItem.Name = StringDecoder.GetString(-1650035142)
+        Me.BuyALicenseToolStripMenuItem.Size = New System.Drawing.Size(173, 22)
+        Me.BuyALicenseToolStripMenuItem.Text = StringDecoder.GetString(-1650035105)
         '
-        'MenuItem11
+        'ReportABugToolStripMenuItem1
         '
-        Me.MenuItem11.Image = ImageResources.GetImage03()
-        Me.MenuItem11.Name = StringDecoder.GetString(-1650035133)
-        Me.MenuItem11.Size = New System.Drawing.Size(173, 22)
-        Me.MenuItem11.Text = StringDecoder.GetString(-1650032698)
+        Me.ReportABugToolStripMenuItem1.Image = ImageResources.GetImage03()
+        Me.ReportABugToolStripMenuItem1.Name = StringDecoder.GetString(-1650035133)
+        Me.ReportABugToolStripMenuItem1.Size = New System.Drawing.Size(173, 22)
+        Me.ReportABugToolStripMenuItem1.Text = StringDecoder.GetString(-1650032698)
         '
         'Separator05
         '
         Me.Separator05.Name = StringDecoder.GetString(-1650035104)
         Me.Separator05.Size = New System.Drawing.Size(170, 6)
         '
-        'MenuItem13
+        'AboutPDFShelfToolStripMenuItem1
         '
-        Me.MenuItem13.Image = ImageResources.GetImage25()
-        Me.MenuItem13.Name = StringDecoder.GetString(-1650034801)
-        Me.MenuItem13.Size = New System.Drawing.Size(173, 22)
-        Me.MenuItem13.Text = StringDecoder.GetString(-1650032791)
+        Me.AboutPDFShelfToolStripMenuItem1.Image = ImageResources.GetImage25()
+        Me.AboutPDFShelfToolStripMenuItem1.Name = StringDecoder.GetString(-1650034801)
+        Me.AboutPDFShelfToolStripMenuItem1.Size = New System.Drawing.Size(173, 22)
+        Me.AboutPDFShelfToolStripMenuItem1.Text = StringDecoder.GetString(-1650032791)
         '
         'MainForm
         '
@@ -1336,7 +1336,7 @@ Partial Public Class MainForm
         Me.Controls.Add(Me.KryptonPanel3)
         Me.Controls.Add(Me.ToolStripContainer3)
         Me.Controls.Add(Me.StatusBar)
-        Me.Controls.Add(Me.Updater)
+        Me.Controls.Add(Me.AutomaticUpdater1)
         Me.Controls.Add(Me.MenuStripMain)
         Me.Icon = CType(resources.GetObject(StringDecoder.GetString(-1650043758)), System.Drawing.Icon)
         Me.MainMenuStrip = Me.MenuStripMain
@@ -1344,9 +1344,9 @@ Partial Public Class MainForm
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = StringDecoder.GetString(-1650042037)
         Me.TextExtra = String.Empty
-        Me.ContextMenuStripTree.ResumeLayout(False)
-        Me.ContextMenuStripList.ResumeLayout(False)
-        Me.ContextMenuStripReminder.ResumeLayout(False)
+        Me.ContextMenuFolders.ResumeLayout(False)
+        Me.ContextMenuFiles.ResumeLayout(False)
+        Me.ContextMenuNotifyIcon.ResumeLayout(False)
         Me.ToolStripContainer3.ResumeLayout(False)
         Me.ToolStripContainer3.PerformLayout()
         Me.ToolStrip2.ResumeLayout(False)
@@ -1375,7 +1375,7 @@ Partial Public Class MainForm
         Me.DetailsGroup.Panel.PerformLayout()
         CType(Me.DetailsGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.DetailsGroup.ResumeLayout(False)
-        CType(Me.KryptonComboBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cboSearchBy, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridGroup.Panel, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GridGroup.Panel.ResumeLayout(False)
         CType(Me.GridGroup, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1387,7 +1387,7 @@ Partial Public Class MainForm
         CType(Me.GridListDocs, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataView, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Updater, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AutomaticUpdater1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.StatusBar.ResumeLayout(False)
         Me.StatusBar.PerformLayout()
         Me.MenuStripMain.ResumeLayout(False)

@@ -6,21 +6,7 @@ Partial Public Class MainForm
 
 #Region " Windows Form Designer generated code "
 
-    Friend WithEvents MenuItem01 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem02 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem03 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem04 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem05 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem06 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Separator01 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Button01 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents MenuItem07 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem08 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem09 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem10 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem11 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem12 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem13 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem14 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem15 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem16 As System.Windows.Forms.ToolStripMenuItem
@@ -29,19 +15,11 @@ Partial Public Class MainForm
     Friend WithEvents MenuItem19 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem20 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem21 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Button02 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents Button03 As System.Windows.Forms.ToolStripButton
     Friend WithEvents Separator02 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Button04 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents Button05 As System.Windows.Forms.ToolStripButton
     Friend WithEvents Separator03 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Button06 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents Button07 As System.Windows.Forms.ToolStripButton
     Friend WithEvents Separator04 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Separator05 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Updater As wyDay.Controls.AutomaticUpdater
     Friend WithEvents Separator06 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents MenuItem22 As System.Windows.Forms.ToolStripMenuItem
 
 #End Region
 
@@ -172,14 +150,14 @@ Partial Public Class MainForm
         Next
     End Sub
 
-    Private Sub HandleReloadRequest(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button02.Click
+    Private Sub OnAddFileClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_AddFile.Click, addNewDocumentToolStripMenuItem.Click, AddFile_ContextMenuFiles.Click, AddFileToolStripMenuItem.Click
         ShowOpenFileDialog()
     End Sub
 
     Private Sub HandleBlankClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub HandleRefreshRequest(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button03.Click, MenuItemMerge.Click, ToolStripSearch.Click, ToolStripMenuItemOpenSettingsFolder2.Click
+    Private Sub OnRemoveFilesClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_RemoveFile.Click, removeDocumentsToolStripMenuItem.Click, RemoveFile_ContextMenuFiles.Click, RemoveFileToolStripMenuItem.Click
         DeleteSelectedDocuments()
     End Sub
 

@@ -57,7 +57,7 @@ Partial Public Class MainForm
 #End Region '--- End Delete selected Documents
 
 #Region " Document Properties "
-    Private Sub OnPropertiesClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripExportList.Click
+    Private Sub OnPropertiesClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Properties_ContextMenuFiles.Click
         ShowDocumentProperties()
     End Sub
 
@@ -79,7 +79,7 @@ Partial Public Class MainForm
 #End Region '--- End Document Properties
 
 #Region " Open Documents "
-    Private Sub OnOpenFilesClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpMenuItem.Click, ToolstripOpen.Click
+    Private Sub OnOpenFilesClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles openDocumentToolStripMenuItem.Click, OpenFile_ContextMenuFiles.Click
         OpenSelectedFiles()
     End Sub
 
@@ -250,7 +250,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Closes the form
     ''' </summary>
-    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem22.Click, ToolStripMenuItem3.Click
+    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click, ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -260,7 +260,7 @@ Partial Public Class MainForm
 #End Region '--- End View Menu
 
 #Region " Shelves - Add "
-    Private Sub OnNewFolderClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportAllMenuItem.Click, Button04.Click, ToolStripUpload.Click, ToolStripMenuItemImport.Click
+    Private Sub OnNewFolderClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles newShelfToolStripMenuItem.Click, ToolStripButton_AddShelf.Click, NewFolder_ContextMenuFolders.Click, AddNewFolderToolStripMenuItem.Click
         AddFolderNode()
     End Sub
 
@@ -282,7 +282,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnRenameClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem01.Click, ToolStripDelete.Click, ToolStripMenuItemExport.Click
+    Private Sub OnRenameClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles renameShelfToolStripMenuItem.Click, RenameFolder_ContextMenuFolders.Click, EditFolderToolStripMenuItem.Click
         BeginRenameNode()
     End Sub
 
@@ -301,7 +301,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnDeleteClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem02.Click, Button05.Click, ToolStripCreateFolder.Click, ToolStripMenuItemHilfe.Click
+    Private Sub OnDeleteClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteShelfToolStripMenuItem.Click, ToolStripButton_RemoveShelf.Click, DeleteFolder_ContextMenuFolders.Click, DeleteFolderToolStripMenuItem.Click
         If GetNavigationTree().SelectedNode.Text <> StringDecoder.GetString(-1650036575) Then
             DeleteSelectedFolder()
         End If
@@ -397,7 +397,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnTrayIconDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIcon1.DoubleClick, ToolStripMenuItemReminderAdd.Click
+    Private Sub OnTrayIconDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIcon1.DoubleClick, OpenPDFShelf_ContextMenuNotifyIcon.Click
         RestoreFromTray()
     End Sub
 
@@ -405,11 +405,11 @@ Partial Public Class MainForm
         RestoreFromTray()
     End Sub
 
-    Private Sub OnTrayExitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemReminderDelete.Click
+    Private Sub OnTrayExitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Exit_ContextMenuNotifyIcon.Click
         Me.Close()
     End Sub
 
-    Private Sub OnAboutClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem13.Click
+    Private Sub OnAboutClick(ByVal sender As Object, ByVal e As EventArgs) Handles AboutPDFShelfToolStripMenuItem1.Click
         MsgBox(StringDecoder.GetString(-1650035799), MsgBoxStyle.Information, StringDecoder.GetString(-1650036611))
     End Sub
 
@@ -458,7 +458,7 @@ Partial Public Class MainForm
 #End Region '--- End Shelves - Drag and drop
 
 #Region " Closes the whole application "
-    Private Sub OnHideClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button01.Click
+    Private Sub OnHideClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButtonExit.Click
         ' The tray icon is hidden before closing so it does not stay in the tray after the
         ' application exits.
         GetTrayIcon().Visible = False
@@ -489,7 +489,7 @@ Partial Public Class MainForm
     ''' <param name="sender">The calling object</param>
     ''' <param name="e">The eventargs that is associated with sender</param>
     ''' <remarks></remarks>
-    Private Sub SearchDocuments(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton.Click
+    Private Sub SearchDocuments(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         Dim oDocs As Ps.Library.DocumentList = Nothing
 
         GetDataSource().DataSource = Nothing
@@ -527,7 +527,7 @@ Partial Public Class MainForm
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub OnTogglePanelClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click, Button07.Click, PrimaryButton.Click
+    Private Sub OnTogglePanelClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles searchDocumentsToolStripMenuItem.Click, ToolStripSearch.Click, btnClose.Click
         If GetSplitContainer().Panel1Collapsed = True Then
             GetSplitContainer().Panel1Collapsed = False
             ' The header text and image are set only when the panel opens.
@@ -546,7 +546,7 @@ Partial Public Class MainForm
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub OpenFocusedFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMenuItem.Click, OpenMenuItem.Click
+    Private Sub OpenFocusedFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openDocumentLocationToolStripMenuItem.Click, openFileLocationToolStripMenuItem.Click
 
         If GetDataView().SelectedRowsCount > 0 Then
             Dim initRow As Integer = GetDataView().FocusedRowHandle
@@ -561,10 +561,6 @@ Partial Public Class MainForm
             End If
         End If
 
-    End Sub
-
-    Private Sub OnCommandClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsMenuItem.Click, ToolStripAddDocuments.Click, ToolStripMenuItemOpenSettingsFolder.Click
-        ShowOpenFileDialog()
     End Sub
 
     Private Sub OnGridIdle(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -590,7 +586,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Enables the menu items that need a selected document
     ''' </summary>
-    Private Sub UpdateContextMenuState(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextMenuStripList.Opening
+    Private Sub UpdateContextMenuState(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextMenuFiles.Opening
         ' Items 0, 1, 3 and 4 need a selected row; item 2 is left as it is.
         If GetDataView().SelectedRowsCount > 0 And GetDataView().RowCount > 0 Then
             GetGridContextMenu().Items(0).Enabled = True
@@ -612,14 +608,14 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub OnSettingsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem05.Click, ToolStripRefreshSession.Click, ToolStripMenuItemReminderAddRepeated.Click
+    Private Sub OnSettingsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem1.Click, OptionsToolStripMenuItem.Click, Options_ContextMenuNotifyIcon.Click
         My.Forms.SettingsForm.ShowDialog()
     End Sub
 #End Region '--- End Grid context menu
 
 #Region " Move Copy Document "
 
-    Private Sub DuplicateSelectedDocument(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportMenuItem.Click
+    Private Sub DuplicateSelectedDocument(ByVal sender As Object, ByVal e As System.EventArgs) Handles createDocumentCopyToolStripMenuItem.Click
         Try
 
             Dim nSourceDocumentID As Integer
@@ -743,7 +739,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Shows the meta information of the first selected document.
     ''' </summary>
-    Private Sub OnDocumentMetaClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button06.Click, FindMenuItem.Click
+    Private Sub OnDocumentMetaClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton_ViewDocumentMeta.Click, documentMetaDataToolStripMenuItem.Click
         If GetDataView().SelectedRowsCount > 0 Then
             Dim nDocumentID As Integer = GetDataView().GetRowCellValue(GetDataView().GetSelectedRows(0), GetDataView().Columns(14))
             Dim metaInfo As New DocumentMetaInformation(nDocumentID)
@@ -751,15 +747,15 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnKeywordsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem04.Click
+    Private Sub OnKeywordsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PDFFileFinderToolStripMenuItem.Click
         My.Forms.KeywordsEditor.ShowDialog()
     End Sub
 
-    Private Sub OnRestoreClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem08.Click, ToolStripSubscriptionInfo.Click
+    Private Sub OnRestoreClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RestoreDatabaseToolStripMenuItem.Click, RestoreBackupToolStripMenuItem.Click
         My.Forms.RestoreForm.ShowDialog()
     End Sub
 
-    Private Sub OnAboutMeClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItemExit.Click
+    Private Sub OnAboutMeClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles AboutPDFShelfToolStripMenuItem.Click
         My.Forms.AboutMe.ShowDialog()
     End Sub
 #End Region '--- End Dialogs

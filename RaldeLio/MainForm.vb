@@ -18,56 +18,56 @@ Partial Public Class MainForm
     ''' Controls are Friend WithEvents so that Handles clauses elsewhere in this partial class bind
     ''' to them. Renaming or removing one of these fields breaks those clauses at compile time.
     ''' </summary>
-    Friend WithEvents ToolStripDropDownButtonSettings As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents ToolStripMenuItemOpenSettingsFolder As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItemOpenSettingsFolder2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents ToolStripMenuItemImport As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItemExport As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItemHilfe As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuStripTree As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripUpload As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripDelete As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripCreateFolder As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FilesToolStripDropDownButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents AddFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FoldersToolStripDropDownButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents AddNewFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuFolders As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents NewFolder_ContextMenuFolders As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RenameFolder_ContextMenuFolders As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteFolder_ContextMenuFolders As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenDialog As Global.System.Windows.Forms.OpenFileDialog
     Friend WithEvents StatusLabel As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents ToolStripStaus As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents ContextMenuStripList As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripAddDocuments As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ContextMenuFiles As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents AddFile_ContextMenuFiles As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RemoveFile_ContextMenuFiles As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
-    Friend WithEvents ToolstripOpen As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripExportList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFile_ContextMenuFiles As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Properties_ContextMenuFiles As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents SeparatorToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripDropDownButtonExtras As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents ToolStripMenuItemChangeDatabase As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuPakExport As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripEraseDB As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSubscriptionInfo As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripRefreshSession As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripDropDownButton3 As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItemNew As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsToolStripDropDownButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ConsolidateFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackupPDFShelfDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackupDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RestoreBackupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripDropDownButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents UserGuideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OnlineTutorialsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItemFullReindex As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LizenzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator3666 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportABugToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     ''' <summary>
-    ''' Items with numeric suffixes, such as ToolStripUpdateVersion3 and
+    ''' Items with numeric suffixes, such as CheckForUpdatesToolStripMenuItem1 and
     ''' CheckForUpdatesToolStripMenuItem2, are separate instances. A handler has to name each one it
     ''' serves.
     ''' </summary>
-    Friend WithEvents ToolStripUpdateVersion3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItemExit As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContextMenuStripReminder As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripMenuItemReminderAdd As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItemReminderAddRepeated As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItemReminderDelete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckForUpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutPDFShelfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuNotifyIcon As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents OpenPDFShelf_ContextMenuNotifyIcon As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Options_ContextMenuNotifyIcon As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Exit_ContextMenuNotifyIcon As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItemReminderEdit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckForUpdatesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BottomToolStripPanel As System.Windows.Forms.ToolStripPanel
     Friend WithEvents TopToolStripPanel As System.Windows.Forms.ToolStripPanel
@@ -76,7 +76,7 @@ Partial Public Class MainForm
     Friend WithEvents ContentPanel As System.Windows.Forms.ToolStripContentPanel
     Friend WithEvents ToolStripContainer3 As System.Windows.Forms.ToolStripContainer
     Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
-    Friend WithEvents ToolStripSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSearch As System.Windows.Forms.ToolStripButton
     Friend WithEvents KryptonPanel3 As ComponentFactory.Krypton.Toolkit.KryptonPanel
     Friend WithEvents TopPanel As ComponentFactory.Krypton.Toolkit.KryptonSplitContainer
     Friend WithEvents DeleteShelfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -111,7 +111,7 @@ Partial Public Class MainForm
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AutomaticUpdater1 As wyDay.Controls.AutomaticUpdater
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
 
     ''' <summary>
@@ -156,8 +156,8 @@ Partial Public Class MainForm
 
         ' The designer makes the tree's menu and the toolbar's drop-down menus but hands them to
         ' no control.
-        NavigationTree.ContextMenuStrip = ContextMenuStripTree
-        ToolStrip2.Items.AddRange(New ToolStripItem() {ToolStripDropDownButtonSettings, ToolStripDropDownButton2, ToolStripDropDownButtonExtras, ToolStripDropDownButton3})
+        NavigationTree.ContextMenuStrip = ContextMenuFolders
+        ToolStrip2.Items.AddRange(New ToolStripItem() {FilesToolStripDropDownButton, FoldersToolStripDropDownButton, ToolsToolStripDropDownButton, HelpToolStripDropDownButton})
     End Sub
 
 #End Region
@@ -208,7 +208,7 @@ Partial Public Class MainForm
     End Function
 
     Private Function GetFilterComboBox() As ComponentFactory.Krypton.Toolkit.KryptonComboBox
-        Return KryptonComboBox1
+        Return cboSearchBy
     End Function
 
     Private Function GetSearchTextBox() As ComponentFactory.Krypton.Toolkit.KryptonTextBox
@@ -216,7 +216,7 @@ Partial Public Class MainForm
     End Function
 
     Private Function GetGridContextMenu() As System.Windows.Forms.ContextMenuStrip
-        Return ContextMenuStripList
+        Return ContextMenuFiles
     End Function
 
     Private Function GetTrayIcon() As System.Windows.Forms.NotifyIcon
@@ -248,7 +248,7 @@ Partial Public Class MainForm
     End Function
 
     Private Function cbo_Status() As ComponentFactory.Krypton.Toolkit.KryptonComboBox
-        Return KryptonComboBox1
+        Return cboSearchBy
     End Function
 
     Private Sub SetCurrentFolder(ByVal folder As Folder)
