@@ -245,12 +245,12 @@ Public Class MainFormTests
             form.PaletteManager.GlobalPaletteMode = ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkBlue
             form.Close()
             Assert.False(form.NotifyIcon1.Visible)
-            Assert.Equal(CInt(ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkBlue), SettingsAccessor.GetSettings().PaleteModeManager)
+            Assert.Equal(CInt(ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkBlue), RaldeLio.My.MySettings.Default.PaleteModeManager)
             form.PaletteManager.GlobalPaletteMode = ComponentFactory.Krypton.Toolkit.PaletteModeManager.ProfessionalSystem
             ui.ExpectMessage(DialogResult.No)
             Dim again As MainForm = OpenMainForm(ui)
             Assert.Equal(ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkBlue, again.PaletteManager.GlobalPaletteMode)
-            SettingsAccessor.GetSettings().PaleteModeManager = 0
+            RaldeLio.My.MySettings.Default.PaleteModeManager = 0
         End Using
     End Sub
 
@@ -263,9 +263,9 @@ Public Class MainFormTests
                                           CType(dialog, SettingsForm).btnOK.PerformClick()
                                       End Sub)
             form.OptionsToolStripMenuItem1.PerformClick()
-            Assert.Equal(CInt(ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkOrange), SettingsAccessor.GetSettings().PaleteModeManager)
-            SettingsAccessor.GetSettings().PaleteModeManager = 0
-            SettingsAccessor.GetSettings().Save()
+            Assert.Equal(CInt(ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkOrange), RaldeLio.My.MySettings.Default.PaleteModeManager)
+            RaldeLio.My.MySettings.Default.PaleteModeManager = 0
+            RaldeLio.My.MySettings.Default.Save()
         End Using
     End Sub
 

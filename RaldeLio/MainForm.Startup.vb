@@ -52,7 +52,7 @@ Partial Public Class MainForm
         TrayIcon.Visible = False
         ' The mode is stored as an Integer and form load casts it back to PaletteModeManager, so
         ' both sides depend on the same enum numbering.
-        SettingsAccessor.GetSettings().PaleteModeManager = CInt(Me.GetPaletteManager.GlobalPaletteMode)
+        My.Settings.PaleteModeManager = CInt(Me.GetPaletteManager.GlobalPaletteMode)
     End Sub
 
     Private Sub HandleFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -60,7 +60,7 @@ Partial Public Class MainForm
         DocumentGrid.AllowDrop = True
         GetNavigationTree.AllowDrop = True
 
-        GetPaletteManager.GlobalPaletteMode = CType(SettingsAccessor.GetSettings().PaleteModeManager, ComponentFactory.Krypton.Toolkit.PaletteModeManager)
+        GetPaletteManager.GlobalPaletteMode = CType(My.Settings.PaleteModeManager, ComponentFactory.Krypton.Toolkit.PaletteModeManager)
 
         ' เพิ่มรายชื่อ Status
         cbo_Status.Items.Add("In Process")
@@ -92,7 +92,7 @@ Partial Public Class MainForm
 
             Answer = MsgBox("Start with Using UserProfile. Do you want to be Administrator ?", MsgBoxStyle.YesNo, "Category License")
             If Answer = MsgBoxResult.Yes Then
-                FormsHost.Forms.SettingsForm.ShowDialog()
+                My.Forms.SettingsForm.ShowDialog()
             End If
         End If
     End Sub

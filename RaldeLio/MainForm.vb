@@ -152,7 +152,7 @@ Partial Public Class MainForm
         '********************
         'Application Specific
         '********************
-        Me.GetPaletteManager().GlobalPaletteMode = CType(CInt(SettingsAccessor.GetSettings().PaleteModeManager), ComponentFactory.Krypton.Toolkit.PaletteModeManager)
+        Me.GetPaletteManager().GlobalPaletteMode = CType(CInt(My.Settings.PaleteModeManager), ComponentFactory.Krypton.Toolkit.PaletteModeManager)
 
         ' The designer makes the tree's menu and the toolbar's drop-down menus but hands them to
         ' no control.

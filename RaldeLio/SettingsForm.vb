@@ -7,14 +7,14 @@ Public Class SettingsForm
 
     Private Sub SettingsForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cboPaletteMode.DataSource = [Enum].GetValues(GetType(PaletteModeManager))
-        cboPaletteMode.SelectedItem = CType(SettingsAccessor.GetSettings().PaleteModeManager, PaletteModeManager)
+        cboPaletteMode.SelectedItem = CType(My.Settings.PaleteModeManager, PaletteModeManager)
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim manager As New KryptonManager
         manager.GlobalPaletteMode = CType(cboPaletteMode.SelectedItem, PaletteModeManager)
-        SettingsAccessor.GetSettings().PaleteModeManager = CInt(manager.GlobalPaletteMode)
-        SettingsAccessor.GetSettings().Save()
+        My.Settings.PaleteModeManager = CInt(manager.GlobalPaletteMode)
+        My.Settings.Save()
     End Sub
 
 End Class
