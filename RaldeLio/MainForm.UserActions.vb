@@ -30,9 +30,9 @@ Partial Public Class MainForm
                 ' indices still to be read.
                 For s As Integer = GetDataView().SelectedRowsCount - 1 To 0 Step -1
                     selrow = GetDataView().GetSelectedRows(s)
-                    ' Column index 14 is read as the document ID here and in properties, drag-drop
-                    ' and duplicate, so reordering the grid's columns breaks all of them.
-                    DocumentID = GetDataView().GetRowCellValue(selrow, GetDataView().Columns(14))
+                    ' colDocumentId is read as the document ID here and in properties, drag-drop
+                    ' and duplicate.
+                    DocumentID = GetDataView().GetRowCellValue(selrow, colDocumentId)
                     'Call the Document Delete Method
                     Ps.Library.Document.DeleteDocument(DocumentID)
                     'Delete the row from the Grid
@@ -69,7 +69,7 @@ Partial Public Class MainForm
         If GetDataView().SelectedRowsCount > 0 Then
             Dim selrow As Integer
             selrow = GetDataView().GetSelectedRows(0)
-            Dim nDocumentID As Integer = GetDataView().GetRowCellValue(selrow, GetDataView().Columns(14))
+            Dim nDocumentID As Integer = GetDataView().GetRowCellValue(selrow, colDocumentId)
             Dim dpdoc As New DocumentProperties(nDocumentID)
             dpdoc.ShowDialog()
         Else
@@ -95,8 +95,8 @@ Partial Public Class MainForm
                 ' failed start gets its own message and the loop carries on.
                 For index As Integer = GetDataView().SelectedRowsCount - 1 To 0 Step -1
                     Dim selrow As Integer = GetDataView().GetSelectedRows(index)
-                    ' Column index 15 is read as the full file path.
-                    Dim filePath As String = GetDataView().GetRowCellValue(selrow, GetDataView().Columns(15))
+                    ' colFullName holds the full file path.
+                    Dim filePath As String = GetDataView().GetRowCellValue(selrow, colFullName)
                     If File.Exists(filePath) Then
                         Try
                             Process.Start(filePath)
@@ -447,7 +447,7 @@ Partial Public Class MainForm
         Dim idx As Integer
         For idx = GetDataView().SelectedRowsCount - 1 To 0 Step -1
             aRowIDList = GetDataView().GetSelectedRows(idx)
-            ln = GetDataView().GetRowCellValue(aRowIDList, GetDataView().Columns(14))
+            ln = GetDataView().GetRowCellValue(aRowIDList, colDocumentId)
             ' Each selected document is moved to the target shelf by ID, with the node's full path
             ' passed along.
             Ps.Library.Document.ShelfDocument(ln, DestinationNode.Tag, DestinationNode.FullPath)
@@ -550,7 +550,7 @@ Partial Public Class MainForm
 
         If GetDataView().SelectedRowsCount > 0 Then
             Dim initRow As Integer = GetDataView().FocusedRowHandle
-            ' The path column is found here by name, not by index 15 as in OpenSelectedFiles.
+            ' The path column is found here by its field name; OpenSelectedFiles reads colFullName.
             Dim aPath As String = GetDataView().GetRowCellDisplayText(initRow, GetDataView().Columns.Item(StringDecoder.GetString(-1650048373)))
 
             If File.Exists(aPath) Then
@@ -632,7 +632,7 @@ Partial Public Class MainForm
 
             ' Take a copy of the first selected document
             selrow = GetDataView().GetSelectedRows(0)
-            nSourceDocumentID = GetDataView().GetRowCellValue(selrow, GetDataView().Columns(14))
+            nSourceDocumentID = GetDataView().GetRowCellValue(selrow, colDocumentId)
             ' Replaces the empty document created above with the stored one.
             oSourceDocument = Ps.Library.Document.GetDocument(nSourceDocumentID)
 
@@ -712,7 +712,7 @@ Partial Public Class MainForm
             Dim dragBox As New Rectangle(_mouseLocation.X - dragSize.Width \ 2, _mouseLocation.Y - dragSize.Height \ 2, dragSize.Width, dragSize.Height)
             If Not dragBox.Contains(e.Location) Then
                 DragHitInfo = Nothing
-                DocumentGrid.DoDragDrop(GetDataView().GetRowCellDisplayText(GetDataView().FocusedRowHandle, GetDataView().Columns(15)), DragDropEffects.Move)
+                DocumentGrid.DoDragDrop(GetDataView().GetRowCellDisplayText(GetDataView().FocusedRowHandle, colFullName), DragDropEffects.Move)
             End If
         End If
     End Sub
@@ -741,7 +741,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub OnDocumentMetaClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton_ViewDocumentMeta.Click, documentMetaDataToolStripMenuItem.Click
         If GetDataView().SelectedRowsCount > 0 Then
-            Dim nDocumentID As Integer = GetDataView().GetRowCellValue(GetDataView().GetSelectedRows(0), GetDataView().Columns(14))
+            Dim nDocumentID As Integer = GetDataView().GetRowCellValue(GetDataView().GetSelectedRows(0), colDocumentId)
             Dim metaInfo As New DocumentMetaInformation(nDocumentID)
             metaInfo.ShowDialog()
         End If
