@@ -49,7 +49,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub HandleHideAndSavePalette(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
-        TrayIcon.Visible = False
+        GetTrayIcon.Visible = False
         ' The mode is stored as an Integer and form load casts it back to PaletteModeManager, so
         ' both sides depend on the same enum numbering.
         My.Settings.PaleteModeManager = CInt(Me.GetPaletteManager.GlobalPaletteMode)
@@ -63,17 +63,17 @@ Partial Public Class MainForm
         GetPaletteManager.GlobalPaletteMode = CType(My.Settings.PaleteModeManager, ComponentFactory.Krypton.Toolkit.PaletteModeManager)
 
         ' เพิ่มรายชื่อ Status
-        cbo_Status.Items.Add("In Process")
-        cbo_Status.Items.Add("Waiting")
-        cbo_Status.Items.Add("Inactive")
-        cbo_Status.Items.Add("Out of date")
-        cbo_Status.Items.Add("On Hold")
-        cbo_Status.Text = "In Process"
+        GetFilterComboBox.Items.Add("In Process")
+        GetFilterComboBox.Items.Add("Waiting")
+        GetFilterComboBox.Items.Add("Inactive")
+        GetFilterComboBox.Items.Add("Out of date")
+        GetFilterComboBox.Items.Add("On Hold")
+        GetFilterComboBox.Text = "In Process"
 
-        pnc_ListFiles.Panel1Collapsed = True
+        GetSplitContainer.Panel1Collapsed = True
 
         ' ให้มี Icon วาดข้างหน้าชื่อ Folder 
-        GetNavigationTree.ImageList = il_SmileyStated
+        GetNavigationTree.ImageList = Imagelist1
 
         ' จะทำการดึงรายชื่อ Folder มาใส่ใน TreeView ด้วย
         AddRootTreeNode()
@@ -121,7 +121,7 @@ Partial Public Class MainForm
         ' Root tag 0 matches the LoadDocuments(0) call in form load, which loads documents for the
         ' root.
         RootNode.Tag = 0
-        ' Image index 4 needs il_SmileyStated to hold at least five images.
+        ' Image index 4 needs Imagelist1 to hold at least five images.
         RootNode.ImageIndex = 4
         RootNode.SelectedImageIndex = 4
         RootNode.StateImageIndex = 4
@@ -162,16 +162,16 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ShowOpenFileDialog()
-        ofd.Title = "Select PDF file"
-        ofd.FileName = "*.pdf"
-        ofd.Filter = " Pdf File (*.pdf)|*.pdf|All files (*.*)|*.*"
-        ofd.RestoreDirectory = True
-        ofd.DefaultExt = "*.pdf"
+        OpenDialog.Title = "Select PDF file"
+        OpenDialog.FileName = "*.pdf"
+        OpenDialog.Filter = " Pdf File (*.pdf)|*.pdf|All files (*.*)|*.*"
+        OpenDialog.RestoreDirectory = True
+        OpenDialog.DefaultExt = "*.pdf"
 
         ' A cancelled dialog imports nothing.
-        If ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If OpenDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-            ImportPdfFromDialog(ofd)
+            ImportPdfFromDialog(OpenDialog)
         End If
     End Sub
 

@@ -338,7 +338,7 @@ Partial Public Class MainForm
             If e.Node.Text = StringDecoder.GetString(-1650036100) And e.Node.Tag = 0 Then
                 ' A cancelled edit stores no folder, so the new node goes.
                 If e.Label Is Nothing Then e.Node.Remove() : Exit Sub
-                SetCurrentFolder(Ps.Library.Folder.NewFolder())
+                CurrentFolder = Ps.Library.Folder.NewFolder()
                 CurrentFolder().Name = e.Label.ToString
                 ' The parent node's Tag is the parent folder's ID.
                 CurrentFolder().ParentID = CInt(e.Node.Parent.Tag.ToString)
@@ -352,7 +352,7 @@ Partial Public Class MainForm
                 ' which VB's <> Nothing treats as equal to Nothing, so a cancelled or blank edit
                 ' saves nothing.
                 If folderNameValue <> Nothing Then
-                    SetCurrentFolder(Ps.Library.Folder.GetFolder(e.Node.Tag))
+                    CurrentFolder = Ps.Library.Folder.GetFolder(e.Node.Tag)
                     CurrentFolder().Name = e.Label.ToString
                     CurrentFolder().ParentID = CInt(e.Node.Parent.Tag.ToString)
                     CurrentFolder().Save()

@@ -152,7 +152,7 @@ Partial Public Class MainForm
         '********************
         'Application Specific
         '********************
-        Me.GetPaletteManager().GlobalPaletteMode = CType(CInt(My.Settings.PaleteModeManager), ComponentFactory.Krypton.Toolkit.PaletteModeManager)
+        Me.GetPaletteManager().GlobalPaletteMode = CType(My.Settings.PaleteModeManager, ComponentFactory.Krypton.Toolkit.PaletteModeManager)
 
         ' The designer makes the tree's menu and the toolbar's drop-down menus but hands them to
         ' no control.
@@ -230,30 +230,6 @@ Partial Public Class MainForm
     Private Function DocumentGrid() As DevExpress.XtraGrid.GridControl
         Return GridListDocs
     End Function
-
-    Private Function TrayIcon() As System.Windows.Forms.NotifyIcon
-        Return NotifyIcon1
-    End Function
-
-    Private Function ofd() As System.Windows.Forms.OpenFileDialog
-        Return OpenDialog
-    End Function
-
-    Private Function il_SmileyStated() As System.Windows.Forms.ImageList
-        Return Imagelist1
-    End Function
-
-    Private Function pnc_ListFiles() As ComponentFactory.Krypton.Toolkit.KryptonSplitContainer
-        Return SplitContainer
-    End Function
-
-    Private Function cbo_Status() As ComponentFactory.Krypton.Toolkit.KryptonComboBox
-        Return cboSearchBy
-    End Function
-
-    Private Sub SetCurrentFolder(ByVal folder As Folder)
-        CurrentFolder = folder
-    End Sub
 
 #End Region
 
