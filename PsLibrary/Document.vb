@@ -728,7 +728,7 @@ Public Class Document
     End Class
 
     <Serializable()> _
-    Private Class ExistsCommand2
+    Private Class DocumentIDExistsCommand
         Inherits CommandBase
 
 
@@ -773,7 +773,7 @@ Public Class Document
         Return cmd.Exists
     End Function
     Public Shared Function Exists(ByVal DocumentID As Integer) As Boolean
-        Dim cmd As New ExistsCommand2(DocumentID)
+        Dim cmd As New DocumentIDExistsCommand(DocumentID)
         cmd = DataPortal.Execute(cmd)
         Return cmd.Exists
     End Function

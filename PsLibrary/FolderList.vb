@@ -71,8 +71,8 @@ Public Class FolderList
             End Get
         End Property
 
-        Public Sub New(ByVal ParienteID As Integer)
-            mParentID = ParienteID
+        Public Sub New(ByVal parentID As Integer)
+            mParentID = parentID
         End Sub
 
     End Class
