@@ -11,7 +11,7 @@ Public Class KeywordsEditor
 
 #Region " Methods "
 
-    Private Sub SaveButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
+    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         ' List change events stay off during commit, clone and save; the Finally turns them back
         ' on.
         KeywordsBindingSource.RaiseListChangedEvents = False
@@ -36,7 +36,7 @@ Public Class KeywordsEditor
 
     End Sub
 
-    Private Sub CancelButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Me.Close()
     End Sub
 

@@ -101,10 +101,10 @@ Partial Public Class MainForm
         Dim ChildNode As TreeNode
         For Each fi As FolderInfo In Folders
             ChildNode = New TreeNode
-            ChildNode.Text = fi.Name.ToString
+            ChildNode.Text = fi.Name
             ' Child tags hold the folder ID as a String, while the root tag is the Integer 0, so
             ' code that reads Tag must accept both types.
-            ChildNode.Tag = CType(fi.FolderID.ToString, String)
+            ChildNode.Tag = fi.FolderID.ToString
             ChildNode.ImageIndex = 1
             ChildNode.SelectedImageIndex = 0
             ChildNode.StateImageIndex = 1

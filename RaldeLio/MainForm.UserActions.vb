@@ -226,8 +226,6 @@ Partial Public Class MainForm
 
 #Region " Load Documents "
     Public Sub LoadDocuments(Optional ByVal ShelfID As Integer = 0)
-        Dim LazyLoad As Boolean = True
-
         ' The grid is unbound while the new list is fetched.
         GetDataSource().DataSource = Nothing
         Dim oDocs As Ps.Library.DocumentList
@@ -339,7 +337,7 @@ Partial Public Class MainForm
                 ' A cancelled edit stores no folder, so the new node goes.
                 If e.Label Is Nothing Then e.Node.Remove() : Exit Sub
                 CurrentFolder = Ps.Library.Folder.NewFolder()
-                CurrentFolder().Name = e.Label.ToString
+                CurrentFolder().Name = e.Label
                 ' The parent node's Tag is the parent folder's ID.
                 CurrentFolder().ParentID = CInt(e.Node.Parent.Tag.ToString)
                 CurrentFolder().Save()
@@ -353,7 +351,7 @@ Partial Public Class MainForm
                 ' saves nothing.
                 If folderNameValue <> Nothing Then
                     CurrentFolder = Ps.Library.Folder.GetFolder(e.Node.Tag)
-                    CurrentFolder().Name = e.Label.ToString
+                    CurrentFolder().Name = e.Label
                     CurrentFolder().ParentID = CInt(e.Node.Parent.Tag.ToString)
                     CurrentFolder().Save()
                 End If
