@@ -5,7 +5,7 @@ Imports RaldeLio
 Imports Xunit
 
 ''' <summary>
-''' The main window's jobs, through the window as the program builds it, on a real database.
+''' What the main window does, through the window as the program builds it, on a real database.
 ''' </summary>
 Public Class MainFormTests
     Inherits DatabaseTest
